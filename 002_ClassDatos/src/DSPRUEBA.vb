@@ -1,0 +1,6 @@
+Partial Class DSPRUEBA
+    Partial Public Class empresaDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,478 @@
+Option Strict Off
+Option Explicit On
+
+Namespace DSPRUEBATableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class cambioTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.CoreLab.MySql.MySqlDataAdapter
+        
+        Private _connection As Global.CoreLab.MySql.MySqlConnection
+        
+        Private _commandCollection() As Global.CoreLab.MySql.MySqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.CoreLab.MySql.MySqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.CoreLab.MySql.MySqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.CoreLab.MySql.MySqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.CoreLab.MySql.MySqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.CoreLab.MySql.MySqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "cambio"
+            tableMapping.ColumnMappings.Add("Id", "Id")
+            tableMapping.ColumnMappings.Add("CamImp", "CamImp")
+            tableMapping.ColumnMappings.Add("CamSal", "CamSal")
+            tableMapping.ColumnMappings.Add("CamCaj", "CamCaj")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Global.CoreLab.MySql.MySqlCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `tpvman`.`cambio` WHERE ((`Id` = :Original_Id) AND ((:IsNull_CamImp ="& _ 
+                " 1 AND `CamImp` IS NULL) OR (`CamImp` = :Original_CamImp)) AND ((:IsNull_CamSal "& _ 
+                "= 1 AND `CamSal` IS NULL) OR (`CamSal` = :Original_CamSal)) AND ((:IsNull_CamCaj"& _ 
+                " = 1 AND `CamCaj` IS NULL) OR (`CamCaj` = :Original_CamCaj)))"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Dim param As Global.CoreLab.MySql.MySqlParameter = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_Id"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "Id"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "IsNull_CamImp"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamImp"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_CamImp"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamImp"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "IsNull_CamSal"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamSal"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_CamSal"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamSal"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "IsNull_CamCaj"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamCaj"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_CamCaj"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamCaj"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            Me._adapter.InsertCommand = New Global.CoreLab.MySql.MySqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO `tpvman`.`cambio` (`CamImp`, `CamSal`, `CamCaj`) VALUES (:CamImp, :Ca"& _ 
+                "mSal, :CamCaj)"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "CamImp"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamImp"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "CamSal"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamSal"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "CamCaj"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamCaj"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            Me._adapter.UpdateCommand = New Global.CoreLab.MySql.MySqlCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `tpvman`.`cambio` SET `CamImp` = :CamImp, `CamSal` = :CamSal, `CamCaj` = :"& _ 
+                "CamCaj WHERE ((`Id` = :Original_Id) AND ((:IsNull_CamImp = 1 AND `CamImp` IS NUL"& _ 
+                "L) OR (`CamImp` = :Original_CamImp)) AND ((:IsNull_CamSal = 1 AND `CamSal` IS NU"& _ 
+                "LL) OR (`CamSal` = :Original_CamSal)) AND ((:IsNull_CamCaj = 1 AND `CamCaj` IS N"& _ 
+                "ULL) OR (`CamCaj` = :Original_CamCaj)))"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "CamImp"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamImp"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "CamSal"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamSal"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "CamCaj"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamCaj"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_Id"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "Id"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "IsNull_CamImp"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamImp"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_CamImp"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamImp"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "IsNull_CamSal"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamSal"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_CamSal"
+            param.DbType = Global.System.Data.DbType.Double
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Double
+            param.IsNullable = true
+            param.SourceColumn = "CamSal"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "IsNull_CamCaj"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamCaj"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "Original_CamCaj"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Int
+            param.IsNullable = true
+            param.SourceColumn = "CamCaj"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.CoreLab.MySql.MySqlConnection()
+            Me._connection.ConnectionString = Global.ClassDatos.My.MySettings.Default.tpvninoConnectionString1
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.CoreLab.MySql.MySqlCommand(0) {}
+            Me._commandCollection(0) = New Global.CoreLab.MySql.MySqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Id, CamImp, CamSal, CamCaj FROM tpvman.cambio"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DSPRUEBA.cambioDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As DSPRUEBA.cambioDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As DSPRUEBA.cambioDataTable = New DSPRUEBA.cambioDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As DSPRUEBA.cambioDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As DSPRUEBA) As Integer
+            Return Me.Adapter.Update(dataSet, "cambio")
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_Id As Integer, ByVal Original_CamImp As Global.System.Nullable(Of Double), ByVal Original_CamSal As Global.System.Nullable(Of Double), ByVal Original_CamCaj As Global.System.Nullable(Of Integer)) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_Id,Integer)
+            If (Original_CamImp.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_CamImp.Value,Double)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            If (Original_CamSal.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_CamSal.Value,Double)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            If (Original_CamCaj.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_CamCaj.Value,Integer)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(6).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal CamImp As Global.System.Nullable(Of Double), ByVal CamSal As Global.System.Nullable(Of Double), ByVal CamCaj As Global.System.Nullable(Of Integer)) As Integer
+            If (CamImp.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(CamImp.Value,Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (CamSal.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(CamSal.Value,Double)
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (CamCaj.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(CamCaj.Value,Integer)
+            Else
+                Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal CamImp As Global.System.Nullable(Of Double), ByVal CamSal As Global.System.Nullable(Of Double), ByVal CamCaj As Global.System.Nullable(Of Integer), ByVal Original_Id As Integer, ByVal Original_CamImp As Global.System.Nullable(Of Double), ByVal Original_CamSal As Global.System.Nullable(Of Double), ByVal Original_CamCaj As Global.System.Nullable(Of Integer)) As Integer
+            If (CamImp.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(CamImp.Value,Double)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (CamSal.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(CamSal.Value,Double)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (CamCaj.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(CamCaj.Value,Integer)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_Id,Integer)
+            If (Original_CamImp.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_CamImp.Value,Double)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
+            End If
+            If (Original_CamSal.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_CamSal.Value,Double)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value
+            End If
+            If (Original_CamCaj.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(8).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Original_CamCaj.Value,Integer)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(8).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+    End Class
+    
+End Namespace

@@ -1,0 +1,7 @@
+Partial Class DsProveedores
+
+    Partial Class proveedoresDataTable
+
+    End Class
+
+End Class

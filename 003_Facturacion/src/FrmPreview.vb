@@ -1,0 +1,12 @@
+Public Class FrmPreview
+
+    Private Sub FrmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ' Maximised on load; any failure here is ignored.
+            Me.WindowState = FormWindowState.Maximized
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class
