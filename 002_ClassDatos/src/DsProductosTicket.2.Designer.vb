@@ -5,7 +5,7 @@ Partial Public Class DsProductosTicket
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableproductosticket = CType(MyBase.Tables("productosticket"),productosticketDataTable)
         If (initTable = true) Then
             If (Not (Me.tableproductosticket) Is Nothing) Then

@@ -25,7 +25,7 @@ Partial Public Class Service
         cmdObj.Connection = cnx
         cmdObj.Transaction = tran
         Try
-            Fecha = Format(Now, "yyyy/MM/dd hh:mm")
+            Fecha = Format(Now, "yyyy/MM/dd HH:mm")
             cmdObj.CommandText = "Select max(TckNum) from Tickets where TckCaj = " & p_NumCaja
             TckNum = cmdObj.ExecuteScalar.ToString
             If TckNum = "" Then TckNum = "0"

@@ -172,9 +172,32 @@ Partial Public Class Service
         End Try
     End Sub
 
-    Public Function GetImpFacturaprov(ByVal NumFac As Integer, ByVal serie As String, ByVal Ano As String, ByVal NumCli As Integer) As DsFacturas
-        Dim Ds As DsFacturas
-        Return Ds
+    ''' <summary>
+    ''' The purchase order to print: the order and its lines as GetFacturaProv reads them, its
+    ''' supplier (NumCli is the order's FacPrv) and the company.
+    ''' </summary>
+    Public Function GetImpFacturaprov(ByVal NumFac As Integer, ByVal serie As String, ByVal Ano As String, ByVal NumCli As Integer) As DsFacturasProv
+        Dim Ds As DsFacturasProv
+        Try
+            Ds = GetFacturaProv(NumFac, serie, Ano)
+            Cmd.CommandText = "SELECT ProLoc, ProNUm, ProNom, ProDir, ProTel, ProNif, ProCpo, ProFax, ProPro, ProEma FROM proveedores WHERE ProNUm = @NumPrv"
+            Cmd.Parameters.Clear()
+            Cmd.Parameters.AddWithValue("@NumPrv", NumCli)
+            Adapter.SelectCommand = Cmd
+            Cn.ConnectionString = GetConexion()
+            Adapter.SelectCommand.Connection = Cn
+            Cn.Open()
+            Adapter.Fill(Ds.Tables("proveedores"))
+            Cmd.CommandText = "SELECT Id, Nombre, Direccion, Localidad, `Cod Postal`, Provincia, CIF, Telefono, Fax, Logo FROM empresa"
+            Adapter.Fill(Ds.Tables("empresa"))
+            Return Ds
+        Catch ex As Exception
+            Throw ex
+        Finally
+            If Adapter.SelectCommand.Connection.State = ConnectionState.Open Then
+                Adapter.SelectCommand.Connection.Close()
+            End If
+        End Try
     End Function
 
 

@@ -1,4 +1,4 @@
-Namespace tpvmanDataSetTableAdapters
+Namespace DsCajasTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -297,7 +297,7 @@ Namespace tpvmanDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As tpvmanDataSet.cajasDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As DsCajas.cajasDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -309,22 +309,22 @@ Namespace tpvmanDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As tpvmanDataSet.cajasDataTable
+        Public Overloads Overridable Function GetData() As DsCajas.cajasDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As tpvmanDataSet.cajasDataTable = New tpvmanDataSet.cajasDataTable()
+            Dim dataTable As DsCajas.cajasDataTable = New DsCajas.cajasDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataTable As tpvmanDataSet.cajasDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As DsCajas.cajasDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataSet As tpvmanDataSet) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As DsCajas) As Integer
             Return Me.Adapter.Update(dataSet, "cajas")
         End Function
         

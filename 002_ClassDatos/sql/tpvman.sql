@@ -1,0 +1,365 @@
+-- Database tpvman: the tables and columns that the SQL of ClassDatos (TableAdapters and Service)
+-- uses, and the rows the program needs to start. Safe to load again on an existing database:
+-- tables are created only when missing and the seed rows are inserted only when their key is free.
+-- Load with: mysql -uroot < tpvman.sql (the server runs with lower_case_table_names=1).
+
+CREATE DATABASE IF NOT EXISTS tpvman CHARACTER SET utf8mb4;
+USE tpvman;
+
+-- Tickets, tills and change
+
+CREATE TABLE IF NOT EXISTS cajas (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CajNum INT NULL,
+  CajDat DATE NULL,
+  CajCer INT NULL DEFAULT 0,
+  CajRea DECIMAL(12,4) NULL,
+  CajDes DECIMAL(12,4) NULL
+);
+
+CREATE TABLE IF NOT EXISTS cambio (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CamImp DOUBLE NULL,
+  CamSal DOUBLE NULL,
+  CamCaj INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS tickets (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  TckNum INT NULL,
+  TckCaj INT NULL,
+  TckPag VARCHAR(30) NULL,
+  TckFac INT NULL DEFAULT 0,
+  Fecha DATETIME NULL,
+  cliente INT NULL DEFAULT 0,
+  NumCon INT NULL,
+  Anyo VARCHAR(5) NULL,
+  Iva INT NULL DEFAULT 0,
+  SwtEst INT NULL DEFAULT 0,
+  Fecha2 DATE NULL,
+  mesa VARCHAR(50) NULL,
+  comensales VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS productosticket (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PtkNum INT NULL,
+  PtkCaj INT NULL,
+  PtkPro VARCHAR(50) NULL,
+  PtkCan INT NULL,
+  PtkPre DECIMAL(12,4) NULL,
+  PtkDto DECIMAL(12,4) NULL DEFAULT 0,
+  PtkDes VARCHAR(100) NULL,
+  PtkIva DECIMAL(12,4) NULL
+);
+
+CREATE TABLE IF NOT EXISTS ticketsabiertos (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Ncaja INT NULL,
+  Nticket INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS ticketpred (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NULL
+);
+
+-- Places a ticket can be assigned to (bar, dining room, rooms)
+
+CREATE TABLE IF NOT EXISTS barra (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodMes VARCHAR(50) NULL,
+  DesMes VARCHAR(50) NULL,
+  ImgMes VARCHAR(250) NULL,
+  TckMes INT NULL DEFAULT 0,
+  hoja INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS salon (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodMes VARCHAR(50) NULL,
+  DesMes VARCHAR(50) NULL,
+  ImgMes VARCHAR(250) NULL,
+  TckMes INT NULL DEFAULT 0,
+  hoja INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS habitaciones (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodMes VARCHAR(50) NULL,
+  DesMes VARCHAR(50) NULL,
+  ImgMes VARCHAR(250) NULL,
+  TckMes INT NULL DEFAULT 0,
+  hoja INT NULL
+);
+
+-- Products
+
+CREATE TABLE IF NOT EXISTS familias (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodFam VARCHAR(50) NULL,
+  DesFam VARCHAR(50) NULL,
+  ImgFam VARCHAR(250) NULL,
+  hoja INT NULL,
+  plato VARCHAR(50) NULL,
+  botella INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS productos (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodPro VARCHAR(50) NULL,
+  DesPro VARCHAR(100) NULL,
+  PreCom DECIMAL(12,4) NULL,
+  PrePro DECIMAL(12,4) NULL,
+  BenPro DECIMAL(12,4) NULL,
+  StoPro DECIMAL(12,4) NULL,
+  FamPro VARCHAR(50) NULL,
+  DtoPro INT NULL,
+  IvaPro INT NULL,
+  ImgPro VARCHAR(250) NULL,
+  BarPro VARCHAR(50) NULL,
+  OrdPro INT NULL,
+  PreMed DECIMAL(12,4) NULL,
+  PreRac DECIMAL(12,4) NULL,
+  deftck INT NULL,
+  ProNum VARCHAR(50) NULL,
+  RefPro VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS referencias (
+  CodRef VARCHAR(2) NOT NULL PRIMARY KEY,
+  DesRef VARCHAR(15) NULL
+);
+
+CREATE TABLE IF NOT EXISTS stockconsumible (
+  CodMat VARCHAR(50) NOT NULL PRIMARY KEY,
+  FamMat VARCHAR(50) NULL,
+  FacUnd DOUBLE NULL
+);
+
+-- Customers, suppliers, company and settings
+
+CREATE TABLE IF NOT EXISTS cliente (
+  CliNum INT NOT NULL PRIMARY KEY,
+  CliNom VARCHAR(255) NULL,
+  CliNif VARCHAR(50) NULL,
+  CliDir VARCHAR(255) NULL,
+  CliLoc VARCHAR(255) NULL,
+  CliCpo VARCHAR(50) NULL,
+  CliPro VARCHAR(255) NULL,
+  CliTel VARCHAR(50) NULL,
+  CliFax VARCHAR(255) NULL,
+  CliEma VARCHAR(100) NULL,
+  CliTar VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS obsclliente (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  cliente INT NULL,
+  observaciones TEXT NULL,
+  fecha DATE NULL,
+  importe DOUBLE NULL
+);
+
+CREATE TABLE IF NOT EXISTS proveedores (
+  ProNum INT NOT NULL PRIMARY KEY,
+  ProNom VARCHAR(255) NULL,
+  ProNif VARCHAR(50) NULL,
+  ProDir VARCHAR(255) NULL,
+  ProLoc VARCHAR(255) NULL,
+  ProCpo VARCHAR(50) NULL,
+  ProPro VARCHAR(255) NULL,
+  ProTel VARCHAR(50) NULL,
+  ProFax VARCHAR(255) NULL,
+  ProEma VARCHAR(100) NULL
+);
+
+CREATE TABLE IF NOT EXISTS empresa (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Nombre VARCHAR(50) NULL,
+  Direccion VARCHAR(50) NULL,
+  Localidad VARCHAR(50) NULL,
+  `Cod Postal` VARCHAR(50) NULL,
+  Provincia VARCHAR(50) NULL,
+  CIF VARCHAR(50) NULL,
+  Telefono VARCHAR(50) NULL,
+  Fax VARCHAR(50) NULL,
+  Logo VARCHAR(255) NULL,
+  Imagen LONGBLOB NULL
+);
+
+CREATE TABLE IF NOT EXISTS configuracion (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  Puerto VARCHAR(10) NULL,
+  Imprimir VARCHAR(20) NULL,
+  Pago VARCHAR(50) NULL,
+  Empresa VARCHAR(50) NULL,
+  Impresora VARCHAR(50) NULL,
+  IVA VARCHAR(5) NULL,
+  Terraza VARCHAR(100) NULL,
+  portcajon VARCHAR(10) NULL,
+  stockminimo INT NULL,
+  opencajon VARCHAR(2) NULL,
+  cadcajon VARCHAR(100) NULL
+);
+
+CREATE TABLE IF NOT EXISTS iva (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  NomIva VARCHAR(50) NULL,
+  Valor DECIMAL(5,2) NULL
+);
+
+-- Invoices and quotes
+
+CREATE TABLE IF NOT EXISTS estadosfactura (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodEst VARCHAR(10) NULL,
+  DesEst VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS seriesfactura (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  CodSer VARCHAR(10) NULL,
+  DesSer VARCHAR(50) NULL
+);
+
+CREATE TABLE IF NOT EXISTS facturas (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  FacSer VARCHAR(10) NULL,
+  FacAno VARCHAR(5) NULL,
+  FacNum INT NULL,
+  FacCli INT NULL,
+  FacDat DATE NULL,
+  FacIva INT NULL,
+  FacRet DECIMAL(12,4) NULL DEFAULT 0,
+  FacEst VARCHAR(50) NULL,
+  FacObs TEXT NULL
+);
+
+CREATE TABLE IF NOT EXISTS productosfactura (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PFaSer VARCHAR(10) NULL,
+  PFaAno VARCHAR(5) NULL,
+  PFaNum INT NULL,
+  PFaRef VARCHAR(10) NULL,
+  PFaCod VARCHAR(50) NULL,
+  PFaUnd DECIMAL(12,4) NULL,
+  PFaCos DECIMAL(12,4) NULL,
+  PFaBen DECIMAL(12,4) NULL,
+  PFaDto DECIMAL(12,4) NULL DEFAULT 0,
+  PFaVen DECIMAL(12,4) NULL,
+  PFaIva DECIMAL(12,4) NULL,
+  PFaCon TEXT NULL
+);
+
+CREATE TABLE IF NOT EXISTS facturaslav (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  FacSer VARCHAR(10) NULL,
+  FacAno VARCHAR(5) NULL,
+  FacNum INT NULL,
+  FacCli INT NULL,
+  FacDat DATE NULL,
+  FacIva INT NULL,
+  FacRet DOUBLE NULL DEFAULT 0,
+  FacEst VARCHAR(50) NULL,
+  FacObs TEXT NULL,
+  FacTar DOUBLE NULL,
+  FacEmp INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS productosfacturalav (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PFaSer VARCHAR(10) NULL,
+  PFaAno VARCHAR(5) NULL,
+  PFaNum INT NULL,
+  PFaRef VARCHAR(10) NULL,
+  PFaCod VARCHAR(50) NULL,
+  PFaUnd DOUBLE NULL,
+  PFaCos DOUBLE NULL,
+  PFaBen DOUBLE NULL,
+  PFaDto DOUBLE NULL DEFAULT 0,
+  PFaVen DOUBLE NULL,
+  PFaCon TEXT NULL,
+  PFaALB INT NULL,
+  PFaASE VARCHAR(10) NULL,
+  PFaAAN VARCHAR(5) NULL
+);
+
+CREATE TABLE IF NOT EXISTS facturasprov (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  FacSer VARCHAR(10) NULL,
+  FacAno VARCHAR(5) NULL,
+  FacNum VARCHAR(10) NULL,
+  FacPrv VARCHAR(10) NULL,
+  FacDat DATE NULL,
+  FacIva DECIMAL(12,4) NULL,
+  FacRet DECIMAL(12,4) NULL DEFAULT 0,
+  FacBas DECIMAL(12,4) NULL,
+  FacEst VARCHAR(50) NULL,
+  FacObs TEXT NULL
+);
+
+CREATE TABLE IF NOT EXISTS productosfacturaprov (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PFaSer VARCHAR(10) NULL,
+  PFaAno VARCHAR(5) NULL,
+  PFaNum VARCHAR(10) NULL,
+  PFaRef VARCHAR(10) NULL,
+  PFaCod VARCHAR(50) NULL,
+  PFaUnd DECIMAL(12,4) NULL,
+  PFaCos DECIMAL(12,4) NULL,
+  PFaBen DECIMAL(12,4) NULL,
+  PFaDto DECIMAL(12,4) NULL DEFAULT 0,
+  PFaVen DECIMAL(12,4) NULL,
+  PFaCon TEXT NULL,
+  PFaAlb INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS presupuestos (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  NumPre INT NULL,
+  DatPre DATE NULL,
+  ComPre VARCHAR(500) NULL,
+  CliPre INT NULL,
+  EstPre VARCHAR(1) NULL,
+  IvaPre INT NULL
+);
+
+CREATE TABLE IF NOT EXISTS detallepresupuesto (
+  Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  PPrNum INT NULL,
+  PPrRef VARCHAR(2) NULL,
+  PPrCod VARCHAR(30) NULL,
+  PPrUnd DOUBLE NULL,
+  PPrCos DOUBLE NULL,
+  PPrBen DOUBLE NULL,
+  PPrVen DOUBLE NULL,
+  PPrDto DOUBLE NULL DEFAULT 0,
+  PPrCon TEXT NULL
+);
+
+-- Rows the program needs to start
+
+INSERT IGNORE INTO empresa (Id, Nombre, Direccion, Localidad, `Cod Postal`, Provincia, CIF, Telefono, Fax, Logo)
+VALUES (1, 'TIENDA', 'CALLE MAYOR 1', 'MADRID', '28001', 'MADRID', 'B00000000', '910000000', '', '');
+
+-- Impresora is the name of the printer queue that tickets and reports go to.
+INSERT IGNORE INTO configuracion (Id, Puerto, Imprimir, Pago, Empresa, Impresora, IVA, Terraza, portcajon, stockminimo, opencajon, cadcajon)
+VALUES (1, 'USB', 'IMPRIMIR', 'EFECTIVO', 'TIENDA', 'TPV', '21', '0', 'COM1', 5, '1', '27,112,48,55,121,');
+
+-- Tax rates: IVA rows feed the IVA lists, RE rows (recargo de equivalencia) the RE list.
+INSERT IGNORE INTO iva (Id, NomIva, Valor) VALUES
+  (1, 'IVA 21', 21), (2, 'IVA 10', 10), (3, 'IVA 4', 4),
+  (4, 'RE 5.2', 5.2), (5, 'RE 1.4', 1.4), (6, 'RE 0.5', 0.5);
+
+INSERT IGNORE INTO estadosfactura (Id, CodEst, DesEst) VALUES
+  (1, 'PC', 'PENDIENTE DE COBRO'), (2, 'CO', 'COBRADA');
+
+-- Series F takes invoices with tax, series B those without.
+INSERT IGNORE INTO seriesfactura (Id, CodSer, DesSer) VALUES
+  (1, 'F', 'FACTURAS CON IVA'), (2, 'B', 'FACTURAS SIN IVA');
+
+-- Some adapters name the database tpvnino; its tables are the tpvman ones.
+CREATE DATABASE IF NOT EXISTS tpvnino CHARACTER SET utf8mb4;
+CREATE OR REPLACE VIEW tpvnino.productos AS SELECT * FROM tpvman.productos;
+CREATE OR REPLACE VIEW tpvnino.configuracion AS SELECT * FROM tpvman.configuracion;

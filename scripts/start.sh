@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Starts the program: MariaDB up with tpvman loaded, the TPV printer queue, the stand-ins of
+# stubs/ on PATH, Spanish formats; on the current DISPLAY, or on Xvfb when there is none.
+set -e
+cd "$(dirname "$0")/.."
+bash scripts/setup.sh
+exe=001_TpvComercio/src/bin/Debug/net48/TpvComercio.exe
+[ -f "$exe" ] || dotnet build 001_TpvComercio/src/TpvComercio.vbproj -v q -nologo
+export LANG=es_ES.UTF-8 LC_ALL=es_ES.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
+cd "$(dirname "$exe")"
+mkdir -p 'C:\'   # the code starts the drawer script with WorkingDirectory "C:\"
+if [ -n "$DISPLAY" ]; then exec mono TpvComercio.exe
+else exec xvfb-run -a -s "-screen 0 1280x1024x24" mono TpvComercio.exe; fi
