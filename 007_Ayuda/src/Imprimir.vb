@@ -1076,6 +1076,10 @@ Public Class Imprimir
         dtpt = DsPt.Tables("productosticket")
 
         'CABECERA EMPRESA
+        cabcliente = formatocad(cabcliente, 13 + cabcliente.Length, "I", "*")
+        cabcliente = formatocad(cabcliente, 12 + cabcliente.Length, "D", "*")
+        cabdetalle = formatocad(cabdetalle, 10 + cabdetalle.Length, "I", "*")
+        cabdetalle = formatocad(cabdetalle, 10 + cabdetalle.Length, "D", "*")
 
         For i = 1 To copias
             Total15 = 0
@@ -1099,8 +1103,6 @@ Public Class Imprimir
             addcadena(" ", c1, "Lucida Console", c3, c2)
             addcadena(" ", c1, "Lucida Console", c3, c2)
             If cliente > 0 Then
-                cabcliente = formatocad(cabcliente, 13 + cabcliente.Length, "I", "*")
-                cabcliente = formatocad(cabcliente, 12 + cabcliente.Length, "D", "*")
                 addcadena(cabcliente, c1, "Lucida Console", c3, c2)
                 addcadena("Cod: " & cliente, c1, "Lucida Console", c3, c2)
                 addcadena("Cliente: " & nomcli, c1, "Lucida Console", c3, c2)
@@ -1131,17 +1133,14 @@ Public Class Imprimir
                 addcadena("CAJA Nº: " & p_Numcaja & "     TICKET Nº: " & p_Numticket, c1, "Lucida Console", c3, c2)
             End If
 
-            ' Nmesa is compared as a number here, so it must hold numeric text; empty or
-            ' non-numeric text throws.
-            If Nmesa > 0 Then
+            ' Only a table number prints; callers pass "S" or "" when there is no table.
+            If Val(Nmesa) > 0 Then
                 addcadena(" ", c1, "Lucida Console", c3, c2)
                 addcadena(nommesa & Nmesa, c1, "Lucida Console", c3, c2)
             End If
 
             addcadena(" ", c1, "Lucida Console", c3, c2)
 
-            cabdetalle = formatocad(cabdetalle, 10 + cabdetalle.Length, "I", "*")
-            cabdetalle = formatocad(cabdetalle, 10 + cabdetalle.Length, "D", "*")
             addcadena(cabdetalle, c1, "Lucida Console", c3, c2)
             addcadena(" ", c1, "Lucida Console", c3, c2)
 
@@ -1257,10 +1256,10 @@ Public Class Imprimir
         printDoc.PrinterSettings.PrinterName = impresora
         AddHandler printDoc.PrintPage, AddressOf print_PrintPage
         printDoc.Print()
+        dsD.datos.Clear()
     End Sub
     Private Sub addcadena(ByVal v_cad As String, ByVal v_pos As Integer, ByVal v_fuente As String, ByVal v_size As Integer, ByVal v_estilo As Integer)
-        ' Rows are only ever added to dsD and this class never removes them, so rows from every
-        ' earlier call are still present when print_PrintPage draws.
+        ' PrintTicket empties dsD once printed, so each job holds only its own rows.
         DrF = dsD.datos.NewRow
         DrF.cad = v_cad
         DrF.pos = v_pos

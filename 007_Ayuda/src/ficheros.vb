@@ -39,9 +39,8 @@ Public Class ficheros
 
         For a = 0 To ListBox1.Items.Count - 1
             valorfile = CStr(ListBox1.Items(a))
-            ' Skips the 18-character "c:\Saved Pictures\" prefix and the last four characters, so
-            ' "c:\Saved Pictures\ab12.jpg" gives "ab12".
-            nombre = valorfile.Substring(18, valorfile.Substring(18).Length - 4)
+            ' The file name without folder and extension, so "c:\Saved Pictures\ab12.jpg" gives "ab12".
+            nombre = IO.Path.GetFileNameWithoutExtension(valorfile)
             sku = ws.Getcodpro(nombre)
             ' A code of "0" means no product matched, so that picture is not attached.
             If sku <> "0" Then ws.ActimgProducto(sku, valorfile)
