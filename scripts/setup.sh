@@ -5,7 +5,7 @@
 # With --fresh the database is dropped first (the test command does this).
 set -e
 cd "$(dirname "$0")/.."
-pkgs="mono-complete xvfb xauth mariadb-server cups printer-driver-cups-pdf locales"
+pkgs="mono-complete xvfb xauth mariadb-server cups printer-driver-cups-pdf poppler-utils locales"
 missing=$(for p in $pkgs; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$missing" ]; then
   apt-get update -qq
