@@ -440,12 +440,12 @@ Public Class FrmFacturas
     Private Sub calculottotal()
         Dim Dsconfig As New DsConfig
         ' Line amount is units times sale price. The second amount is PFaBen percent of it.
-        ' Example: 3 units at 10.00 give 30.00; PFaBen 21 adds 6.30, so the total is 36.30.
+        ' Example: 3 units at 10.00 give 30.00; PFaBen 21 gives 6.30. The detail band has no
+        ' line total column, so only Importe and Iva are written.
         Dim TotalBase As Double = CDbl(Me.UltraGrid1.ActiveRow.Cells("PFaUnd").Value * Me.UltraGrid1.ActiveRow.Cells("PFaVen").Value)
         Dim TotalIva As Double = CDbl(TotalBase * (Me.UltraGrid1.ActiveRow.Cells("PFaBen").Value / 100))
         Me.UltraGrid1.ActiveRow.Cells("Importe").Value = TotalBase
         Me.UltraGrid1.ActiveRow.Cells("iva").Value = TotalIva
-        Me.UltraGrid1.ActiveRow.Cells("total").Value = TotalBase + TotalIva
     End Sub
 
 

@@ -156,9 +156,11 @@ Partial Public Class FrmFacturasLav
     End Sub
 
     Private Sub repasotabla()
-        For x As Integer = 0 To DsPre.Tables(0).Rows.Count - 1
+        ' Backwards, because deleting a row that was only added removes it from the collection.
+        ' Rows already marked Deleted are skipped, since reading their items throws.
+        For x As Integer = DsPre.Tables(0).Rows.Count - 1 To 0 Step -1
 
-            If DsPre.Tables(0).Rows(x).Item("faccli").ToString = "" Then
+            If DsPre.Tables(0).Rows(x).RowState <> DataRowState.Deleted AndAlso DsPre.Tables(0).Rows(x).Item("faccli").ToString = "" Then
                 DsPre.Tables(0).Rows(x).Delete()
             End If
 

@@ -769,7 +769,7 @@ Public Class FrmFacturasProv
 
 
         rutainforme = "C:\reports\Crcompra.rpt"
-
+        DsImp = Ws.GetImpFacturaprov(NumFac, Serie, Ano, Numcli)
 
         ' Each required table is checked in turn. The first empty one stops with a message before
         ' the report is loaded.

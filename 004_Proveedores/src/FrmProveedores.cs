@@ -636,6 +636,7 @@ namespace Proveedores {
         
         private void FrmProveedores_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e) {
             try {
+                this.Salir();
             }
             catch (System.Exception exc) {
                 Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(exc);

@@ -702,6 +702,7 @@ namespace Empresa
             Datos.Tables[0].Rows[0]["cif"] = txtcif.Text;
             Datos.Tables[0].Rows[0]["telefono"] = txttelefono.Text;
             Datos.Tables[0].Rows[0]["fax"] = txtfax.Text;
+            if (PictureBox1.Image is object)
             {
                 byte[] fotobyte;
                 var ms = new MemoryStream();

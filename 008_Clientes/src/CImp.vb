@@ -6,11 +6,12 @@ Public Class CImp
     Public DtPt2 As New DataTable
     Dim DsF As New ClassDatos.Dsfacturaslav
     Private Ws As New ClassDatos.Service
-    Private serie As String = "F"
+    Public serie As String = "F"
+    Public g_Fecha As Date = Now.Date
 
     ''' <summary>
-    ''' Set g_NumFac and g_Iva before calling ImprimirFactura, because the invoice number is not
-    ''' generated here.
+    ''' Set g_NumFac and g_Iva (and g_Fecha and serie, else today and "F") before calling
+    ''' ImprimirFactura, because the invoice number is not generated here.
     ''' </summary>
     Public g_NumFac As Integer
     Public g_Iva As Integer
@@ -19,18 +20,18 @@ Public Class CImp
         Dim DsImp = New ClassDatos.Dsfacturaslav()
         Dim estado, ser As String
         Dim numfac As Integer
-        ser = "F"
+        ser = serie
         estado = Getformadepago()
         numfac = g_NumFac
         ' The header is added before the lines. Both go to the service together in one
         ' SaveAllFacturaslav call.
-        ConvertMaestroFactura(numfac, numcli, Now.Date, g_Iva, estado, ser)
+        ConvertMaestroFactura(numfac, numcli, g_Fecha, g_Iva, estado, ser)
         ' DtPt2 must actually be a productosticketDataTable, or this cast throws.
-        ConvertDetalleFactura(numfac, p_Numticket, CType(DtPt2, ClassDatos.DsProductosTicket.productosticketDataTable), Now.Date, ser)
+        ConvertDetalleFactura(numfac, p_Numticket, CType(DtPt2, ClassDatos.DsProductosTicket.productosticketDataTable), g_Fecha, ser)
         Ws.SaveAllFacturaslav(DsF)
         ' The report data is read back using the same number, series, two-digit year and customer
         ' as the header just saved.
-        DsImp = Ws.GetImpFacturalav(numfac, ser, Now.Year.ToString.Substring(2), numcli)
+        DsImp = Ws.GetImpFacturalav(numfac, ser, g_Fecha.Year.ToString.Substring(2), numcli)
         Call ConfigureCrystalReports(DsImp)
     End Sub
 

@@ -11,6 +11,8 @@ Public Class FrmTicketsCliente
     Dim CADTck As String = "("
     Dim CADTckCaja As String = "("
     Dim CADTckFecha As String = "("
+    ' Serie ("F"/"B") del número de factura que muestra TxtNumfac.
+    Dim Clase As String = "F"
     Private Sub FrmTicketsCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             inicio()
@@ -21,6 +23,7 @@ Public Class FrmTicketsCliente
     End Sub
     Private Sub inicio()
         Dim tipo As String = "F"
+        Clase = tipo
         Me.CenterToScreen()
         Me.Text = Me.Text & "  " & Nomcli
         DsCT = Ws.GetticketsClente(Numcli)
@@ -87,6 +90,8 @@ Public Class FrmTicketsCliente
             Imp.g_NumFac = TxtNumfac.Text
             Imp.DtPt2 = DsPT2.Tables(0)
             Fecha = UltraCalendarCombo1.Text
+            Imp.g_Fecha = Fecha
+            Imp.serie = Clase
             Imp.ImprimirFactura(-1, -1, Numcli)
             ' Tickets are taken off the customer only if printing returned without an exception;
             ' otherwise they stay listed.
@@ -105,7 +110,6 @@ Public Class FrmTicketsCliente
         CmbIVA.ValueMember = "valor"
     End Sub
     Private Sub CmbIVA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbIVA.TextChanged
-        Dim Clase As String
         Try
             If CmbIVA IsNot Nothing Then
                 ' During data binding the text can briefly be the row type name; skipping it keeps
@@ -120,6 +124,15 @@ Public Class FrmTicketsCliente
                     TxtNumfac.Text = Ws.GetNumMaxFactura(Clase, Date.Now.Year.ToString.Substring(2)) + 1
                 End If
             End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub AbrirToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbrirToolStripButton.Click
+        Try
+            DsCT = Ws.GetticketsClente(Numcli)
+            enlaceDatos()
+            total()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
