@@ -509,7 +509,7 @@ Public Class Cobros
         TxtNomCli.Text = bus.Desc
     End Sub
 
-    Private Sub TxtNumCli_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TxtNumCli_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtNumCli.Leave
         Dim ds As New DataSet
         Try
             If TxtNumCli.Text <> "" Then

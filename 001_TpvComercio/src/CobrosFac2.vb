@@ -541,7 +541,7 @@ Public Class CobrosFac2
         TxtNumCli.Text = frm.Cod
         TxtNomCli.Text = frm.Desc
     End Sub
-    Private Sub TxtNumCli_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtNumCli_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtNumCli.Leave
         Dim DsClientes As New DataSet
         Try
             If TxtNumCli.Text <> "" Then
@@ -647,7 +647,7 @@ Public Class CobrosFac2
             ' A DBNull PtkIva also lands in this branch, because DBNull's ToString is an empty
             ' string.
             If DsP.Rows(i).Item("PtkIva").ToString = "" Then
-                RowProduct.PFaVen = DsP.Rows(i).Item("PtkPre") / 0.21 + 1
+                RowProduct.PFaVen = DsP.Rows(i).Item("PtkPre") / 1.21
             Else
                 ' Splits the VAT out of the gross line price: PtkPre 121 with PtkIva 21 gives 121
                 ' / 1.21 = 100 as PFaVen.
@@ -659,8 +659,8 @@ Public Class CobrosFac2
             RowProduct.PFaCon = CStr(DsP.Rows(i).Item("PtkDes"))
             RowProduct.PFaAno = Fecha.Year.ToString.Substring(2)
             RowProduct.PFaSer = ser
-            ' PFaBen receives the line's VAT rate as it is.
-            RowProduct.PFaBen = DsP.Rows(i).Item("PtkIva")
+            ' PFaBen receives the line's VAT rate as it is, empty when the line has none.
+            RowProduct("PFaBen") = DsP.Rows(i).Item("PtkIva")
 
             DsF.Tables("productosfacturalav").Rows.Add(RowProduct)
 

@@ -21,7 +21,7 @@ Public Class Form1
     Try
       Dim datas As New BindingSource
 
-      datas.BeginInit()
+      CType(datas, System.ComponentModel.ISupportInitialize).BeginInit()
       ' Only the first table of ds feeds the report.
       dt = ds.Tables(0)
       datas.DataSource = dt '4º detapa: Establece como Origen de Datos el objeto BindingSource

@@ -19,6 +19,12 @@ Partial Public Class Fprincipal7
 
     End Sub
     ''' <summary>
+    ''' Gives the ticket grid the border colour set in rcolor, gcolor and bcolor.
+    ''' </summary>
+    Private Sub INICIALIZARCOLOR()
+        Me.UltraGrid1.DisplayLayout.Appearance.BorderColor = Color.FromArgb(rcolor, gcolor, bcolor)
+    End Sub
+    ''' <summary>
     ''' Restyles btnfam1 in code as a borderless button that fills its cell and shows its stored
     ''' image. A new resource manager is built from the form's type on every call.
     ''' </summary>

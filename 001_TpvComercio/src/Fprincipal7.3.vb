@@ -31,17 +31,17 @@ Partial Public Class Fprincipal7
                 'Comprobar si existe el archivo imagen y entonces lo cargamos
                 fich = Afam.Rows(x).Item(p_imgfam).ToString()
                 exi = System.IO.File.Exists(fich)
-                ' A missing image file is not an error. The button shows the "desfam" description
-                ' as text instead.
+                ' A missing image file is not an error. The button shows the description (DesFam,
+                ' or DesMes for tables and bar seats) as text instead.
                 If exi = True Then 'Si el archivo existe... la cargamos
                     obj.GetType.GetProperty("BackgroundImage").SetValue(obj, _
                     System.Drawing.Image.FromFile(Afam.Rows(x).Item(p_imgfam).ToString()), Nothing)
                 Else  'Sino existe salir de aqui con un boton sin imagen.
-                    obj.GetType.GetProperty("Text").SetValue(obj, Afam.Rows(x).Item("desfam").ToString(), Nothing)
+                    obj.GetType.GetProperty("Text").SetValue(obj, Afam.Rows(x).Item(If(p_codfam = "CodMes", "DesMes", "desfam")).ToString(), Nothing)
                 End If
 
             Else
-                obj.GetType.GetProperty("Text").SetValue(obj, Afam.Rows(x).Item("desfam").ToString(), Nothing)
+                obj.GetType.GetProperty("Text").SetValue(obj, Afam.Rows(x).Item(If(p_codfam = "CodMes", "DesMes", "desfam")).ToString(), Nothing)
             End If
 
             ' The tag carries the code that identifies the family or table when the button is

@@ -109,10 +109,11 @@ Partial Public Class Fprincipal7
         VerNumMesa(0, "")
         IniImagenesFamilia()
         IniEtiquetasFamilia()
-        ObtenerTicketsAbiertos()
         inicializarpanelfamilias()
-        ' Set before InicializarVentas("I"), which uses it to get the next ticket number.
+        ' Set before the open tickets of this till are loaded and before InicializarVentas("I"),
+        ' which uses it to get the next ticket number.
         NumCajaActual = C_datos.GetCajaActual()
+        ObtenerTicketsAbiertos()
         TxtTotal.Text = Format(0, cadnum)
         InicializarVentas("I")
         INICIALIZARCOLOR()
@@ -209,13 +210,13 @@ Partial Public Class Fprincipal7
             Case "I"
                 panelFamilia = "FAMILIA"
                 InsertarTicketSiguiente(NumCajaActual)
-                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, 1)
+                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, -1)
                 imagenesbotones(dsfam.Tables(0), "T", 0)
                 primerafamilia()
                 Inicializar1Grid()
             Case "T"
                 panelFamilia = "FAMILIA"
-                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, 1)
+                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, -1)
                 imagenesbotones(dsfam.Tables(0), "T", 0)
                 primerafamilia()
 
@@ -244,6 +245,7 @@ Partial Public Class Fprincipal7
         ContFam = Ws.GetNumFamilias()
         ' Families are also paged 7 per page, starting on page 1.
         Numhojasfam = Math.Ceiling(ContFam / 7)
+        g_familiashoja = 7
     End Sub
 
     ''' <summary>
@@ -351,12 +353,12 @@ Partial Public Class Fprincipal7
     Public Sub Salon()
 
         dtDatosSalon = C_datos.GetSalon()
-        flechasig(0, "S", 0)
+        flechasig(Obthojaactualsalon(0), "S", 0)
     End Sub
     Public Sub Habitacion()
         Dim dtDatosHabitacion As New DataSet
         dtDatosHabitacion = Ws.GetHabitacion()
-        flechasig(0, "B", 0)
+        flechasig(ObthojaactualHab(0), "B", 0)
     End Sub
 
     Public Sub ProductosFamiliaold(ByVal n_Familia As String, ByVal hoja As String)
@@ -424,7 +426,7 @@ Partial Public Class Fprincipal7
                 IniImagenesFamilia()
                 IniEtiquetasFamilia()
 
-                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, 1)
+                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, -1)
                 panelFamilia = "FAMILIA"
                 imagenesbotones(dsfam.Tables(0), "T", 0)
                 primerafamilia()
@@ -454,7 +456,7 @@ Partial Public Class Fprincipal7
                 NtAC = TxtNumTicket.Text
                 IniImagenesFamilia()
                 IniEtiquetasFamilia()
-                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, 1)
+                Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, -1)
                 panelFamilia = "FAMILIA"
                 imagenesbotones(dsfam.Tables(0), "T", 0)
                 primerafamilia()

@@ -175,7 +175,7 @@ Partial Public Class Fprincipal7
         TxtTotal.Text = Format(0.0, "##,##0.00")
     End Sub
 
-    Public Sub BtnAnular_Click(sender As Object, e As EventArgs)
+    Public Sub BtnAnular_Click(sender As Object, e As EventArgs) Handles Button19.Click
         Try
             Anular(CInt(TxtNumTicket.Text), NumCajaActual)
             btnActivateCellwithCode_Click()
@@ -399,7 +399,7 @@ Partial Public Class Fprincipal7
     ''' Delete(False) removes the active row without a prompt. Afterwards the first row is made
     ''' active, or the grid is reset when no lines remain, and the total is recalculated.
     ''' </summary>
-    Private Sub BtnBorrar_Click(sender As Object, e As EventArgs)
+    Private Sub BtnBorrar_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Dim filas As Integer
         Try
             If UltraGrid1.Rows.Count > 0 Then
@@ -458,7 +458,7 @@ Partial Public Class Fprincipal7
         IniFila()
     End Sub
 
-    Private Sub BtnSalir_Click(sender As Object, e As EventArgs)
+    Private Sub BtnSalir_Click(sender As Object, e As EventArgs) Handles BtnSalir.Click
         Try
             Me.Close()
         Catch ex As Exception
@@ -466,12 +466,13 @@ Partial Public Class Fprincipal7
         End Try
     End Sub
 
-    Private Sub Btncambio_Click(sender As Object, e As EventArgs)
+    Private Sub Btncambio_Click(sender As Object, e As EventArgs) Handles Btncambio.Click
         Dim frm As New Cambio
         Dim cam As String
         Dim camc As String
         Try
             frm.CambioActual = C_datos.GetCambio(NumCajaActual)
+            frm.p_accion = "PONER"
             frm.ShowDialog()
             If frm.ret = True Then
                 Me.TotalCambio = frm.Acumulado
@@ -523,7 +524,7 @@ Partial Public Class Fprincipal7
         Me.abiertos = frm.abiertosBarra
     End Sub
 
-    Private Sub BtnRetirarCambio_Click(sender As Object, e As EventArgs)
+    Private Sub BtnRetirarCambio_Click(sender As Object, e As EventArgs) Handles BtnRetirarCambio.Click
         Try
             ProcRetirada()
             btnActivateCellwithCode_Click()
@@ -556,7 +557,7 @@ Partial Public Class Fprincipal7
         End If
     End Sub
 
-    Private Sub BtnCalc_Click(sender As Object, e As EventArgs)
+    Private Sub BtnCalc_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Try
 
             Dim fc As New Ayuda.F4
@@ -590,7 +591,7 @@ Partial Public Class Fprincipal7
 
     End Sub
 
-    Private Sub BtnCerrarCaja_Click_1(sender As Object, e As EventArgs)
+    Private Sub BtnCerrarCaja_Click_1(sender As Object, e As EventArgs) Handles BtnCerrarCaja.Click
         Try
             ProcCierreCaja()
 

@@ -36,7 +36,7 @@ Partial Public Class Fprincipal7
 
         IniImagenesFamilia()
         IniEtiquetasFamilia()
-        Dim ds As DataSet = Familias("BEBIDA", 0, 1)
+        Dim ds As DataSet = Familias("BEBIDA", 0, -1)
 
         imagenesbotones(ds.Tables(0), "T", 0)
 
@@ -50,12 +50,12 @@ Partial Public Class Fprincipal7
 
         IniImagenesFamilia()
         IniEtiquetasFamilia()
-        Dim ds As DataSet = Familias("BEBIDA", 0, 1)
+        Dim ds As DataSet = Familias("BEBIDA", 0, -1)
         imagenesbotones(ds.Tables(0), "T", 0)
         primerafamilia()
 
     End Sub
-    Private Sub BtnAbrirCajon_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnAbrirCajon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnAbrirCajon.Click
 
         ' aperturacajonraw handles its own errors, so this Catch only sees exceptions raised by
         ' btnActivateCellwithCode_Click.
@@ -250,7 +250,7 @@ Partial Public Class Fprincipal7
 
     End Function
 
-    Private Sub BtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
         Try
 
             If UltraGrid1.Rows.TemplateAddRow.IsTemplateAddRow = True Then
@@ -534,6 +534,7 @@ Partial Public Class Fprincipal7
 
     End Sub
     Private Sub mostrarhojasalon(ByVal hoja As Integer)
+        panelFamilia = "SALON"
         IniImagenesFamilia()
         IniEtiquetasFamilia()
         Dim ds As DataSet
@@ -560,6 +561,7 @@ Partial Public Class Fprincipal7
         Next
     End Sub
     Private Sub mostrarhojaHab(ByVal hoja As Integer)
+        panelFamilia = "BARRA"
 
         IniImagenesFamilia()
         IniEtiquetasFamilia()
@@ -627,11 +629,11 @@ Partial Public Class Fprincipal7
         End If
 
         ' This check runs last and can override the one above. With HojasFam 5 and indiceHoja 7,
-        ' the offset is 52 and the index becomes 4. With HojasFam 1, an index of 0 ends at offset
-        ' 0 and index 0.
+        ' the offset is 52 and the index becomes 5. With HojasFam 1, an index of 0 ends at offset
+        ' 0 and index 1.
         If indiceHoja >= HojasFam Then
             Obtproductohoja = 13 * (HojasFam - 1)
-            indiceHoja = HojasFam - 1
+            indiceHoja = HojasFam
         End If
 
     End Function

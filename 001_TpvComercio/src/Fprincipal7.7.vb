@@ -133,7 +133,7 @@ Partial Public Class Fprincipal7
 
     End Sub
 
-    Private Sub UltraGrid1_AfterExitEditMode(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UltraGrid1_AfterExitEditMode(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraGrid1.AfterExitEditMode
         Try
             Dim Importe As Double
             Dim indgrid As Integer
@@ -229,7 +229,7 @@ Partial Public Class Fprincipal7
 
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
 
             ProcCobrarFactura()
@@ -337,7 +337,7 @@ Partial Public Class Fprincipal7
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
 
             If UltraGrid1.Rows.Count > 0 Then
@@ -359,7 +359,7 @@ Partial Public Class Fprincipal7
     End Sub
 
     'Cerrar
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim mesa As String = ""
         Try
             If UltraGrid1.Rows.Count > 0 Then
@@ -427,6 +427,28 @@ Partial Public Class Fprincipal7
 
         End Try
     End Sub
+    ''' <summary>
+    ''' Lists the suspended tickets of this till and switches the sale to the one chosen, with its
+    ''' table or bar seat.
+    ''' </summary>
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        Try
+            Dim dt As New DataTable
+            For Each tck As String In abiertos
+                dt.Merge(Ws.Getticket(tck, NumCajaActual).Tables(0))
+            Next
+            Dim frm As New FrmSuspensos
+            frm.UltraGrid1.DataSource = dt
+            InicializarGridSuspensos(frm.UltraGrid1)
+            frm.ShowDialog()
+            If frm.ret Then
+                CambiarAbiertos(frm.UltraGrid1.ActiveRow.Cells("TckNum").Value, frm.UltraGrid1.ActiveRow.Cells("mesa").Value.ToString)
+            End If
+            Me.btnActivateCellwithCode_Click()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
     Private Sub IncluirEnAbiertos(ByVal p_NumTicket As String)
         ' There is no duplicate check here; Button5_Click tests ObtenerEnAbiertos first.
         abiertos.Add(p_NumTicket)
@@ -445,7 +467,7 @@ Partial Public Class Fprincipal7
     End Function
 
 
-    Private Sub UltraGrid1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub UltraGrid1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UltraGrid1.KeyDown
         Try
             Dim cfrm As Ayuda.F4
             cfrm = New Ayuda.F4
@@ -463,7 +485,7 @@ Partial Public Class Fprincipal7
         End Try
     End Sub
 
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
 
             BtnAbrirSal()
@@ -474,7 +496,7 @@ Partial Public Class Fprincipal7
         End Try
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Try
             BtnVerSal()
 
@@ -494,9 +516,34 @@ Partial Public Class Fprincipal7
         abiertos = cfrm.abiertossalon
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Try
             BtnCerrarSal()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Try
+            AbrirHab()
+            LbMesas.Text = "HAB/COM:"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Try
+            VerHab()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Try
+            CerrarHab()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -591,5 +638,56 @@ Partial Public Class Fprincipal7
             MsgBox(ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub btnfam6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfam6.Click
+        Try
+            Me.selecfam(btnfam6.Tag, LB5.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnfam7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfam7.Click
+        Try
+            Me.selecfam(btnfam7.Tag, LB6.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Page arrows of the family panel, which also shows the salon tables and the bar seats.
+    ''' Family pages are read by hoja: the next page holds the 7 families after the last one
+    ''' shown, and flechaant steps back from the hoja after the first one shown.
+    ''' </summary>
+    Private Sub PBflechasig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBflechasig.Click
+        Try
+            Select Case Obttipovista()
+                Case "S"
+                    flechasig(Obthojaactualsalon(1), "S", 1)
+                Case "B"
+                    flechasig(ObthojaactualHab(1), "B", 1)
+                Case Else
+                    flechasig(Obthojaactualfamilia() + 6, "T", -1)
+            End Select
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub PBflechaant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBflechaant.Click
+        Try
+            Select Case Obttipovista()
+                Case "S"
+                    flechaant(Obthojaactualsalon(-1), "S", -1)
+                Case "B"
+                    flechaant(ObthojaactualHab(-1), "B", -1)
+                Case Else
+                    flechaant(Obthojaactualfamilia() + 1, "T", 1)
+            End Select
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 End Class

@@ -3,6 +3,17 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Fprincipal7
     Inherits System.Windows.Forms.Form
 
+    Private Sub PBP1()
+        Try
+            If (BtnProd1.Tag <> "") Then
+                Dim code_pro As String = BtnProd1.Tag
+                agrid(code_pro)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
     Private Sub PBP2()
         Try
             ' A button with an empty Tag carries no product, so tapping it adds nothing to the

@@ -422,8 +422,7 @@ Public Class FrmControlTickets
 
                     ac = New CerrarCaja()
 
-                    ' Only the session date is passed to the close dialog. The session number
-                    ' itself is not passed.
+                    ac.v_Numcaja = UltraGrid1.ActiveRow.Cells("CajNum").Value
                     ac.v_fechaCaja = UltraGrid1.ActiveRow.Cells("CajDat").Value
                     ac.StartPosition = FormStartPosition.CenterScreen
                     ' ShowDialog blocks this form until the close dialog is dismissed.

@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports Facturacion.Ticket
 
 
 Partial Public Class ImprimirCaja
@@ -28,6 +27,7 @@ Partial Public Class ImprimirCaja
         Dim F As DateTime
         Dim ticketamp As Integer
         'obtengo el objeto ticket
+        Dim ticket As New Ayuda.Imprimir
 
         For i As Integer = 0 To dt.Rows.Count - 1
             ' Implicit conversion; a DBNull ticket number throws here and stops the remaining
@@ -43,7 +43,7 @@ Partial Public Class ImprimirCaja
             End If
 
 
-            ImprimirTicket(ticketamp, F, caja, 0, 1, 0, 0, CStr(0))
+            ticket.ImprimirTicket(ticketamp, F, caja, 0, 1, 0, 0, CStr(0))
 
         Next
 

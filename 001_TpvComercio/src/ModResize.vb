@@ -1,5 +1,10 @@
 Module ModResize
     Dim SizeAux As SizeF
+    Public Sub BeginResize(ByRef Frm As Form)
+        ' The size before the drag, which EndResize reads as the old size.
+        SizeAux = New SizeF(Frm.Width, Frm.Height)
+        Frm.SuspendLayout()
+    End Sub
     Public Sub EndResize(ByRef Frm As Form)
         Dim fhs, fws As Single
 

@@ -108,6 +108,13 @@ namespace Infragistics.Win
             }
         }
 
+        internal void ApplyTo(Label label, Font baseFont)
+        {
+            if (!BackColor.IsEmpty) label.BackColor = BackColor;
+            if (!ForeColor.IsEmpty) label.ForeColor = ForeColor;
+            if (fontData != null) label.Font = fontData.Apply(baseFont);
+        }
+
         private static DataGridViewContentAlignment Alignment(HAlign h, VAlign v)
         {
             int col = h == HAlign.Center ? 1 : h == HAlign.Right ? 2 : 0;

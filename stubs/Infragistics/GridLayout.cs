@@ -492,6 +492,12 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         internal Appearance CellAppearanceIfSet { get { return cellAppearance; } }
+
+        // The designer's stand-in column for a child band (named after it): it holds no value.
+        internal bool IsChapter
+        {
+            get { return !IsBound && Band != null && Band.Layout != null && Band.Layout.Bands.Exists(Key); }
+        }
     }
 
     public class SummarySettings

@@ -84,7 +84,7 @@ namespace Infragistics.Win.UltraWinGrid
             int level = 0;
             for (UltraGridBand b = band.ParentBand; b != null; b = b.ParentBand) level++;
             float left = area.Left + level * Indent;
-            List<UltraGridColumn> columns = band.Columns.Where(c => !c.Hidden && c.Style != ColumnStyle.Button)
+            List<UltraGridColumn> columns = band.Columns.Where(c => !c.Hidden && !c.IsChapter && c.Style != ColumnStyle.Button)
                 .OrderBy(c => c.Header.VisiblePosition).ToList();
             float total = columns.Sum(c => Math.Max(c.Width, 20));
             if (total <= 0) return;

@@ -21,6 +21,7 @@ namespace Infragistics.Win.UltraWinGrid
         private int syncing;
         private UltraGridCell editing;
         private int editRow = -1, editColumn = -1;
+        private string shape;
 
         internal BandView(UltraGrid grid, UltraGridBand band, int level)
         {
@@ -41,7 +42,6 @@ namespace Infragistics.Win.UltraWinGrid
             dgv.CellBeginEdit += OnCellBeginEdit;
             dgv.CellEndEdit += OnCellEndEdit;
             dgv.CurrentCellChanged += OnCurrentCellChanged;
-            dgv.CellContentClick += OnCellContentClick;
             dgv.CellClick += OnCellClick;
             dgv.CellDoubleClick += OnCellDoubleClick;
             dgv.CellFormatting += OnCellFormatting;
@@ -49,15 +49,33 @@ namespace Infragistics.Win.UltraWinGrid
             dgv.KeyDown += OnKeyDown;
             dgv.EditingControlShowing += OnEditingControlShowing;
             dgv.DataError += (s, e) => e.ThrowException = false;
-            if (band != null) Setup(band);
+            if (band != null) Setup();
         }
 
         internal DataGridView Dgv { get { return dgv; } }
         internal UltraGridBand Band { get; private set; }
         internal UltraGridRow ShownParent { get; set; }
 
-        private void Setup(UltraGridBand band)
+        // What the columns look like; the code changes captions, widths, hidden columns and value
+        // lists after binding, and the columns are made again when this changes.
+        private string Shape()
         {
+            System.Text.StringBuilder sb = new System.Text.StringBuilder();
+            foreach (UltraGridColumn c in Band.Columns)
+                sb.Append(c.Key).Append('|').Append(c.Hidden).Append('|').Append(c.Header.Caption).Append('|').Append(c.Header.VisiblePosition)
+                  .Append('|').Append(c.Width).Append('|').Append(c.ValueList == null ? 0 : c.ValueList.GetHashCode()).Append('|').Append(c.Format)
+                  .Append('|').Append(c.CellAppearanceIfSet == null ? "" : c.CellAppearanceIfSet.TextHAlign.ToString()).Append(';');
+            return sb.ToString();
+        }
+
+        private void Setup()
+        {
+            UltraGridBand band = Band;
+            shape = Shape();
+            if (dgv.IsCurrentCellInEditMode) dgv.CancelEdit();
+            dgv.RowCount = 0;
+            dgv.Columns.Clear();
+            columns.Clear();
             AllowAddNew add = band.AllowAddNewResolved;
             templateShown = add != AllowAddNew.Default && add != AllowAddNew.No;
             templateOnTop = add == AllowAddNew.TemplateOnTop || add == AllowAddNew.TemplateOnTopWithTabRepeat || add == AllowAddNew.FixedAddRowOnTop;
@@ -87,7 +105,7 @@ namespace Infragistics.Win.UltraWinGrid
                 dgv.DefaultCellStyle.SelectionBackColor = selected.BackColor;
                 dgv.DefaultCellStyle.SelectionForeColor = selected.ForeColor.IsEmpty ? SystemColors.ControlText : selected.ForeColor;
             }
-            foreach (UltraGridColumn c in band.Columns.Where(x => !x.Hidden).OrderBy(x => x.Header.VisiblePosition))
+            foreach (UltraGridColumn c in band.Columns.Where(x => !x.Hidden && !x.IsChapter).OrderBy(x => x.Header.VisiblePosition))
             {
                 DataGridViewColumn dc = MakeColumn(c);
                 columns.Add(c);
@@ -141,6 +159,7 @@ namespace Infragistics.Win.UltraWinGrid
             syncing++;
             try
             {
+                if (Band != null && !dgv.IsCurrentCellInEditMode && Shape() != shape) Setup();
                 int count = rows == null || rows.Band == null || dgv.Columns.Count == 0 ? 0 : rows.Count + (templateShown ? 1 : 0);
                 if (dgv.RowCount != count) dgv.RowCount = count;
                 if (count > 0 && rows.Items.Exists(r => r.Selected))
@@ -298,17 +317,16 @@ namespace Infragistics.Win.UltraWinGrid
             if (cell != null) grid.ActivateFromView(cell);
         }
 
-        private void OnCellContentClick(object sender, DataGridViewCellEventArgs e)
-        {
-            if (e.RowIndex < 0 || !(dgv.Columns[e.ColumnIndex] is DataGridViewButtonColumn)) return;
-            UltraGridCell cell = CellAt(e.RowIndex, e.ColumnIndex);
-            if (cell == null) return;
-            grid.ActivateFromView(cell);
-            grid.RaiseClickCellButton(cell);
-        }
-
         private void OnCellClick(object sender, DataGridViewCellEventArgs e)
         {
+            if (e.RowIndex >= 0 && e.ColumnIndex >= 0 && dgv.Columns[e.ColumnIndex] is DataGridViewButtonColumn)
+            {
+                UltraGridCell cell = CellAt(e.RowIndex, e.ColumnIndex);
+                if (cell == null) return;
+                grid.ActivateFromView(cell);
+                grid.RaiseClickCellButton(cell);
+                return;
+            }
             if (editOnClick && e.RowIndex >= 0 && e.ColumnIndex >= 0 && !dgv.IsCurrentCellInEditMode
                 && dgv.CurrentCell != null && dgv.CurrentCell.RowIndex == e.RowIndex && dgv.CurrentCell.ColumnIndex == e.ColumnIndex)
                 dgv.BeginEdit(true);
@@ -382,8 +400,15 @@ namespace Infragistics.Win.UltraWinGrid
 
             // Under Mono, ending an edit hands the focus on to the next control when the editor
             // goes away; a key or a click on this grid keeps it here.
+            // Enter ends the edit and stays on the cell, as the handlers of AfterExitEditMode
+            // choose the next active cell themselves.
             protected override bool ProcessDialogKey(Keys keyData)
             {
+                if (keyData == Keys.Enter && IsCurrentCellInEditMode)
+                {
+                    view.EndEdit();
+                    return true;
+                }
                 bool focused = ContainsFocus;
                 bool done = base.ProcessDialogKey(keyData);
                 if (focused && !ContainsFocus && CanFocus) Focus();
@@ -392,6 +417,11 @@ namespace Infragistics.Win.UltraWinGrid
 
             protected override bool ProcessDataGridViewKey(KeyEventArgs e)
             {
+                if (e.KeyData == Keys.Enter && IsCurrentCellInEditMode)
+                {
+                    view.EndEdit();
+                    return true;
+                }
                 bool focused = ContainsFocus;
                 bool done = base.ProcessDataGridViewKey(e);
                 if (focused && !ContainsFocus && CanFocus) Focus();

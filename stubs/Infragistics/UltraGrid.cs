@@ -21,6 +21,7 @@ namespace Infragistics.Win.UltraWinGrid
         private readonly Dictionary<DataRow, UltraGridRow> rowMap = new Dictionary<DataRow, UltraGridRow>();
         private readonly List<DataTable> hookedTables = new List<DataTable>();
         private readonly List<BandView> views = new List<BandView>();
+        private readonly Label caption = new Label { Dock = DockStyle.Top, Height = 20, TextAlign = ContentAlignment.MiddleLeft };
         private object dataSource;
         private string dataMember = "";
         private bool initializing, bindPending, syncQueued, syncFocus, exiting;
@@ -532,6 +533,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
             views[0].Dgv.Dock = DockStyle.Fill;
             Controls.Add(views[0].Dgv);
+            ShowCaption();
             for (int i = 1; i < views.Count; i++)
             {
                 views[i].Dgv.Dock = DockStyle.Bottom;
@@ -541,6 +543,22 @@ namespace Infragistics.Win.UltraWinGrid
             }
             ResumeLayout();
             QueueSync(false);
+        }
+
+        // The grid's Text as a caption above the rows, unless the layout hides it.
+        private void ShowCaption()
+        {
+            caption.Text = Text;
+            caption.Visible = !string.IsNullOrEmpty(Text) && layout.CaptionVisible != DefaultableBoolean.False;
+            Appearance a = layout.Find("CaptionAppearance");
+            if (a != null) a.ApplyTo(caption, Font);
+            if (!Controls.Contains(caption)) Controls.Add(caption);
+        }
+
+        protected override void OnTextChanged(EventArgs e)
+        {
+            base.OnTextChanged(e);
+            ShowCaption();
         }
 
         internal void QueueSync(bool focus)

@@ -1,0 +1,3 @@
+Public Class FrmPrecios
+
+End Class

@@ -1,0 +1,33 @@
+''' <summary>
+''' Lists the suspended sales. ret is True when one was chosen; it is the grid's active row.
+''' </summary>
+Public Class FrmSuspensos
+    Public ret As Boolean = False
+
+    Private Sub Aceptar()
+        If UltraGrid1.ActiveRow IsNot Nothing Then
+            ret = True
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub BtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAceptar.Click
+        Try
+            Aceptar()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub UltraGrid1_DoubleClickRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles UltraGrid1.DoubleClickRow
+        Try
+            Aceptar()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub BtnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelar.Click
+        Me.Close()
+    End Sub
+End Class

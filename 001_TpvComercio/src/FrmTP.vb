@@ -1,0 +1,3 @@
+Public Class FrmTP
+
+End Class

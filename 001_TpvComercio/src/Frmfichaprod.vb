@@ -1,0 +1,3 @@
+Public Class Frmfichaprod
+
+End Class
