@@ -9,5 +9,10 @@ exe=001_TpvComercio/src/bin/Debug/net48/TpvComercio.exe
 export LANG=es_ES.UTF-8 LC_ALL=es_ES.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 cd "$(dirname "$exe")"
 mkdir -p 'C:\'   # the code starts the drawer script with WorkingDirectory "C:\"
+# Missing art that the code loads from Windows paths (a plain file name here): the blank placeholder.
+for f in 'C:\Imagenes\TABURETE2.png' 'C:\Imagenes\TableSZV.png' 'C:\imagenes\flechader3.png' \
+         'C:\imagenes\flechaizq3.png' 'C:\imagenes\App\logocdcOK-chico.png' 'C:\imagenes\App\logoempresaOK-chico.png'; do
+  [ -f "$f" ] || cp "$OLDPWD/Resources/blank.png" "$f"
+done
 if [ -n "$DISPLAY" ]; then exec mono TpvComercio.exe
 else exec xvfb-run -a -s "-screen 0 1280x1024x24" mono TpvComercio.exe; fi

@@ -10,10 +10,8 @@ fi
 set +e
 export LANG=es_ES.UTF-8 LC_ALL=es_ES.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
-# The code starts the drawer script with WorkingDirectory "C:\": run from a folder that has one.
-root=$PWD; run=${TMPDIR:-/tmp}/tpvman-run; mkdir -p "$run/C:\\"; cd "$run"
 passed=0; failed=0
-for dll in "$root"/tests/*/bin/Debug/net48/*.Tests.dll; do
+for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   out=$(xvfb-run -a mono "$runner" "$dll" -parallel none -noshadow 2>&1)
   echo "$out" | grep -vE '^\s*$' | grep -E '\[FAIL\]|Total:|Exception|Assert|at |Expected|Actual' | head -80
   line=$(echo "$out" | grep -E 'Total: [0-9]+' | tail -1)
