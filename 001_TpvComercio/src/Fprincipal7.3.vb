@@ -290,7 +290,9 @@ Partial Public Class Fprincipal7
 
 
     Public Sub IniImagenesProductosFamilia()
-        PBPsig.ImageLocation = locflecha1
+        ' The arrows are loaded only when their location changes: under Mono, starting a load while
+        ' the previous one runs throws ("WebClient does not support concurrent I/O operations").
+        If PBPsig.ImageLocation <> locflecha1 Then PBPsig.ImageLocation = locflecha1
         BtnProd1.Text = ""
         BtnProd1.BackgroundImage = Nothing
         BtnProd2.Text = ""
@@ -317,10 +319,10 @@ Partial Public Class Fprincipal7
         BtnProd12.BackgroundImage = Nothing
         BtnProd13.Text = ""
         BtnProd13.BackgroundImage = Nothing
-        PBPant.ImageLocation = locflecha2
+        If PBPant.ImageLocation <> locflecha2 Then PBPant.ImageLocation = locflecha2
     End Sub
     Public Sub IniImagenesFamilia()
-        PBflechasig.ImageLocation = locflecha1
+        If PBflechasig.ImageLocation <> locflecha1 Then PBflechasig.ImageLocation = locflecha1
         btnfam1.Text = ""
         btnfam2.Text = ""
         btnfam3.Text = ""
@@ -328,7 +330,7 @@ Partial Public Class Fprincipal7
         btnfam5.Text = ""
         btnfam6.Text = ""
         btnfam7.Text = ""
-        PBflechaant.ImageLocation = locflecha2
+        If PBflechaant.ImageLocation <> locflecha2 Then PBflechaant.ImageLocation = locflecha2
     End Sub
 
     Public Sub IniEtiquetasProductosFamilia()

@@ -1,8 +1,13 @@
 ''' <summary>
-''' Lists the suspended sales. ret is True when one was chosen; it is the grid's active row.
+''' Lists the suspended sales, the first one chosen. ret is True when one was taken; it is the grid's
+''' active row.
 ''' </summary>
 Public Class FrmSuspensos
     Public ret As Boolean = False
+
+    Private Sub FrmSuspensos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If UltraGrid1.Rows.Count > 0 Then UltraGrid1.ActiveRow = UltraGrid1.Rows(0)
+    End Sub
 
     Private Sub Aceptar()
         If UltraGrid1.ActiveRow IsNot Nothing Then

@@ -8,9 +8,9 @@ Public Class ProdFamilias2
 
     Private Sub ProdFamilias2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ComboBox1.DataSource = Ws.GetFamiliasc.Tables(0)
             ComboBox1.DisplayMember = "desfam"
             ComboBox1.ValueMember = "codfam"
+            ComboBox1.DataSource = Ws.GetFamiliasc.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

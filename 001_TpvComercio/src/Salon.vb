@@ -277,7 +277,7 @@ Public Class Salon
         BuscarGrid(i).BackgroundColor = Color.LightGreen
 
         BuscarGrid(i).Columns("PtkNum").Visible = False
-        BuscarGrid(i).Columns("Ptkcaj").Visible = False
+        BuscarGrid(i).Columns("PtkCaj").Visible = False
         BuscarGrid(i).Columns("PtkPro").Visible = False
         BuscarGrid(i).Columns("PtkPre").Visible = False
         BuscarGrid(i).Columns("PtkDto").Visible = False
@@ -304,16 +304,16 @@ Public Class Salon
             BuscarGrid(i).Columns("PtkCan").DefaultCellStyle.BackColor = Color.LightGreen
         End If
 
-        BuscarGrid(i).Columns("importe").DisplayIndex = 2
-        BuscarGrid(i).Columns("importe").HeaderText = "Importe"
-        BuscarGrid(i).Columns("importe").Width = 40
-        BuscarGrid(i).Columns("importe").SortMode = DataGridViewColumnSortMode.NotSortable
-        BuscarGrid(i).Columns("importe").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        BuscarGrid(i).Columns("importe").DefaultCellStyle.Format = "N2"
+        BuscarGrid(i).Columns("Importe").DisplayIndex = 2
+        BuscarGrid(i).Columns("Importe").HeaderText = "Importe"
+        BuscarGrid(i).Columns("Importe").Width = 40
+        BuscarGrid(i).Columns("Importe").SortMode = DataGridViewColumnSortMode.NotSortable
+        BuscarGrid(i).Columns("Importe").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+        BuscarGrid(i).Columns("Importe").DefaultCellStyle.Format = "N2"
         If c = 0 Then
-            BuscarGrid(i).Columns("importe").DefaultCellStyle.BackColor = Color.White
+            BuscarGrid(i).Columns("Importe").DefaultCellStyle.BackColor = Color.White
         Else
-            BuscarGrid(i).Columns("importe").DefaultCellStyle.BackColor = Color.LightGreen
+            BuscarGrid(i).Columns("Importe").DefaultCellStyle.BackColor = Color.LightGreen
         End If
 
         DarColorGrid(i, c)

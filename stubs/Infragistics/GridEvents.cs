@@ -33,15 +33,10 @@ namespace Infragistics.Win.UltraWinGrid
         {
             Cell = cell;
             Exception = exception;
-            RaiseErrorEvent = true;
-            RestoreOriginalValue = true;
         }
 
         public UltraGridCell Cell { get; private set; }
         public Exception Exception { get; private set; }
-        public bool RaiseErrorEvent { get; set; }
-        public bool RestoreOriginalValue { get; set; }
-        public bool StayInEditMode { get; set; }
     }
 
     public class DoubleClickRowEventArgs : EventArgs
@@ -81,8 +76,7 @@ namespace Infragistics.Win.UltraWinGrid
             Exception = exception;
         }
 
-        public string ErrorText { get; set; }
+        public string ErrorText { get; private set; }
         public Exception Exception { get; private set; }
-        public bool Cancel { get; set; }
     }
 }

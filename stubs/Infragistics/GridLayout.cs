@@ -214,7 +214,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public bool Exists(string key) { return List.Exists(b => string.Equals(b.Key, key, StringComparison.OrdinalIgnoreCase)); }
+        internal bool Exists(string key) { return List.Exists(b => string.Equals(b.Key, key, StringComparison.OrdinalIgnoreCase)); }
 
         public IEnumerator<UltraGridBand> GetEnumerator() { return List.GetEnumerator(); }
 
@@ -251,15 +251,14 @@ namespace Infragistics.Win.UltraWinGrid
 
         // The designer's key, or the table's name for a band the designer left unnamed.
         public string Key { get { return key.Length > 0 || Table == null ? key : Table.TableName; } }
-        public int Index { get; private set; }
-        public UltraGridLayout Layout { get; private set; }
-        public UltraGridBand ParentBand { get; private set; }
+        internal int Index { get; private set; }
+        internal UltraGridLayout Layout { get; private set; }
+        internal UltraGridBand ParentBand { get; private set; }
         public ColumnsCollection Columns { get { return columns; } }
         public UltraGridOverride Override { get { return over; } }
         public BandHeader Header { get { return header; } }
         public bool HeaderVisible { get; set; }
         public bool ColHeadersVisible { get; set; }
-        public bool Hidden { get; set; }
         public int Indentation { get; set; }
         public bool UseRowLayout { get; set; }
         public string SummaryFooterCaption { get; set; }
@@ -336,24 +335,15 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public bool Exists(string key) { return Find(key) != null; }
+        internal bool Exists(string key) { return Find(key) != null; }
 
         public void AddRange(object[] columns)
         {
-            foreach (object o in columns) Add((UltraGridColumn)o);
-        }
-
-        public UltraGridColumn Add(string key)
-        {
-            UltraGridColumn c = new UltraGridColumn(key);
-            Add(c);
-            return c;
-        }
-
-        private void Add(UltraGridColumn c)
-        {
-            if (!c.HeaderSet) c.Header.VisiblePosition = list.Count;
-            list.Add(c);
+            foreach (UltraGridColumn c in columns)
+            {
+                if (!c.HeaderSet) c.Header.VisiblePosition = list.Count;
+                list.Add(c);
+            }
             Renumber();
         }
 
@@ -409,7 +399,6 @@ namespace Infragistics.Win.UltraWinGrid
 
         internal ColumnHeader(UltraGridColumn column) { this.column = column; }
 
-        public UltraGridColumn Column { get { return column; } }
         public string Caption { get { return caption ?? column.Key; } set { caption = value; } }
         public Appearance Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value; } }
 
@@ -461,9 +450,9 @@ namespace Infragistics.Win.UltraWinGrid
         internal DataColumn BoundColumn { get; set; }
 
         public string Key { get; set; }
-        public int Index { get; internal set; }
+        internal int Index { get; set; }
         public UltraGridBand Band { get; internal set; }
-        public bool IsBound { get { return BoundColumn != null; } }
+        internal bool IsBound { get { return BoundColumn != null; } }
         public ColumnHeader Header { get { return header; } }
         public RowLayoutColumnInfo RowLayoutColumnInfo { get { return rowLayoutColumnInfo ?? (rowLayoutColumnInfo = new RowLayoutColumnInfo()); } }
         public Appearance CellAppearance { get { return cellAppearance ?? (cellAppearance = new Appearance()); } set { cellAppearance = value; } }
@@ -502,8 +491,7 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class SummarySettings
     {
-        public string Key { get; set; }
-        public UltraGridColumn SourceColumn { get; set; }
+        public UltraGridColumn SourceColumn { get; internal set; }
     }
 
     public interface ICustomSummaryCalculator

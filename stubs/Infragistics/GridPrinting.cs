@@ -53,7 +53,7 @@ namespace Infragistics.Win.UltraWinGrid
             lines.Add(new KeyValuePair<UltraGridBand, UltraGridRow>(row.Band, row));
             foreach (UltraGridChildBand child in row.ChildBands)
             {
-                if (child.Band.Hidden || child.Rows.Count == 0) continue;
+                if (child.Rows.Count == 0) continue;
                 lines.Add(new KeyValuePair<UltraGridBand, UltraGridRow>(child.Band, null));
                 foreach (UltraGridRow r in child.Rows) AddRow(r);
             }
@@ -94,10 +94,10 @@ namespace Infragistics.Win.UltraWinGrid
                 foreach (UltraGridColumn c in columns)
                 {
                     float w = Math.Max(c.Width, 20) * scale;
-                    RectangleF cell = new RectangleF(left, y, w, height);
+                    RectangleF cell = new RectangleF(left + 3, y, Math.Max(w - 6, 1), height);
                     string text = row == null ? c.Header.Caption : row.Cells[c].Text;
                     Type t = Nullable.GetUnderlyingType(c.DataType) ?? c.DataType;
-                    format.Alignment = row != null && (t.IsPrimitive && t != typeof(bool) || t == typeof(decimal)) ? StringAlignment.Far : StringAlignment.Near;
+                    format.Alignment = t.IsPrimitive && t != typeof(bool) || t == typeof(decimal) ? StringAlignment.Far : StringAlignment.Near;
                     g.DrawString(text, font, Brushes.Black, cell, format);
                     left += w;
                 }

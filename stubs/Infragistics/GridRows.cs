@@ -30,8 +30,8 @@ namespace Infragistics.Win.UltraWinGrid
             this.parentRow = parentRow;
         }
 
-        public UltraGridBand Band { get { return band; } }
-        public UltraGridRow ParentRow { get { return parentRow; } }
+        internal UltraGridBand Band { get { return band; } }
+        internal UltraGridRow ParentRow { get { return parentRow; } }
         public int Count { get { return Items.Count; } }
 
         public UltraGridRow this[int index] { get { return Items[index]; } }
@@ -46,7 +46,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public int IndexOf(UltraGridRow row) { return Items.IndexOf(row); }
+        internal int IndexOf(UltraGridRow row) { return Items.IndexOf(row); }
 
         internal UltraGrid Grid { get { return grid; } }
 
@@ -125,7 +125,7 @@ namespace Infragistics.Win.UltraWinGrid
         private readonly Dictionary<string, object> unbound = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
         private CellsCollection cells;
         private ChildBandsCollection childBands;
-        private bool expanded, selected;
+        private bool selected;
 
         internal UltraGridRow(UltraGrid grid, RowsCollection collection, DataRow dataRow, bool template)
         {
@@ -147,8 +147,6 @@ namespace Infragistics.Win.UltraWinGrid
         public int Index { get { return template ? -1 : collection.IndexOf(this); } }
         public bool IsAddRow { get { return template || IsPending; } }
         public bool IsTemplateAddRow { get { return template; } }
-        public object ListObject { get { return dataRow; } }
-        public bool Hidden { get; set; }
 
         public bool Selected
         {
@@ -161,30 +159,11 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public bool Expanded
-        {
-            get { return expanded; }
-            set
-            {
-                if (expanded == value) return;
-                expanded = value;
-                if (value) grid.RaiseAfterRowExpanded(this);
-            }
-        }
-
-        public bool HasChild() { return ChildBands.HasChildRows; }
-
-        public void Activate() { grid.ActiveRow = this; }
 
         // Deletes the row, after BeforeRowsDeleted and, unless that turns it off, a confirmation.
         public bool Delete() { return Delete(true); }
 
         public bool Delete(bool displayPrompt) { return grid.DeleteRows(new[] { this }, displayPrompt); }
-
-        // Commits a row added through the grid to its table.
-        public bool Update() { return grid.CommitPending(this, true); }
-
-        public void Refresh() { grid.QueueSync(false); }
 
         public object GetCellValue(UltraGridColumn column) { return GetValue(column); }
 
@@ -259,13 +238,9 @@ namespace Infragistics.Win.UltraWinGrid
 
         internal CellsCollection(UltraGridRow row) { this.row = row; }
 
-        public int Count { get { return row.Band.Columns.Count; } }
-
         public UltraGridCell this[string key] { get { return this[row.Band.Columns[key]]; } }
 
-        public UltraGridCell this[int index] { get { return this[row.Band.Columns[index]]; } }
-
-        public UltraGridCell this[UltraGridColumn column]
+        internal UltraGridCell this[UltraGridColumn column]
         {
             get
             {
@@ -289,7 +264,6 @@ namespace Infragistics.Win.UltraWinGrid
     {
         private readonly UltraGridRow row;
         private readonly UltraGridColumn column;
-        private Appearance appearance;
 
         internal UltraGridCell(UltraGridRow row, UltraGridColumn column)
         {
@@ -299,10 +273,6 @@ namespace Infragistics.Win.UltraWinGrid
 
         public UltraGridRow Row { get { return row; } }
         public UltraGridColumn Column { get { return column; } }
-        public UltraGridBand Band { get { return column.Band; } }
-        public Activation Activation { get; set; }
-        public Appearance Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value; } }
-        public bool IsInEditMode { get { return row.Grid.EditCellInternal == this; } }
 
         // DBNull for an empty bound cell; an unbound cell holds what was written to it.
         public object Value
@@ -311,7 +281,7 @@ namespace Infragistics.Win.UltraWinGrid
             set { row.SetValue(column, value); }
         }
 
-        public string Text { get { return UltraGrid.FormatValue(column, Value); } }
+        internal string Text { get { return UltraGrid.FormatValue(column, Value); } }
 
         public void Activate() { row.Grid.ActiveCell = this; }
     }
@@ -328,8 +298,7 @@ namespace Infragistics.Win.UltraWinGrid
             this.band = band;
         }
 
-        public UltraGridBand Band { get { return band; } }
-        public UltraGridRow ParentRow { get { return parentRow; } }
+        internal UltraGridBand Band { get { return band; } }
         public RowsCollection Rows { get { return rows ?? (rows = new RowsCollection(parentRow.Grid, band, parentRow)); } }
     }
 
@@ -353,13 +322,9 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public int Count { get { return List.Count; } }
-
         public UltraGridChildBand this[int index] { get { return List[index]; } }
 
-        public UltraGridChildBand this[string key] { get { return this[row.Band.Layout.Bands[key]]; } }
-
-        public UltraGridChildBand this[UltraGridBand band]
+        internal UltraGridChildBand this[UltraGridBand band]
         {
             get
             {

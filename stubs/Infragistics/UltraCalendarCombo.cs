@@ -26,8 +26,6 @@ namespace Infragistics.Win.UltraWinSchedule
             Height = picker.Height;
         }
 
-        public event EventHandler ValueChanged;
-
         public DateButtonsCollection DateButtons { get { return dateButtons; } }
         public int NonAutoSizeHeight { get; set; }
 
@@ -46,7 +44,6 @@ namespace Infragistics.Win.UltraWinSchedule
                     try { picker.Value = Clamp((DateTime)date); }
                     finally { setting = false; }
                 }
-                if (ValueChanged != null) ValueChanged(this, EventArgs.Empty);
             }
         }
 
@@ -88,10 +85,6 @@ namespace Infragistics.Win.UltraWinSchedule.CalendarCombo
     public class DateButtonsCollection : IEnumerable<DateButton>
     {
         private readonly List<DateButton> list = new List<DateButton>();
-
-        public int Count { get { return list.Count; } }
-
-        public DateButton this[int index] { get { return list[index]; } }
 
         public void Add(DateButton button) { list.Add(button); }
 

@@ -19,20 +19,16 @@ namespace Infragistics.Win.UltraWinGrid
         private readonly List<object> values = new List<object>();
         private object dataSource;
         private string displayMember = "", valueMember = "";
-        private bool filling;
 
         public UltraCombo()
         {
             layout = new UltraGridLayout(this);
             combo.AutoCompleteMode = AutoCompleteMode.SuggestAppend;
             combo.AutoCompleteSource = AutoCompleteSource.ListItems;
-            combo.SelectedIndexChanged += (s, e) => { if (!filling) OnValueChanged(EventArgs.Empty); };
             combo.DropDown += (s, e) => combo.DropDownWidth = Math.Max(combo.Width, DisplayColumnWidth());
             Controls.Add(combo);
             Height = combo.Height;
         }
-
-        public event EventHandler ValueChanged;
 
         public UltraGridLayout DisplayLayout { get { return layout; } }
         public UIElementBorderStyle BorderStyle { get; set; }
@@ -70,14 +66,8 @@ namespace Infragistics.Win.UltraWinGrid
             set
             {
                 int i = IndexOf(value);
-                filling = true;
-                try
-                {
-                    combo.SelectedIndex = i;
-                    if (i < 0) combo.Text = value == null || value is DBNull ? "" : Convert.ToString(value, CultureInfo.CurrentCulture);
-                }
-                finally { filling = false; }
-                OnValueChanged(EventArgs.Empty);
+                combo.SelectedIndex = i;
+                if (i < 0) combo.Text = value == null || value is DBNull ? "" : Convert.ToString(value, CultureInfo.CurrentCulture);
             }
         }
 
@@ -93,35 +83,25 @@ namespace Infragistics.Win.UltraWinGrid
 
         void ILayoutOwner.LayoutChanged() { }
 
-        protected virtual void OnValueChanged(EventArgs e)
-        {
-            if (ValueChanged != null) ValueChanged(this, e);
-        }
-
         private void Fill()
         {
             object keep = Value;
-            filling = true;
-            try
+            values.Clear();
+            combo.Items.Clear();
+            DataView view = ViewOf(dataSource);
+            layout.Bind(view == null ? null : view.Table);
+            if (view == null) return;
+            DataColumnCollection cols = view.Table.Columns;
+            List<string> texts = new List<string>();
+            foreach (DataRowView row in view)
             {
-                values.Clear();
-                combo.Items.Clear();
-                DataView view = ViewOf(dataSource);
-                layout.Bind(view == null ? null : view.Table);
-                if (view == null) return;
-                DataColumnCollection cols = view.Table.Columns;
-                List<string> texts = new List<string>();
-                foreach (DataRowView row in view)
-                {
-                    object v = cols.Contains(valueMember) ? row[valueMember] : row;
-                    object t = cols.Contains(displayMember) ? row[displayMember] : v;
-                    values.Add(v);
-                    texts.Add(Convert.ToString(t, CultureInfo.CurrentCulture));
-                }
-                combo.Items.AddRange(texts.ToArray());
-                combo.SelectedIndex = IndexOf(keep);
+                object v = cols.Contains(valueMember) ? row[valueMember] : row;
+                object t = cols.Contains(displayMember) ? row[displayMember] : v;
+                values.Add(v);
+                texts.Add(Convert.ToString(t, CultureInfo.CurrentCulture));
             }
-            finally { filling = false; }
+            combo.Items.AddRange(texts.ToArray());
+            combo.SelectedIndex = IndexOf(keep);
         }
 
         private static DataView ViewOf(object source)

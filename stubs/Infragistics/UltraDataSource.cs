@@ -28,20 +28,9 @@ namespace Infragistics.Win.UltraWinDataSource
     {
         private readonly List<UltraDataColumn> list = new List<UltraDataColumn>();
 
-        public int Count { get { return list.Count; } }
-
-        public UltraDataColumn this[int index] { get { return list[index]; } }
-
         public void AddRange(object[] columns)
         {
             foreach (object o in columns) list.Add((UltraDataColumn)o);
-        }
-
-        public UltraDataColumn Add(string key)
-        {
-            UltraDataColumn c = new UltraDataColumn(key);
-            list.Add(c);
-            return c;
         }
 
         public IEnumerator<UltraDataColumn> GetEnumerator() { return list.GetEnumerator(); }
@@ -53,20 +42,9 @@ namespace Infragistics.Win.UltraWinDataSource
     {
         private readonly List<UltraDataBand> list = new List<UltraDataBand>();
 
-        public int Count { get { return list.Count; } }
-
-        public UltraDataBand this[int index] { get { return list[index]; } }
-
         public void AddRange(object[] bands)
         {
             foreach (object o in bands) list.Add((UltraDataBand)o);
-        }
-
-        public UltraDataBand Add(string key)
-        {
-            UltraDataBand b = new UltraDataBand(key);
-            list.Add(b);
-            return b;
         }
 
         public IEnumerator<UltraDataBand> GetEnumerator() { return list.GetEnumerator(); }

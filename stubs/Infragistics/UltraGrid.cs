@@ -96,8 +96,6 @@ namespace Infragistics.Win.UltraWinGrid
             set { SetActive(value == null ? activeRow : value.Row, value); }
         }
 
-        public bool IsInEditMode { get { return editCell != null; } }
-
         internal int DataVersion { get; private set; }
         internal DataView RootView { get { return rootView; } }
         internal UltraGridRow ActiveRowInternal { get { return activeRow; } }
@@ -126,8 +124,6 @@ namespace Infragistics.Win.UltraWinGrid
             foreach (BandView v in views) v.CommitEdit();
             foreach (UltraGridRow r in rowMap.Values.Where(x => x.IsPending).ToList()) CommitPending(r, true);
         }
-
-        public void PrintPreview() { PrintPreview(RowPropertyCategories.None); }
 
         public void PrintPreview(RowPropertyCategories categories)
         {
@@ -297,6 +293,9 @@ namespace Infragistics.Win.UltraWinGrid
             CheckActive();
             if (row == activeRow && cell == activeCell) return;
             if (editCell != null && editCell != cell) ExitEdit();
+            // A handler of AfterExitEditMode may have gone into edit mode again elsewhere; the cell
+            // asked for here wins, and that edit ends without events.
+            if (editCell != null && editCell != cell) editCell = null;
             UltraGridRow old = activeRow;
             if (old != null && old != row && old.IsPending) CommitPending(old, false);
             activeRow = row;
@@ -319,7 +318,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal bool CanEdit(UltraGridCell cell)
         {
             UltraGridColumn c = cell.Column;
-            if (c.CellActivation != Activation.AllowEdit || cell.Activation != Activation.AllowEdit || c.Style == ColumnStyle.Button) return false;
+            if (c.CellActivation != Activation.AllowEdit || c.Style == ColumnStyle.Button) return false;
             if (cell.Row.IsAddRow) return true;
             if (c.Band != null && !c.Band.AllowUpdateResolved) return false;
             return !(c.IsBound && c.BoundColumn.ReadOnly);
@@ -331,6 +330,8 @@ namespace Infragistics.Win.UltraWinGrid
             if (cell == null) return false;
             if (editCell == cell) return true;
             if (editCell != null) ExitEdit();
+            // The handler of AfterExitEditMode may have moved the active cell or gone into edit mode.
+            if (editCell != null || cell != activeCell) return editCell != null;
             if (!CanEdit(cell)) return false;
             editCell = cell;
             QueueSync(true);
@@ -494,9 +495,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         internal void RaiseCellDataError(UltraGridCell cell, Exception ex)
         {
-            CellDataErrorEventArgs e = new CellDataErrorEventArgs(cell, ex);
-            if (CellDataError != null) CellDataError(this, e);
-            if (e.RaiseErrorEvent) RaiseError(ex);
+            if (CellDataError != null) CellDataError(this, new CellDataErrorEventArgs(cell, ex));
+            RaiseError(ex);
         }
 
         private void RaiseError(Exception ex)
@@ -528,7 +528,7 @@ namespace Infragistics.Win.UltraWinGrid
                 views.Add(new BandView(this, band, views.Count));
                 if (band == null) break;
                 UltraGridBand parent = band;
-                band = layout.Bands.FirstOrDefault(b => b.ParentBand == parent && !b.Hidden);
+                band = layout.Bands.FirstOrDefault(b => b.ParentBand == parent);
                 if (band == null) break;
             }
             views[0].Dgv.Dock = DockStyle.Fill;
@@ -584,6 +584,7 @@ namespace Infragistics.Win.UltraWinGrid
                 if (parent == null && views[i].ShownParent != null && !views[i].ShownParent.IsStale
                     && (activeRow == null || activeRow.Band.Index < views[i].Band.ParentBand.Index))
                     parent = views[i].ShownParent;
+                if (parent != null && parent != views[i].ShownParent && !parent.IsTemplateAddRow) RaiseAfterRowExpanded(parent);
                 views[i].ShownParent = parent;
                 views[i].Show(parent == null || parent.IsTemplateAddRow ? null : parent.ChildBands[views[i].Band].Rows);
             }

@@ -12,10 +12,6 @@ namespace Infragistics.Win
     {
         private string displayText;
 
-        public ValueListItem() { }
-
-        public ValueListItem(object dataValue) { DataValue = dataValue; }
-
         public ValueListItem(object dataValue, string displayText)
         {
             DataValue = dataValue;
@@ -30,8 +26,6 @@ namespace Infragistics.Win
             set { displayText = value; }
         }
 
-        public object Tag { get; set; }
-
         public override string ToString() { return DisplayText; }
     }
 
@@ -39,23 +33,12 @@ namespace Infragistics.Win
     {
         private readonly List<ValueListItem> items = new List<ValueListItem>();
 
-        public int Count { get { return items.Count; } }
-
-        public ValueListItem this[int index] { get { return items[index]; } }
-
-        public ValueListItem Add(ValueListItem item)
+        public ValueListItem Add(object dataValue, string displayText)
         {
+            ValueListItem item = new ValueListItem(dataValue, displayText);
             items.Add(item);
             return item;
         }
-
-        public ValueListItem Add(object dataValue) { return Add(new ValueListItem(dataValue)); }
-
-        public ValueListItem Add(object dataValue, string displayText) { return Add(new ValueListItem(dataValue, displayText)); }
-
-        public void Remove(ValueListItem item) { items.Remove(item); }
-
-        public void Clear() { items.Clear(); }
 
         public IEnumerator<ValueListItem> GetEnumerator() { return items.GetEnumerator(); }
 
@@ -65,12 +48,6 @@ namespace Infragistics.Win
     public class ValueList
     {
         private readonly ValueListItemsCollection valueListItems = new ValueListItemsCollection();
-
-        public ValueList() { }
-
-        public ValueList(string key) { Key = key; }
-
-        public string Key { get; set; }
 
         public ValueListItemsCollection ValueListItems { get { return valueListItems; } }
 

@@ -375,7 +375,7 @@ Namespace DsProductosFamiliaNewTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT  Id, CodPro, DesPro, PreCom, PrePro, BenPro, StoPro, FamPro, DtoPro, IvaPro"& _ 
                 ", ImgPro, BarPro, PreMed, PreRac, deftck, OrdPro"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     product"& _ 
-                "os"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  (FamPro = :PARAM1) AND (CodPro >= :param2)"& _ 
+                "os"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  ((FamPro = :PARAM1) OR (:PARAM1 = '-0')) AND (CodPro >= :param2)"& _ 
                 " AND (DesPro IS NOT NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY OrdPro"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param1 As Global.CoreLab.MySql.MySqlParameter = New Global.CoreLab.MySql.MySqlParameter

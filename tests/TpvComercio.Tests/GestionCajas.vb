@@ -1,0 +1,140 @@
+Imports Xunit
+
+''' <summary>
+''' Control de cajas y tickets (FrmControlTickets): listar entre fechas, editar y guardar, imprimir
+''' un ticket, su detalle (FrmDetalleTicket) y la Z de caja; el cierre de caja (CerrarCaja).
+''' </summary>
+Public Class GestionCajasTests
+    Implements IDisposable
+
+    Private Const Caja As Integer = 9401
+    Private ReadOnly Dia As New Date(2001, 4, 1)
+
+    Public Sub New()
+        Limpiar()
+        Sql("insert into cajas (CajNum, CajDat, CajCer) values (@p0, @p1, 0)", Caja, Dia)
+        Sql("insert into cambio (CamImp, CamSal, CamCaj) values (100, 10, @p0)", Caja)
+        Sql("insert into tickets (TckNum, TckCaj, TckPag, TckFac, Fecha, cliente, NumCon, Anyo, mesa) values (1, @p0, 'EFECTIVO', 0, @p1, 0, 1, '01', 'M3')", Caja, Dia.AddHours(10))
+        Sql("insert into tickets (TckNum, TckCaj, TckPag, TckFac, Fecha, cliente, NumCon, Anyo, mesa) values (2, @p0, 'TARJETA', 0, @p1, 0, 2, '01', 'B1')", Caja, Dia.AddHours(11))
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes, PtkIva) values (1, @p0, '99401', 2, 10, 0, 'MENU', 10)", Caja)
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes, PtkIva) values (2, @p0, '99401', 1, 30, 0, 'MENU', 10)", Caja)
+        Sql("insert into productos (CodPro, DesPro, PreCom, PrePro, FamPro) values ('99401', 'MENU', 4, 10, '')")
+    End Sub
+
+    Private Sub Limpiar()
+        Sql("delete from productosticket where PtkCaj = @p0", Caja)
+        Sql("delete from tickets where TckCaj = @p0", Caja)
+        Sql("delete from cambio where CamCaj = @p0", Caja)
+        Sql("delete from cajas where CajNum = @p0", Caja)
+        Sql("delete from productos where CodPro = '99401'")
+    End Sub
+
+    ''' <summary>La pantalla con las cajas del día de prueba ya consultadas.</summary>
+    Private Function Abrir() As FrmControlTickets
+        Dim f As New FrmControlTickets
+        f.Show()
+        f.dtini.Value = Dia
+        f.dtfin.Value = Dia
+        f.AbrirToolStripButton.PerformClick()
+        Return f
+    End Function
+
+    Private Function Datos(ByVal f As FrmControlTickets) As ClassDatos.DsControlTickets
+        Return CType(CType(f.UltraGrid1.DataSource, BindingSource).DataSource, ClassDatos.DsControlTickets)
+    End Function
+
+    <Fact>
+    Public Sub ListaLasCajasYSusTicketsEntreFechas()
+        Using f As FrmControlTickets = Abrir()
+            Dim c = FilaDe(f.UltraGrid1, "CajNum", Caja)
+            Assert.Equal(50D, CDec(c.Cells("Expr1").Value))
+            Assert.Equal({1, 2}, Datos(f).Tickets.Select("TckCaj = " & Caja, "TckNum").Select(Function(t) CInt(t.Item("TckNum"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TicketEditadoSeGuarda()
+        Using f As FrmControlTickets = Abrir()
+            FilaDe(f.UltraGrid1, "TckNum", 2).Cells("cliente").Value = 5
+            f.GuardarToolStripButton.PerformClick()
+        End Using
+        Assert.Equal(5, CInt(Valor("select cliente from tickets where TckCaj = @p0 and TckNum = 2", Caja)))
+    End Sub
+
+    <Fact>
+    Public Sub ImprimeElTicketElegido()
+        Dim antes As Integer = Impresos()
+        Using f As FrmControlTickets = Abrir()
+            f.UltraGrid1.ActiveRow = FilaDe(f.UltraGrid1, "TckNum", 1)
+            Using dlg As New Dialogos()
+                f.ToolStripButton2.PerformClick()
+                Assert.Empty(dlg.Inesperadas)
+            End Using
+        End Using
+        Assert.True(SeImprime(antes))
+    End Sub
+
+    <Fact>
+    Public Sub DetalleDelTicketEditadoSeGuarda()
+        Dim vistas As Integer
+        Using f As FrmControlTickets = Abrir()
+            f.UltraGrid1.ActiveRow = FilaDe(f.UltraGrid1, "TckNum", 1)
+            Using dlg As New Dialogos(Sub(d)
+                                          Dim det As FrmDetalleTicket = CType(d, FrmDetalleTicket)
+                                          Dim lineas As DataTable = CType(det.DataGridView1.DataSource, DataTable)
+                                          vistas = lineas.Rows.Count
+                                          lineas.Rows(0).Item("PtkCan") = 5
+                                          det.GuardarToolStripButton.PerformClick()
+                                          det.Close()
+                                      End Sub)
+                f.ToolStripButton4.PerformClick()
+                Assert.True(dlg.Respondidas)
+                Assert.Empty(dlg.Inesperadas)
+            End Using
+        End Using
+        Assert.Equal(1, vistas)
+        Assert.Equal(5, CInt(Valor("select PtkCan from productosticket where PtkCaj = @p0 and PtkNum = 1", Caja)))
+    End Sub
+
+    <Fact>
+    Public Sub ZDeCajaCierraLaCajaElegida()
+        Using f As FrmControlTickets = Abrir()
+            f.UltraGrid1.ActiveRow = FilaDe(f.UltraGrid1, "CajNum", Caja)
+            Using dlg As New Dialogos(Sub(d)
+                                          Dim c As CerrarCaja = CType(d, CerrarCaja)
+                                          c.TxtReal.Text = c.TxtTotal.Text
+                                          c.BtnCerrar.PerformClick()
+                                      End Sub)
+                f.ToolStripButton1.PerformClick()
+                Assert.True(dlg.Respondidas)
+                Assert.Empty(dlg.Inesperadas)
+            End Using
+        End Using
+        Assert.Equal(1, CInt(Valor("select CajCer from cajas where CajNum = @p0", Caja)))
+    End Sub
+
+    <Fact>
+    Public Sub CierreDeCajaTotalizaCierraEImprime()
+        Dim antes As Integer = Impresos()
+        Using f As New CerrarCaja With {.v_Numcaja = Caja, .v_fechaCaja = Dia}
+            f.Show()
+            Assert.Equal(CStr(Caja), f.txtNumCaja.Text)
+            Assert.Equal(Format(20.0, "##,##0.00"), f.TxtImporteCaja.Text)
+            Assert.Equal(Format(30.0, "##,##0.00"), f.TxtImporteTar.Text)
+            ' Efectivo 20 + cambio 100 - salida 10 = 110 en el cajón; con la tarjeta, 140.
+            Assert.Equal(Format(110.0, "##,##0.00"), f.TxtTotal.Text)
+            Assert.Equal(Format(140.0, "##,##0.00"), f.TxtNewTotal.Text)
+            f.TxtReal.Text = "105"
+            Assert.Equal(Format(-5.0, "##,##0.00"), f.txtDescuadre.Text)
+            f.BtnCerrar.PerformClick()
+            Assert.Equal("CERRAR", f.Evt)
+        End Using
+        Assert.Equal(1, CInt(Valor("select CajCer from cajas where CajNum = @p0", Caja)))
+        Assert.Equal(105D, CDec(Valor("select CajRea from cajas where CajNum = @p0", Caja)))
+        Assert.True(SeImprime(antes))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Limpiar()
+    End Sub
+End Class

@@ -1,0 +1,86 @@
+Imports Xunit
+
+''' <summary>Salón (Salon) y barra (Frmhab): las mesas ocupadas con su ticket y el cobro de una.</summary>
+Public Class GestionSalonTests
+    Implements IDisposable
+
+    Private Const Caja As Integer = 9201
+    Private Const Ticket As Integer = 7
+    Private ReadOnly Nuevas As New List(Of String)
+
+    Public Sub New()
+        Limpiar()
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes, PtkIva) values (@p0, @p1, 'S1', 2, 1.5, 0, 'CAFE', 10)", Ticket, Caja)
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes, PtkIva) values (@p0, @p1, 'S2', 1, 3, 0, 'TOSTADA', 10)", Ticket, Caja)
+    End Sub
+
+    Private Sub Limpiar()
+        Sql("delete from productosticket where PtkCaj = @p0", Caja)
+        Sql("delete from tickets where TckCaj = @p0", Caja)
+    End Sub
+
+    ''' <summary>Completa la tabla hasta las 15 plazas que pinta la primera página y ocupa la primera.</summary>
+    Private Function OcuparPrimera(ByVal tabla As String, ByVal plazas As Func(Of DataTable)) As String
+        For n As Integer = CInt(Valor("select count(*) from " & tabla)) + 1 To 15
+            Sql("insert into " & tabla & " (CodMes, DesMes, TckMes, hoja) values (@p0, @p0, 0, 1)", "Z" & n)
+            Nuevas.Add(tabla & ":" & "Z" & n)
+        Next
+        Dim cod As String = CStr(plazas().Rows(0).Item("CodMes"))
+        Sql("update " & tabla & " set TckMes = @p0 where CodMes = @p1", Ticket, cod)
+        Return cod
+    End Function
+
+    Private Sub CobrarConAceptar(ByVal c As Cobros)
+        c.BtnAceptar.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub SalonMuestraLaMesaOcupadaYLaCobra()
+        Dim cod As String = OcuparPrimera("salon", Function() New Ayuda.Datos().GetSalon())
+        Using dlg As New Dialogos(), f As New Salon With {.Numcaja = Caja}
+            f.abiertossalon.Add(CStr(Ticket))
+            f.Show()
+            Assert.Empty(dlg.Inesperadas)
+            Assert.Contains("TICKET " & Ticket, f.Label1.Text)
+            Assert.Contains(Format(6.0, "##,##0.00"), f.Label1.Text)
+            Assert.Equal(2, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            dlg.Y(Of Cobros)(AddressOf CobrarConAceptar)
+            DobleClic(f.DataGridView1)
+            Assert.True(dlg.Respondidas)
+            Assert.Empty(dlg.Inesperadas)
+            Assert.Empty(f.abiertossalon)
+            Assert.Equal(Color.White, f.Label1.BackColor)
+        End Using
+        Assert.Equal("EFECTIVO", CStr(Valor("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
+        Assert.Equal(0, CInt(Valor("select TckMes from salon where CodMes = @p0", cod)))
+    End Sub
+
+    <Fact>
+    Public Sub BarraMuestraLaPlazaOcupadaYLaCobra()
+        Dim cod As String = OcuparPrimera("habitaciones", Function() New ClassDatos.Service().GetHabitacion().Tables(0))
+        Using dlg As New Dialogos(), f As New Frmhab With {.Numcaja = Caja}
+            f.abiertosBarra.Add(CStr(Ticket))
+            f.Show()
+            Assert.Empty(dlg.Inesperadas)
+            Assert.Contains("TICKET " & Ticket, f.Label1.Text)
+            Assert.Contains(Format(6.0, "##,##0.00"), f.Label1.Text)
+            dlg.Y(Of Cobros)(AddressOf CobrarConAceptar)
+            DobleClic(f.DataGridView1)
+            Assert.True(dlg.Respondidas)
+            Assert.Empty(dlg.Inesperadas)
+            Assert.Empty(f.abiertosBarra)
+            Assert.Equal(Color.Gold, f.Label1.BackColor)
+        End Using
+        Assert.Equal("EFECTIVO", CStr(Valor("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
+        Assert.Equal(0, CInt(Valor("select TckMes from habitaciones where CodMes = @p0", cod)))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Limpiar()
+        For Each n As String In Nuevas
+            Sql("delete from " & n.Split(":"c)(0) & " where CodMes = @p0", n.Split(":"c)(1))
+        Next
+        Sql("update salon set TckMes = 0 where TckMes = @p0", Ticket)
+        Sql("update habitaciones set TckMes = 0 where TckMes = @p0", Ticket)
+    End Sub
+End Class
