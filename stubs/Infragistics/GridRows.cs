@@ -173,7 +173,10 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 if (template) return ParentRow != null && ParentRow.IsStale;
                 DataRowState state = dataRow.RowState;
-                if (state == DataRowState.Deleted || (state == DataRowState.Detached && !IsPending)) return true;
+                if (state == DataRowState.Deleted) return true;
+                // A detached row is still there while it is being added: by the grid, or by the
+                // bound view (a BindingNavigator's new row).
+                if (state == DataRowState.Detached && !IsPending && !collection.Items.Contains(this)) return true;
                 return ParentRow != null && ParentRow.IsStale;
             }
         }

@@ -20,6 +20,7 @@ namespace Infragistics.Win.UltraWinGrid
         private bool templateShown, templateOnTop, editOnClick;
         private int syncing;
         private UltraGridCell editing;
+        private string editText;
         private int editRow = -1, editColumn = -1;
         private string shape;
 
@@ -160,6 +161,7 @@ namespace Infragistics.Win.UltraWinGrid
             try
             {
                 if (Band != null && !dgv.IsCurrentCellInEditMode && Shape() != shape) Setup();
+                ShowEditedValue();
                 int count = rows == null || rows.Band == null || dgv.Columns.Count == 0 ? 0 : rows.Count + (templateShown ? 1 : 0);
                 if (dgv.RowCount != count) dgv.RowCount = count;
                 if (count > 0 && rows.Items.Exists(r => r.Selected))
@@ -172,6 +174,18 @@ namespace Infragistics.Win.UltraWinGrid
             }
             catch (InvalidOperationException) { }
             finally { syncing--; }
+        }
+
+        // The code may write the cell being edited (a date on entering it, a new row taking the place
+        // of the template): the editor shows that value as long as the user typed nothing.
+        private void ShowEditedValue()
+        {
+            if (editing == null || !dgv.IsCurrentCellInEditMode || dgv.IsCurrentCellDirty || dgv.EditingControl == null) return;
+            UltraGridCell cell = EditedCell();
+            string text = UltraGrid.FormatValue(cell.Column, cell.Value);
+            if (dgv.EditingControl.Text == text) return;
+            dgv.EditingControl.Text = text;
+            editText = text;
         }
 
         // Puts the current cell where the grid's active cell is, and starts typing there when the
@@ -216,9 +230,10 @@ namespace Infragistics.Win.UltraWinGrid
             if (!dgv.IsCurrentCellInEditMode || editing == null) return;
             try
             {
-                if (dgv.IsCurrentCellDirty) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit);
                 object value = dgv.CurrentCell.EditedFormattedValue;
-                Push(editing == grid.EditCellInternal || grid.EditCellInternal == null ? editing : grid.EditCellInternal, value);
+                if (value as string == editText) return;
+                Push(EditedCell(), value);
+                editText = value as string;
             }
             catch (InvalidOperationException) { }
         }
@@ -268,10 +283,19 @@ namespace Infragistics.Win.UltraWinGrid
 
         private void OnCellValuePushed(object sender, DataGridViewCellValueEventArgs e)
         {
-            UltraGridCell cell = editing != null && e.RowIndex == editRow && e.ColumnIndex == editColumn
-                ? (grid.EditCellInternal != null && grid.EditCellInternal.Column == editing.Column ? grid.EditCellInternal : editing)
-                : CellAt(e.RowIndex, e.ColumnIndex);
+            bool edited = editing != null && e.RowIndex == editRow && e.ColumnIndex == editColumn;
+            // What the editor still shows unchanged is not the user's: the code may have written the
+            // cell since the edit began.
+            if (edited && e.Value as string == editText) return;
+            UltraGridCell cell = edited ? EditedCell() : CellAt(e.RowIndex, e.ColumnIndex);
             if (cell != null) Push(cell, e.Value);
+        }
+
+        // The cell being edited: the grid's, when a new row took the place of the template row.
+        private UltraGridCell EditedCell()
+        {
+            UltraGridCell cell = grid.EditCellInternal;
+            return cell != null && cell.Column == editing.Column ? cell : editing;
         }
 
         private void Push(UltraGridCell cell, object value)
@@ -297,6 +321,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
             UltraGridCell edit = grid.EditCellInternal;
             editing = edit != null && edit.Column == cell.Column && ViewIndexOf(edit.Row) == e.RowIndex ? edit : cell;
+            editText = UltraGrid.FormatValue(editing.Column, editing.Value);
             editRow = e.RowIndex;
             editColumn = e.ColumnIndex;
             grid.BeginEditFromView(editing);

@@ -460,7 +460,12 @@ namespace Infragistics.Win.UltraWinGrid
                     r.IsPending = false;
                     r.ParentCollection.Pending.Remove(r);
                 }
-                else if (r.DataRow.RowState != DataRowState.Deleted && r.DataRow.RowState != DataRowState.Detached)
+                else if (r.DataRow.RowState == DataRowState.Detached)
+                {
+                    DataRowView drv = rootView == null ? null : FindRowView(r.DataRow);
+                    if (drv != null) drv.Delete();
+                }
+                else if (r.DataRow.RowState != DataRowState.Deleted)
                 {
                     r.DataRow.Delete();
                 }
