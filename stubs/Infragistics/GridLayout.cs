@@ -2,13 +2,15 @@
 // of a grid (bands, columns, headers, overrides) as the designers build it. The designer's bands
 // (added through BandsSerializer) are matched to the bound data when a data source is set: band 0
 // to the table, child bands to the table's relations by name, columns to table columns by key
-// (case-insensitive). Designer columns that no table holds stay as unbound columns; table columns
+// (case-insensitive). Designer columns that no table holds stay as unbound columns (unless band 0 is
+// named after another table and shares no column with the bound one); table columns
 // that the designer left out are added after the designer's ones.
 using System;
 using System.Collections;
 using System.Collections.Generic;
 using System.Data;
 using System.Drawing;
+using System.Linq;
 using System.Runtime.CompilerServices;
 
 namespace Infragistics.Win.UltraWinGrid
@@ -146,6 +148,10 @@ namespace Infragistics.Win.UltraWinGrid
             List<UltraGridBand> designed = serializer.List;
             bands.List.Clear();
             int rootIndex = designed.FindIndex(b => b.ParentIndex < 0);
+            // A designer band named after another table, with none of this table's columns: its columns are not shown.
+            if (rootIndex >= 0) designed[rootIndex].OtherTable = table != null && designed[rootIndex].DesignKey.Length > 0
+                && !string.Equals(designed[rootIndex].DesignKey, table.TableName, StringComparison.OrdinalIgnoreCase)
+                && !designed[rootIndex].Columns.Any(c => !c.FromData && table.Columns.Contains(c.Key));
             UltraGridBand root = rootIndex >= 0 ? designed[rootIndex] : table != null ? AutoBand(table.TableName) : null;
             if (root != null) AddBand(root, null, table, null, rootIndex);
         }
@@ -248,6 +254,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal string DesignKey { get { return key; } }
         internal DataTable Table { get; private set; }
         internal DataRelation Relation { get; private set; }
+        internal bool OtherTable { get; set; }
 
         // The designer's key, or the table's name for a band the designer left unnamed.
         public string Key { get { return key.Length > 0 || Table == null ? key : Table.TableName; } }

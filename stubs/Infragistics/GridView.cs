@@ -99,14 +99,14 @@ namespace Infragistics.Win.UltraWinGrid
             Appearance cell = band.OverrideAppearance("CellAppearance");
             if (cell != null) cell.ApplyTo(dgv.DefaultCellStyle, grid.Font);
             Appearance row = band.OverrideAppearance("RowAppearance");
-            if (row != null) row.ApplyTo(dgv.RowsDefaultCellStyle, grid.Font);
+            if (row != null) row.ApplyTo(dgv.DefaultCellStyle, grid.Font);
             Appearance selected = band.OverrideAppearance("SelectedRowAppearance");
             if (selected != null && !selected.BackColor.IsEmpty)
             {
                 dgv.DefaultCellStyle.SelectionBackColor = selected.BackColor;
                 dgv.DefaultCellStyle.SelectionForeColor = selected.ForeColor.IsEmpty ? SystemColors.ControlText : selected.ForeColor;
             }
-            foreach (UltraGridColumn c in band.Columns.Where(x => !x.Hidden && !x.IsChapter).OrderBy(x => x.Header.VisiblePosition))
+            foreach (UltraGridColumn c in band.Columns.Where(x => !x.Hidden && !x.IsChapter && !(band.OtherTable && !x.IsBound)).OrderBy(x => x.Header.VisiblePosition))
             {
                 DataGridViewColumn dc = MakeColumn(c);
                 columns.Add(c);
