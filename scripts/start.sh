@@ -5,7 +5,7 @@ set -e
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
 exe=001_TpvComercio/src/bin/Debug/net48/TpvComercio.exe
-[ -f "$exe" ] || dotnet build 001_TpvComercio/src/TpvComercio.vbproj -v q -nologo
+dotnet build 001_TpvComercio/src/TpvComercio.vbproj -v q -nologo > /dev/null
 export LANG=es_ES.UTF-8 LC_ALL=es_ES.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 cd "$(dirname "$exe")"
 mkdir -p 'C:\'   # the code starts the drawer script with WorkingDirectory "C:\"
