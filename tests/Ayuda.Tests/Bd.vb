@@ -2,32 +2,10 @@ Imports System.IO
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' What the tests need around the program: rows written straight to tpvman (values as
-''' parameters @p0, @p1…) and the text of the PDF that the printer queue writes under ~/PDF.
+''' What the tests need around the program: rows of tpvman (written with Pruebas.Sql) and the
+''' text of the PDF that the printer queue writes under ~/PDF.
 ''' </summary>
 Module Bd
-
-    Const CnStr As String = "Server=localhost; Database=tpvman; User Id=root"
-
-    Sub Ejecutar(ByVal sql As String, ByVal ParamArray valores() As Object)
-        Using cn As New MySqlConnection(CnStr), cmd As New MySqlCommand(sql, cn)
-            For i As Integer = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Function Valor(ByVal sql As String, ByVal ParamArray valores() As Object) As Object
-        Using cn As New MySqlConnection(CnStr), cmd As New MySqlCommand(sql, cn)
-            For i As Integer = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Function Filas(ByVal sql As String) As DataTable
         Using cn As New MySqlConnection(CnStr), da As New MySqlDataAdapter(sql, cn)
@@ -39,22 +17,22 @@ Module Bd
 
     ''' <summary>A product as the sales screen reads it.</summary>
     Sub Producto(ByVal cod As String, ByVal des As String, ByVal pre As Decimal, ByVal iva As Integer)
-        Ejecutar("DELETE FROM productos WHERE CodPro = @p0 OR DesPro = @p1", cod, des)
-        Ejecutar("INSERT INTO productos (CodPro, DesPro, PrePro, IvaPro) VALUES (@p0, @p1, @p2, @p3)", cod, des, pre, iva)
+        Sql("DELETE FROM productos WHERE CodPro = @p0 OR DesPro = @p1", cod, des)
+        Sql("INSERT INTO productos (CodPro, DesPro, PrePro, IvaPro) VALUES (@p0, @p1, @p2, @p3)", cod, des, pre, iva)
     End Sub
 
     Sub Cliente(ByVal num As Integer, ByVal nom As String)
-        Ejecutar("DELETE FROM cliente WHERE CliNum = @p0", num)
-        Ejecutar("INSERT INTO cliente (CliNum, CliNom, CliDir, CliLoc) VALUES (@p0, @p1, 'CALLE SOL 2', 'TOLEDO')", num, nom)
+        Sql("DELETE FROM cliente WHERE CliNum = @p0", num)
+        Sql("INSERT INTO cliente (CliNum, CliNom, CliDir, CliLoc) VALUES (@p0, @p1, 'CALLE SOL 2', 'TOLEDO')", num, nom)
     End Sub
 
     ''' <summary>A ticket header and its lines (description, units, price, VAT %) in till caja.</summary>
     Sub Ticket(ByVal caja As Integer, ByVal num As Integer, ByVal ParamArray lineas()() As Object)
-        Ejecutar("DELETE FROM tickets WHERE TckCaj = @p0 AND TckNum = @p1", caja, num)
-        Ejecutar("DELETE FROM productosticket WHERE PtkCaj = @p0 AND PtkNum = @p1", caja, num)
-        Ejecutar("INSERT INTO tickets (TckNum, TckCaj, TckPag, Fecha, mesa, comensales) VALUES (@p0, @p1, 'EFECTIVO', NOW(), '', '')", num, caja)
+        Sql("DELETE FROM tickets WHERE TckCaj = @p0 AND TckNum = @p1", caja, num)
+        Sql("DELETE FROM productosticket WHERE PtkCaj = @p0 AND PtkNum = @p1", caja, num)
+        Sql("INSERT INTO tickets (TckNum, TckCaj, TckPag, Fecha, mesa, comensales) VALUES (@p0, @p1, 'EFECTIVO', NOW(), '', '')", num, caja)
         For Each l As Object() In lineas
-            Ejecutar("INSERT INTO productosticket (PtkNum, PtkCaj, PtkPro, PtkDes, PtkCan, PtkPre, PtkDto, PtkIva) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0, @p6)",
+            Sql("INSERT INTO productosticket (PtkNum, PtkCaj, PtkPro, PtkDes, PtkCan, PtkPre, PtkDto, PtkIva) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0, @p6)",
                      num, caja, l(0), l(1), l(2), l(3), l(4))
         Next
     End Sub

@@ -63,8 +63,8 @@ Public Class BusquedaPruebas
     ''' <summary>The new customer gets the number after the highest one.</summary>
     <Fact>
     Public Sub ClienteNuevoSeDaDeAltaConElNumeroSiguiente()
-        Bd.Ejecutar("DELETE FROM cliente WHERE CliNom = 'CLIENTE NUEVO AYUDA'")
-        Dim siguiente As Integer = CInt(Bd.Valor("SELECT MAX(CliNum) FROM cliente")) + 1
+        Sql("DELETE FROM cliente WHERE CliNom = 'CLIENTE NUEVO AYUDA'")
+        Dim siguiente As Integer = CInt(Sql("SELECT MAX(CliNum) FROM cliente")) + 1
         Dim c As New Ayuda.Cliente
         Mostrar(c, Sub()
                        c.TxtNomCli.Text = "CLIENTE NUEVO AYUDA"
@@ -73,7 +73,7 @@ Public Class BusquedaPruebas
                    End Sub)
 
         Assert.Equal(1, c.r)
-        Assert.Equal("SORIA", Bd.Valor("SELECT CliLoc FROM cliente WHERE CliNum = @p0 AND CliNom = 'CLIENTE NUEVO AYUDA'", siguiente))
+        Assert.Equal("SORIA", Sql("SELECT CliLoc FROM cliente WHERE CliNum = @p0 AND CliNom = 'CLIENTE NUEVO AYUDA'", siguiente))
     End Sub
 
     ''' <summary>Searches, clicks the only row found and accepts.</summary>

@@ -6,8 +6,8 @@ Public Class DatosPruebas
     <Fact>
     Public Sub UnTicketGuardadoSeLeeConSusLineas()
         Dim Cdatos As New Ayuda.Datos
-        Bd.Ejecutar("DELETE FROM tickets WHERE TckCaj = 9101")
-        Bd.Ejecutar("DELETE FROM productosticket WHERE PtkCaj = 9101")
+        Sql("DELETE FROM tickets WHERE TckCaj = 9101")
+        Sql("DELETE FROM productosticket WHERE PtkCaj = 9101")
 
         Cdatos.InsertarTicket(7, 9101, "TARJETA")
         Dim dt As DataTable = New ClassDatos.DsProductosTicket().Tables("productosticket")

@@ -32,8 +32,8 @@ Public Class FicherosPruebas
             Shell_("rm -rf '" & carpeta & "'", actual)
         End Try
 
-        Assert.Equal(foto, Bd.Valor("SELECT ImgPro FROM productos WHERE CodPro = '99801'"))
-        Assert.IsType(Of DBNull)(Bd.Valor("SELECT ImgPro FROM productos WHERE CodPro = '99802'"))
+        Assert.Equal(foto, Sql("SELECT ImgPro FROM productos WHERE CodPro = '99801'"))
+        Assert.IsType(Of DBNull)(Sql("SELECT ImgPro FROM productos WHERE CodPro = '99802'"))
     End Sub
 
     Private Sub Shell_(ByVal orden As String, ByVal carpeta As String)

@@ -8,7 +8,7 @@ Imports Xunit
 Public Class ImprimirPruebas
 
     Public Sub New()
-        Bd.Ejecutar("UPDATE configuracion SET Puerto = 'USB', Impresora = 'TPV' WHERE Id = 1")
+        Sql("UPDATE configuracion SET Puerto = 'USB', Impresora = 'TPV' WHERE Id = 1")
         Bd.Producto("IMP1", "CAFE IMPRESO", 1.5D, 10)
         Bd.Producto("IMP2", "TOSTADA IMPRESA", 2.42D, 21)
         Bd.Producto("IMP3", "ZUMO IMPRESO", 2D, 10)

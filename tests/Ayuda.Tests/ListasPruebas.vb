@@ -5,10 +5,10 @@ Public Class ListasPruebas
     ''' <summary>Each drop-down list holds, code and description, the rows of its table.</summary>
     <Fact>
     Public Sub CadaListaTieneLasFilasDeSuTabla()
-        Bd.Ejecutar("DELETE FROM referencias WHERE CodRef = 'ZL'")
-        Bd.Ejecutar("INSERT INTO referencias (CodRef, DesRef) VALUES ('ZL', 'REF LISTAS')")
-        Bd.Ejecutar("DELETE FROM proveedores WHERE ProNum = 9301")
-        Bd.Ejecutar("INSERT INTO proveedores (ProNum, ProNom) VALUES (9301, 'PROVEEDOR LISTAS')")
+        Sql("DELETE FROM referencias WHERE CodRef = 'ZL'")
+        Sql("INSERT INTO referencias (CodRef, DesRef) VALUES ('ZL', 'REF LISTAS')")
+        Sql("DELETE FROM proveedores WHERE ProNum = 9301")
+        Sql("INSERT INTO proveedores (ProNum, ProNom) VALUES (9301, 'PROVEEDOR LISTAS')")
         Bd.Cliente(9301, "CLIENTE LISTAS")
         Dim Lis As New Ayuda.Listas
 

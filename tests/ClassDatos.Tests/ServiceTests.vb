@@ -5,19 +5,6 @@
 Public Class ServiceTests
     Private ReadOnly Ws As New ClassDatos.Service
 
-    ''' <summary>Runs one statement on the database that Service uses and returns its first value.</summary>
-    Private Shared Function Sql(ByVal texto As String, ParamArray valores() As Object) As Object
-        Using cn As New MySqlConnection("Server=localhost; Database=tpvman; User Id=root")
-            cn.Open()
-            Using cmd As New MySqlCommand(texto, cn)
-                For i As Integer = 0 To valores.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valores(i))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     <Fact>
     Public Sub AbrirCaja_QuedaComoCajaDeHoy()
         Sql("DELETE FROM cajas WHERE CajDat = @p0", Now.Date)

@@ -1,8 +1,9 @@
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' Shared by the tests of 004, 005, 006 and 008: SQL on tpvman with parameters @p0, @p1…, and an
-''' answer for each modal dialog (MsgBox, ShowDialog) that opens while a handler runs.
+''' Shared by every test project (tests/Directory.Build.props links it): SQL on tpvman with
+''' parameters @p0, @p1…, and an answer for each modal dialog (MsgBox, ShowDialog) that opens while
+''' a handler runs.
 ''' </summary>
 Public Module Pruebas
     Public Const CnStr As String = "Server=localhost; Database=tpvman; User Id=root"

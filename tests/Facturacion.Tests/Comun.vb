@@ -6,29 +6,6 @@ Imports MySql.Data.MySqlClient
 ''' de cada prueba, el modo de lanzar los manejadores de un formulario y de responder sus ventanas.
 ''' </summary>
 Friend Module Comun
-    Friend Const CadenaConexion As String = "Server=localhost; Database=tpvman; User Id=root"
-
-    ''' <summary>Ejecuta la orden con los valores como parámetros @p0, @p1...</summary>
-    Friend Function Sql(ByVal texto As String, ByVal ParamArray valores() As Object) As Integer
-        Using cn As New MySqlConnection(CadenaConexion), cmd As New MySqlCommand(texto, cn)
-            For i As Integer = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteNonQuery()
-        End Using
-    End Function
-
-    Friend Function Valor(ByVal texto As String, ByVal ParamArray valores() As Object) As Object
-        Using cn As New MySqlConnection(CadenaConexion), cmd As New MySqlCommand(texto, cn)
-            For i As Integer = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Los dos dígitos del año, como los guardan las facturas.</summary>
     Friend Function Ano(ByVal fecha As Date) As String
         Return fecha.Year.ToString.Substring(2)

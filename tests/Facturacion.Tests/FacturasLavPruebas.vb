@@ -45,9 +45,9 @@ Public Class FacturasLavPruebas
             f.ToolStripButton7.PerformClick()
             Assert.Empty(d.Inesperadas)
 
-            Assert.Equal(8101, CInt(Valor("SELECT FacCli FROM facturaslav WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = @p1", Ano(Today), num)))
-            Assert.Equal(50.0, CDbl(Valor("SELECT SUM(PFaUnd * PFaVen) FROM productosfacturalav WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = @p1 AND PFaBen = 21", Ano(Today), num)), 3)
-            Assert.Equal(0L, CLng(Valor("SELECT COUNT(*) FROM facturaslav WHERE FacObs = 'SIN CLIENTE 8101'")))
+            Assert.Equal(8101, CInt(Sql("SELECT FacCli FROM facturaslav WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = @p1", Ano(Today), num)))
+            Assert.Equal(50.0, CDbl(Sql("SELECT SUM(PFaUnd * PFaVen) FROM productosfacturalav WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = @p1 AND PFaBen = 21", Ano(Today), num)), 3)
+            Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM facturaslav WHERE FacObs = 'SIN CLIENTE 8101'")))
         End Using
     End Sub
 
@@ -101,7 +101,7 @@ Public Class FacturasLavPruebas
             f.ToolStripButton1.PerformClick()
             Assert.Empty(d.Inesperadas)
         End Using
-        Assert.Equal(0L, CLng(Valor("SELECT COUNT(*) FROM facturaslav WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = 981041", Ano(Today))))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM facturaslav WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = 981041", Ano(Today))))
     End Sub
 
     <Fact>

@@ -62,8 +62,8 @@ Public Class FacturasProvPruebas
             Assert.Equal(15.0, CDbl(l.Cells("Importe").Value), 3)
             f.ToolStripButton7.PerformClick()
             Assert.Empty(d.Inesperadas)
-            Assert.Equal(15.0, CDbl(Valor("SELECT SUM(PFaUnd * PFaCos) FROM productosfacturaprov WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = @p1", Ano(Today), num)), 3)
-            Assert.Equal("8302", Valor("SELECT FacPrv FROM facturasprov WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = @p1", Ano(Today), num))
+            Assert.Equal(15.0, CDbl(Sql("SELECT SUM(PFaUnd * PFaCos) FROM productosfacturaprov WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = @p1", Ano(Today), num)), 3)
+            Assert.Equal("8302", Sql("SELECT FacPrv FROM facturasprov WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = @p1", Ano(Today), num))
         End Using
     End Sub
 
@@ -78,7 +78,7 @@ Public Class FacturasProvPruebas
             f.ToolStripButton1.PerformClick()
             Assert.Contains("Antes de eliminar el pedido debe borrar su detalle", String.Join("|", d.Inesperadas))
         End Using
-        Assert.Equal(1L, CLng(Valor("SELECT COUNT(*) FROM facturasprov WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = '983032'", Ano(Today))))
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM facturasprov WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = '983032'", Ano(Today))))
 
         Buscar(f, "983031")
         Using d As New Dialogos(Dialogos.Responder(DialogResult.Yes), Dialogos.Responder(DialogResult.OK))
@@ -86,7 +86,7 @@ Public Class FacturasProvPruebas
             Assert.Contains("PEDIDO ELIMINADO", String.Join("|", d.Textos))
             Assert.Empty(d.Inesperadas)
         End Using
-        Assert.Equal(0L, CLng(Valor("SELECT COUNT(*) FROM facturasprov WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = '983031'", Ano(Today))))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM facturasprov WHERE FacSer = 'F' AND FacAno = @p0 AND FacNum = '983031'", Ano(Today))))
     End Sub
 
     <Fact>

@@ -53,7 +53,7 @@ Public Class FacturasPruebas
             f.ToolStripButton7.PerformClick()
             Assert.Empty(d.Inesperadas)
         End Using
-        Assert.Equal(50.0, CDbl(Valor("SELECT PFaUnd * PFaVen FROM productosfactura WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = 982021", Ano(Today))), 3)
+        Assert.Equal(50.0, CDbl(Sql("SELECT PFaUnd * PFaVen FROM productosfactura WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = 982021", Ano(Today))), 3)
     End Sub
 
     <Fact>
@@ -99,9 +99,9 @@ Public Class FacturasPruebas
             c.OK_Button.PerformClick()
             Assert.Contains("número 1", String.Join("|", d.Textos))
         End Using
-        Assert.Equal(8204, CInt(Valor("SELECT FacCli FROM facturas WHERE FacSer = 'C' AND FacAno = @p0 AND FacNum = 1 AND FacDat = @p1 AND FacEst = 'PC'", Ano(fecha), fecha.AddDays(1))))
-        Assert.Equal(40.0, CDbl(Valor("SELECT SUM(PFaUnd * PFaVen) FROM productosfactura WHERE PFaSer = 'C' AND PFaAno = @p0 AND PFaNum = 1", Ano(fecha))), 3)
+        Assert.Equal(8204, CInt(Sql("SELECT FacCli FROM facturas WHERE FacSer = 'C' AND FacAno = @p0 AND FacNum = 1 AND FacDat = @p1 AND FacEst = 'PC'", Ano(fecha), fecha.AddDays(1))))
+        Assert.Equal(40.0, CDbl(Sql("SELECT SUM(PFaUnd * PFaVen) FROM productosfactura WHERE PFaSer = 'C' AND PFaAno = @p0 AND PFaNum = 1", Ano(fecha))), 3)
         ' El original sigue igual.
-        Assert.Equal(2L, CLng(Valor("SELECT COUNT(*) FROM productosfactura WHERE PFaSer = 'C' AND PFaNum = 982041")))
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM productosfactura WHERE PFaSer = 'C' AND PFaNum = 982041")))
     End Sub
 End Class

@@ -58,7 +58,7 @@ Public Class GestionCajasTests
             FilaDe(f.UltraGrid1, "TckNum", 2).Cells("cliente").Value = 5
             f.GuardarToolStripButton.PerformClick()
         End Using
-        Assert.Equal(5, CInt(Valor("select cliente from tickets where TckCaj = @p0 and TckNum = 2", Caja)))
+        Assert.Equal(5, CInt(Sql("select cliente from tickets where TckCaj = @p0 and TckNum = 2", Caja)))
     End Sub
 
     <Fact>
@@ -93,7 +93,7 @@ Public Class GestionCajasTests
             End Using
         End Using
         Assert.Equal(1, vistas)
-        Assert.Equal(5, CInt(Valor("select PtkCan from productosticket where PtkCaj = @p0 and PtkNum = 1", Caja)))
+        Assert.Equal(5, CInt(Sql("select PtkCan from productosticket where PtkCaj = @p0 and PtkNum = 1", Caja)))
     End Sub
 
     <Fact>
@@ -110,7 +110,7 @@ Public Class GestionCajasTests
                 Assert.Empty(dlg.Inesperadas)
             End Using
         End Using
-        Assert.Equal(1, CInt(Valor("select CajCer from cajas where CajNum = @p0", Caja)))
+        Assert.Equal(1, CInt(Sql("select CajCer from cajas where CajNum = @p0", Caja)))
     End Sub
 
     <Fact>
@@ -129,8 +129,8 @@ Public Class GestionCajasTests
             f.BtnCerrar.PerformClick()
             Assert.Equal("CERRAR", f.Evt)
         End Using
-        Assert.Equal(1, CInt(Valor("select CajCer from cajas where CajNum = @p0", Caja)))
-        Assert.Equal(105D, CDec(Valor("select CajRea from cajas where CajNum = @p0", Caja)))
+        Assert.Equal(1, CInt(Sql("select CajCer from cajas where CajNum = @p0", Caja)))
+        Assert.Equal(105D, CDec(Sql("select CajRea from cajas where CajNum = @p0", Caja)))
         Assert.True(SeImprime(antes))
     End Sub
 

@@ -48,7 +48,7 @@ Public Class GestionCobrosTests
             f.BtnAceptar.PerformClick()
             Assert.Equal("Tarjeta", f.FPago)
         End Using
-        Assert.Equal(Cli, CInt(Valor("select cliente from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
+        Assert.Equal(Cli, CInt(Sql("select cliente from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
     End Sub
 
     Private Function LineasTicket() As ClassDatos.DsProductosTicket.productosticketDataTable
@@ -72,11 +72,11 @@ Public Class GestionCobrosTests
             End Using
             Assert.False(f.Visible)
         End Using
-        Assert.Equal(Cli, CInt(Valor("select FacCli from facturaslav where FacNum = @p0 and FacSer = 'F' and FacAno = @p1", numfac, Anyo)))
+        Assert.Equal(Cli, CInt(Sql("select FacCli from facturaslav where FacNum = @p0 and FacSer = 'F' and FacAno = @p1", numfac, Anyo)))
         ' Sin tipo de IVA la línea se desglosa al 21 %, como la que lo lleva: 121 / 1,21 = 100.
-        Assert.Equal(100.0, CDbl(Valor("select PFaVen from productosfacturalav where PFaNum = @p0 and PFaSer = 'F' and PFaAno = @p1 and PFaCon = 'COBROS CON IVA'", numfac, Anyo)), 2)
-        Assert.Equal(100.0, CDbl(Valor("select PFaVen from productosfacturalav where PFaNum = @p0 and PFaSer = 'F' and PFaAno = @p1 and PFaCon = 'COBROS SIN IVA'", numfac, Anyo)), 2)
-        Assert.Equal(numfac, CInt(Valor("select TckFac from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
+        Assert.Equal(100.0, CDbl(Sql("select PFaVen from productosfacturalav where PFaNum = @p0 and PFaSer = 'F' and PFaAno = @p1 and PFaCon = 'COBROS CON IVA'", numfac, Anyo)), 2)
+        Assert.Equal(100.0, CDbl(Sql("select PFaVen from productosfacturalav where PFaNum = @p0 and PFaSer = 'F' and PFaAno = @p1 and PFaCon = 'COBROS SIN IVA'", numfac, Anyo)), 2)
+        Assert.Equal(numfac, CInt(Sql("select TckFac from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
     End Sub
 
     <Fact>
@@ -89,8 +89,8 @@ Public Class GestionCobrosTests
                 Assert.True(f.Visible)
             End Using
         End Using
-        Assert.Equal(0L, CLng(Valor("select count(*) from facturaslav where FacCli = @p0", Cli)))
-        Assert.Equal(0, CInt(Valor("select TckFac from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
+        Assert.Equal(0L, CLng(Sql("select count(*) from facturaslav where FacCli = @p0", Cli)))
+        Assert.Equal(0, CInt(Sql("select TckFac from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
     End Sub
 
     <Fact>

@@ -7,29 +7,6 @@ Imports MySql.Data.MySqlClient
 ''' leer las filas de cada prueba, y el modo de pulsar o responder los controles de un formulario.
 ''' </summary>
 Friend Module GestionComun
-    Friend Const CadenaConexion As String = "Server=localhost; Database=tpvman; User Id=root"
-
-    ''' <summary>Ejecuta la orden con los valores como parámetros @p0, @p1...</summary>
-    Friend Function Sql(ByVal texto As String, ByVal ParamArray valores() As Object) As Integer
-        Using cn As New MySqlConnection(CadenaConexion), cmd As New MySqlCommand(texto, cn)
-            For i As Integer = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteNonQuery()
-        End Using
-    End Function
-
-    Friend Function Valor(ByVal texto As String, ByVal ParamArray valores() As Object) As Object
-        Using cn As New MySqlConnection(CadenaConexion), cmd As New MySqlCommand(texto, cn)
-            For i As Integer = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>La fila de la rejilla, de la banda que sea, cuya celda clave vale valor.</summary>
     Friend Function FilaDe(ByVal grid As UltraGrid, ByVal clave As String, ByVal valor As Object) As UltraGridRow
         Return FilaDe(grid.Rows, clave, valor)

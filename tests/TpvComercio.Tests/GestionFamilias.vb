@@ -49,7 +49,7 @@ Public Class GestionFamiliasTests
             End Using
             Assert.NotNull(Familia(f, "TFN"))
         End Using
-        Assert.Equal("CARTA", CStr(Valor("select plato from familias where CodFam = 'TFN' and DesFam = 'FAMILIA NUEVA' and hoja = 903")))
+        Assert.Equal("CARTA", CStr(Sql("select plato from familias where CodFam = 'TFN' and DesFam = 'FAMILIA NUEVA' and hoja = 903")))
     End Sub
 
     <Fact>
@@ -58,7 +58,7 @@ Public Class GestionFamiliasTests
             FilaDe(f.UltraGrid1, "CodFam", "TFA").Cells("DesFam").Value = "FAMILIA EDITADA"
             f.PrintToolStripButton.PerformClick()
         End Using
-        Assert.Equal("FAMILIA EDITADA", CStr(Valor("select DesFam from familias where CodFam = 'TFA'")))
+        Assert.Equal("FAMILIA EDITADA", CStr(Sql("select DesFam from familias where CodFam = 'TFA'")))
     End Sub
 
     <Fact>
@@ -71,8 +71,8 @@ Public Class GestionFamiliasTests
             End Using
             Assert.Null(Familia(f, "TFA"))
         End Using
-        Assert.Equal(0L, CLng(Valor("select count(*) from familias where CodFam = 'TFA'")))
-        Assert.Equal(1L, CLng(Valor("select count(*) from familias where CodFam = 'TFB'")))
+        Assert.Equal(0L, CLng(Sql("select count(*) from familias where CodFam = 'TFA'")))
+        Assert.Equal(1L, CLng(Sql("select count(*) from familias where CodFam = 'TFB'")))
     End Sub
 
     <Fact>
@@ -86,8 +86,8 @@ Public Class GestionFamiliasTests
                 o.Button2.PerformClick()
             End Using
         End Using
-        Dim a As Integer = CInt(Valor("select hoja from familias where CodFam = 'TFA'"))
-        Assert.Equal(a - 1, CInt(Valor("select hoja from familias where CodFam = 'TFB'")))
+        Dim a As Integer = CInt(Sql("select hoja from familias where CodFam = 'TFA'"))
+        Assert.Equal(a - 1, CInt(Sql("select hoja from familias where CodFam = 'TFB'")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -59,7 +59,7 @@ Public Class GestionProductosTests
             End Using
             Assert.Contains("PRODUCTO NUEVO", Productos(f, "DesPro"))
         End Using
-        Assert.Equal(3, CInt(Valor("select OrdPro from productos where FamPro = 'TPF' and DesPro = 'PRODUCTO NUEVO'")))
+        Assert.Equal(3, CInt(Sql("select OrdPro from productos where FamPro = 'TPF' and DesPro = 'PRODUCTO NUEVO'")))
     End Sub
 
     <Fact>
@@ -68,7 +68,7 @@ Public Class GestionProductosTests
             FilaDe(f.UltraGrid1, "CodPro", "99701").Cells("DesPro").Value = "PRODUCTO EDITADO"
             f.PrintToolStripButton.PerformClick()
         End Using
-        Assert.Equal("PRODUCTO EDITADO", CStr(Valor("select DesPro from productos where CodPro = '99701'")))
+        Assert.Equal("PRODUCTO EDITADO", CStr(Sql("select DesPro from productos where CodPro = '99701'")))
     End Sub
 
     <Fact>
@@ -80,8 +80,8 @@ Public Class GestionProductosTests
                 Assert.True(dlg.Respondidas)
             End Using
         End Using
-        Assert.Equal(0L, CLng(Valor("select count(*) from productos where CodPro = '99702'")))
-        Assert.Equal(1L, CLng(Valor("select count(*) from productos where CodPro = '99701'")))
+        Assert.Equal(0L, CLng(Sql("select count(*) from productos where CodPro = '99702'")))
+        Assert.Equal(1L, CLng(Sql("select count(*) from productos where CodPro = '99701'")))
     End Sub
 
     <Fact>
@@ -106,8 +106,8 @@ Public Class GestionProductosTests
                 o.Button2.PerformClick()
             End Using
         End Using
-        Assert.Equal(1, CInt(Valor("select OrdPro from productos where CodPro = '99702'")))
-        Assert.Equal(2, CInt(Valor("select OrdPro from productos where CodPro = '99701'")))
+        Assert.Equal(1, CInt(Sql("select OrdPro from productos where CodPro = '99702'")))
+        Assert.Equal(2, CInt(Sql("select OrdPro from productos where CodPro = '99701'")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

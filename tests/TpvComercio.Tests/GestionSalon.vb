@@ -21,7 +21,7 @@ Public Class GestionSalonTests
 
     ''' <summary>Completa la tabla hasta las 15 plazas que pinta la primera página y ocupa la primera.</summary>
     Private Function OcuparPrimera(ByVal tabla As String, ByVal plazas As Func(Of DataTable)) As String
-        For n As Integer = CInt(Valor("select count(*) from " & tabla)) + 1 To 15
+        For n As Integer = CInt(Sql("select count(*) from " & tabla)) + 1 To 15
             Sql("insert into " & tabla & " (CodMes, DesMes, TckMes, hoja) values (@p0, @p0, 0, 1)", "Z" & n)
             Nuevas.Add(tabla & ":" & "Z" & n)
         Next
@@ -51,8 +51,8 @@ Public Class GestionSalonTests
             Assert.Empty(f.abiertossalon)
             Assert.Equal(Color.White, f.Label1.BackColor)
         End Using
-        Assert.Equal("EFECTIVO", CStr(Valor("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
-        Assert.Equal(0, CInt(Valor("select TckMes from salon where CodMes = @p0", cod)))
+        Assert.Equal("EFECTIVO", CStr(Sql("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
+        Assert.Equal(0, CInt(Sql("select TckMes from salon where CodMes = @p0", cod)))
     End Sub
 
     <Fact>
@@ -71,8 +71,8 @@ Public Class GestionSalonTests
             Assert.Empty(f.abiertosBarra)
             Assert.Equal(Color.Gold, f.Label1.BackColor)
         End Using
-        Assert.Equal("EFECTIVO", CStr(Valor("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
-        Assert.Equal(0, CInt(Valor("select TckMes from habitaciones where CodMes = @p0", cod)))
+        Assert.Equal("EFECTIVO", CStr(Sql("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
+        Assert.Equal(0, CInt(Sql("select TckMes from habitaciones where CodMes = @p0", cod)))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -65,13 +65,13 @@ Public Class InicioTests
         Dim mdi As MDIParent1 = Nothing
         Dim v As Fprincipal7 = AbrirVentas(mdi)
         Try
-            Dim caja As Integer = CInt(Valor("SELECT CajNum FROM cajas WHERE CajDat = CURDATE()"))
+            Dim caja As Integer = CInt(Sql("SELECT CajNum FROM cajas WHERE CajDat = CURDATE()"))
             Assert.Equal(caja.ToString, v.TxtNumCaja.Text)
             Assert.Equal(Now.ToShortDateString, v.TxtFecha.Text)
             v.BtnSalir.PerformClick()
             mdi.BtnVentas.PerformClick()
-            Assert.Equal(1, CInt(Valor("SELECT count(*) FROM cajas WHERE CajDat = CURDATE()")))
-            Assert.Equal(1, CInt(Valor("SELECT count(*) FROM cambio WHERE CamCaj = @p0", caja)))
+            Assert.Equal(1, CInt(Sql("SELECT count(*) FROM cajas WHERE CajDat = CURDATE()")))
+            Assert.Equal(1, CInt(Sql("SELECT count(*) FROM cambio WHERE CamCaj = @p0", caja)))
             Assert.Empty(Mensajes)
         Finally
             Cerrar(mdi)

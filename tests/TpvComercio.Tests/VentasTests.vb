@@ -41,11 +41,11 @@ Public Class VentasTests
     End Sub
 
     Private Function Stock(ByVal codpro As String) As Decimal
-        Return CDec(Valor("SELECT StoPro FROM productos WHERE CodPro = @p0", codpro))
+        Return CDec(Sql("SELECT StoPro FROM productos WHERE CodPro = @p0", codpro))
     End Function
 
     Private Function LineasGuardadas(ByVal ticket As Integer) As Integer
-        Return CInt(Valor("SELECT count(*) FROM productosticket WHERE PtkNum = @p0 AND PtkCaj = @p1", ticket, Caja))
+        Return CInt(Sql("SELECT count(*) FROM productosticket WHERE PtkNum = @p0 AND PtkCaj = @p1", ticket, Caja))
     End Function
 
     ''' <summary>
@@ -225,7 +225,7 @@ Public Class VentasTests
                                    f.BtnAceptar.PerformClick()
                                End Sub)
             v.BtnCobrar.PerformClick()
-            Assert.Equal("TARJETA", CStr(Valor("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja)), ignoreCase:=True)
+            Assert.Equal("TARJETA", CStr(Sql("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja)), ignoreCase:=True)
             Assert.Equal(2, LineasGuardadas(ticket))
             Assert.Equal(99D, Stock("P01"))
             Assert.Equal("", Codigos())
@@ -246,7 +246,7 @@ Public Class VentasTests
             Dim ticket As Integer = CInt(v.TxtNumTicket.Text)
             v.BtnNuevo.PerformClick()
             Assert.Equal(1, LineasGuardadas(ticket))
-            Assert.Equal("EFECTIVO", Valor("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja))
+            Assert.Equal("EFECTIVO", Sql("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja))
             Assert.Equal(99D, Stock("P01"))
             Assert.Equal("", Codigos())
             Assert.Equal("0,00", v.TxtTotal.Text)
@@ -271,8 +271,8 @@ Public Class VentasTests
                                        f.BtnAceptar.PerformClick()
                                    End Sub)
             v.Button2.PerformClick()
-            Assert.Equal("FACTURA", Valor("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja))
-            Assert.Equal(1, CInt(Valor("SELECT count(*) FROM facturaslav WHERE FacCli = 9002")))
+            Assert.Equal("FACTURA", Sql("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja))
+            Assert.Equal(1, CInt(Sql("SELECT count(*) FROM facturaslav WHERE FacCli = 9002")))
             Assert.Equal(1, LineasGuardadas(ticket))
             Assert.Equal(99D, Stock("P01"))
             Assert.Equal("", Codigos())
@@ -348,7 +348,7 @@ Public Class VentasTests
             v.BtnProd1.PerformClick()
             Dim ticket As Integer = CInt(v.TxtNumTicket.Text)
             v.Button18.PerformClick()
-            Assert.Equal(ticket, CInt(Valor("SELECT TckMes FROM salon WHERE CodMes = 'M2'")))
+            Assert.Equal(ticket, CInt(Sql("SELECT TckMes FROM salon WHERE CodMes = 'M2'")))
             Dim visto As New List(Of String)
             AlAbrir(Of Salon)(Sub(f)
                                   visto = f.abiertossalon.ToList()
@@ -400,13 +400,13 @@ Public Class VentasTests
                                    f.BtnAceptar.PerformClick()
                                End Sub)
             v.Btncambio.PerformClick()
-            Assert.Equal(10.0, CDbl(Valor("SELECT CamImp FROM cambio WHERE CamCaj = @p0", Caja)))
+            Assert.Equal(10.0, CDbl(Sql("SELECT CamImp FROM cambio WHERE CamCaj = @p0", Caja)))
             AlAbrir(Of Cambio)(Sub(f)
                                    Pulsar(f.P5)
                                    f.BtnAceptar.PerformClick()
                                End Sub)
             v.BtnRetirarCambio.PerformClick()
-            Assert.Equal(5.0, CDbl(Valor("SELECT CamSal FROM cambio WHERE CamCaj = @p0", Caja)))
+            Assert.Equal(5.0, CDbl(Sql("SELECT CamSal FROM cambio WHERE CamCaj = @p0", Caja)))
             Assert.Empty(Mensajes)
         Finally
             Cerrar(mdi)
@@ -437,7 +437,7 @@ Public Class VentasTests
                                    End Sub)
             v.BtnCerrarCaja.PerformClick()
             Application.DoEvents()
-            Assert.Equal(1, CInt(Valor("SELECT CajCer FROM cajas WHERE CajNum = @p0", caja)))
+            Assert.Equal(1, CInt(Sql("SELECT CajCer FROM cajas WHERE CajNum = @p0", caja)))
             Assert.Empty(mdi.MdiChildren)
             Assert.True(mdi.TableLayoutPanel1.Visible)
             Assert.Empty(Mensajes)
