@@ -25,7 +25,9 @@ mysql -uroot -e "ALTER USER 'root'@'localhost' IDENTIFIED BY ''" 2>/dev/null || 
 if [ "$1" = "--fresh" ]; then mysql -uroot -e "DROP DATABASE IF EXISTS tpvman"; fi
 mysql -uroot < 002_ClassDatos/sql/tpvman.sql
 # The printer queue named in configuracion.Impresora.
-lpstat -r >/dev/null 2>&1 || { service cups start >/dev/null 2>&1 || cupsd; }
-for i in $(seq 30); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+# (lpstat -r exits 0 also when the scheduler is down: read what it says.)
+up() { lpstat -r 2>/dev/null | grep -q 'is running'; }
+up || { service cups start >/dev/null 2>&1 || cupsd; }
+for i in $(seq 30); do up && break; sleep 1; done
 lpstat -p TPV >/dev/null 2>&1 || lpadmin -p TPV -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null \
   || lpadmin -p TPV -E -v cups-pdf:/ -m raw
