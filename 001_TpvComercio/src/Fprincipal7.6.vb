@@ -34,6 +34,7 @@ Partial Public Class Fprincipal7
     ''' </summary>
     Private Sub BtnCerrarSal()
 
+        panelFamilia = "FAMILIA"
         IniImagenesFamilia()
         IniEtiquetasFamilia()
         Dim ds As DataSet = Familias("BEBIDA", 0, -1)
@@ -48,6 +49,7 @@ Partial Public Class Fprincipal7
     Private Sub CerrarHab()
 
 
+        panelFamilia = "FAMILIA"
         IniImagenesFamilia()
         IniEtiquetasFamilia()
         Dim ds As DataSet = Familias("BEBIDA", 0, -1)
