@@ -369,14 +369,15 @@ Partial Public Class Fprincipal7
                 ' An empty code or "0" means no table, so no assignment is made.
                 If mesa = "" Or mesa = "0" Then
                 Else
-                    ' Only the exact text "MESA" writes the table to both the database and the web
-                    ' service. "HAB/COM:" and any other text do nothing.
+                    ' "MESA" writes the table to both the database and the web service; a bar seat
+                    ' ("BARRA", or "HAB/COM:" while the bar panel is open) gets the ticket in
+                    ' habitaciones. Any other text does nothing.
                     Select Case LbMesas.Text
                         Case "MESA"
                             C_datos.AsignarTicketMesa(CInt(TxtNumTicket.Text), mesa) 'Actualizamos la BD 
                             Ws.ActNumcom(CInt(TxtNumTicket.Text), NumCajaActual, 0, mesa) 'Actualizamos el Webservice
-                        Case "HAB/COM:"
-
+                        Case "BARRA", "HAB/COM:"
+                            Ws.AsignarTickethabitacion(CInt(TxtNumTicket.Text), mesa)
                     End Select
                 End If
                 ' A ticket already in the open list is not added again. Only a new one is listed
