@@ -670,7 +670,11 @@ Partial Public Class Fprincipal7
                 Case "B"
                     flechasig(ObthojaactualHab(1), "B", 1)
                 Case Else
-                    flechasig(Obthojaactualfamilia() + 6, "T", -1)
+                    Dim ultima As String = btnfam1.Tag
+                    For Each b As Button In New Button() {btnfam2, btnfam3, btnfam4, btnfam5, btnfam6, btnfam7}
+                        If b.Tag <> "" Then ultima = b.Tag
+                    Next
+                    flechasig(Ws.Gethojafamilia(ultima), "T", -1)
             End Select
         Catch ex As Exception
             MsgBox(ex.Message)
