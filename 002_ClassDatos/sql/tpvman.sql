@@ -359,6 +359,24 @@ INSERT IGNORE INTO estadosfactura (Id, CodEst, DesEst) VALUES
 INSERT IGNORE INTO seriesfactura (Id, CodSer, DesSer) VALUES
   (1, 'F', 'FACTURAS CON IVA'), (2, 'B', 'FACTURAS SIN IVA');
 
+-- Tables of the salon (M1 to M30) and seats of the bar (B1 to B30), all free: TckMes holds the
+-- ticket suspended at each one, 0 when free. Ver Salón and Ver Barra show 30 of each.
+INSERT IGNORE INTO salon (Id, CodMes, DesMes, TckMes) VALUES
+  (1, 'M1', 'MESA 1', 0), (2, 'M2', 'MESA 2', 0), (3, 'M3', 'MESA 3', 0), (4, 'M4', 'MESA 4', 0), (5, 'M5', 'MESA 5', 0),
+  (6, 'M6', 'MESA 6', 0), (7, 'M7', 'MESA 7', 0), (8, 'M8', 'MESA 8', 0), (9, 'M9', 'MESA 9', 0), (10, 'M10', 'MESA 10', 0),
+  (11, 'M11', 'MESA 11', 0), (12, 'M12', 'MESA 12', 0), (13, 'M13', 'MESA 13', 0), (14, 'M14', 'MESA 14', 0), (15, 'M15', 'MESA 15', 0),
+  (16, 'M16', 'MESA 16', 0), (17, 'M17', 'MESA 17', 0), (18, 'M18', 'MESA 18', 0), (19, 'M19', 'MESA 19', 0), (20, 'M20', 'MESA 20', 0),
+  (21, 'M21', 'MESA 21', 0), (22, 'M22', 'MESA 22', 0), (23, 'M23', 'MESA 23', 0), (24, 'M24', 'MESA 24', 0), (25, 'M25', 'MESA 25', 0),
+  (26, 'M26', 'MESA 26', 0), (27, 'M27', 'MESA 27', 0), (28, 'M28', 'MESA 28', 0), (29, 'M29', 'MESA 29', 0), (30, 'M30', 'MESA 30', 0);
+
+INSERT IGNORE INTO habitaciones (Id, CodMes, DesMes, TckMes) VALUES
+  (1, 'B1', 'BARRA 1', 0), (2, 'B2', 'BARRA 2', 0), (3, 'B3', 'BARRA 3', 0), (4, 'B4', 'BARRA 4', 0), (5, 'B5', 'BARRA 5', 0),
+  (6, 'B6', 'BARRA 6', 0), (7, 'B7', 'BARRA 7', 0), (8, 'B8', 'BARRA 8', 0), (9, 'B9', 'BARRA 9', 0), (10, 'B10', 'BARRA 10', 0),
+  (11, 'B11', 'BARRA 11', 0), (12, 'B12', 'BARRA 12', 0), (13, 'B13', 'BARRA 13', 0), (14, 'B14', 'BARRA 14', 0), (15, 'B15', 'BARRA 15', 0),
+  (16, 'B16', 'BARRA 16', 0), (17, 'B17', 'BARRA 17', 0), (18, 'B18', 'BARRA 18', 0), (19, 'B19', 'BARRA 19', 0), (20, 'B20', 'BARRA 20', 0),
+  (21, 'B21', 'BARRA 21', 0), (22, 'B22', 'BARRA 22', 0), (23, 'B23', 'BARRA 23', 0), (24, 'B24', 'BARRA 24', 0), (25, 'B25', 'BARRA 25', 0),
+  (26, 'B26', 'BARRA 26', 0), (27, 'B27', 'BARRA 27', 0), (28, 'B28', 'BARRA 28', 0), (29, 'B29', 'BARRA 29', 0), (30, 'B30', 'BARRA 30', 0);
+
 -- Some adapters name the database tpvnino; its tables are the tpvman ones.
 CREATE DATABASE IF NOT EXISTS tpvnino CHARACTER SET utf8mb4;
 CREATE OR REPLACE VIEW tpvnino.productos AS SELECT * FROM tpvman.productos;
