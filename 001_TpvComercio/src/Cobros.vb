@@ -405,8 +405,6 @@ Public Class Cobros
     ''' </summary>
     Private Sub ProcAceptar()
 
-        ' Set first, so it is already True if a later step throws.
-        ret = True
         If TxtEntrega.Text <> "" Then
             entrega = CType(TxtEntrega.Text, Decimal)
         Else
@@ -428,6 +426,8 @@ Public Class Cobros
                 NumCopias = CInt(TxtNumCopias.Text)
             End If
         End If
+        ' Set last, so it stays False when a step above throws and the form stays open.
+        ret = True
         Me.Close()
     End Sub
 

@@ -430,9 +430,6 @@ Public Class CobrosFac2
 
     End Sub
     Private Sub ProcAceptar()
-        ' ret is set before any check, so it reports that Accept was pressed even when no customer
-        ' is set or the save fails.
-        ret = True
         ImprimirFactura(NumTicket, NumCaja)
     End Sub
     Private Sub ImprimirFactura(ByVal p_Numticket As Integer, ByVal p_NumCaja As Integer)
@@ -459,6 +456,8 @@ Public Class CobrosFac2
             ' Substring(2, 2) gives the same two-digit year as the Substring(2) used for FacAno
             ' and PFaAno.
             Listas.Ws.ActFormaFactura(p_Numticket, p_NumCaja, Now.Year.ToString.Substring(2, 2), NumFac, numcli, EstadoFac)
+            ' Only a saved invoice reports Accept; without a customer or on a failed save ret stays False.
+            ret = True
             Me.Close()
         Else
             MsgBox("Falta asignar el cliente")
