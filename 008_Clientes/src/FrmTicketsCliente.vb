@@ -133,6 +133,7 @@ Public Class FrmTicketsCliente
             DsCT = Ws.GetticketsClente(Numcli)
             enlaceDatos()
             total()
+            TxtNumfac.Text = Ws.GetNumMaxFactura(Clase, Date.Now.Year.ToString.Substring(2)) + 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
