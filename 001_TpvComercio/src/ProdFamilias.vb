@@ -233,7 +233,11 @@ Public Class ProdFamilias
     
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-
+        Try
+            buscar(Ws.tratarcodigo(TxtCode.Text))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub buscar(ByVal code As String)
         DsPre = Ws.GetProductosfamilia("-0", code)
