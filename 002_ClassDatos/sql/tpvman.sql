@@ -131,11 +131,9 @@ CREATE TABLE IF NOT EXISTS referencias (
   DesRef VARCHAR(15) NULL
 );
 
-CREATE TABLE IF NOT EXISTS stockconsumible (
-  CodMat VARCHAR(50) NOT NULL PRIMARY KEY,
-  FamMat VARCHAR(50) NULL,
-  FacUnd DOUBLE NULL
-);
+-- What purchase and invoice lines join on PFaCod = CodMat: each product, one unit a line.
+DROP TABLE IF EXISTS stockconsumible;
+CREATE OR REPLACE VIEW stockconsumible AS SELECT CodPro AS CodMat, FamPro AS FamMat, 1 AS FacUnd FROM productos;
 
 -- Customers, suppliers, company and settings
 

@@ -29,9 +29,9 @@ Partial Public Class Service
                       & " stockconsumible ON productosfacturaprov.PFaCod = stockconsumible.CodMat " _
                       & " Where FacNum = @NumFac and FacSer = @Serie and FacAno = @Ano" _
                       & " GROUP BY facturasprov.Id, FacAno, FacNum, FacPrv, FacDat, FacIva, FacEst, FacRet, FacSer, FacObs "
-            ' The comma join to stockconsumible is an inner join, so only lines whose PFaCod has a
-            ' row in stockconsumible come back. Importe multiplies units by the FacUnd of that
-            ' row. With PFaUnd 2, FacUnd 5, PFaCos 3 and PFaDto 10, that is 30 less 3 = 27.
+            ' The comma join to stockconsumible (the products, FacUnd 1) is an inner join, so only
+            ' lines whose PFaCod is a product's code come back. Importe multiplies units by FacUnd.
+            ' With PFaUnd 2, PFaCos 3 and PFaDto 10, that is 6 less 0.6 = 5.4.
             Me.sqlStr2 = "SELECT productosfacturaprov.Id, PFaSer, PFaAno, PFaNum, PFaRef, PFaCod, PFaUnd, PFaCos, PFaBen, PFaDto, PFaVen, PFaCon, FacUnd, ifnull(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100))),0) as Importe " _
                       & " FROM productosfacturaprov,stockconsumible " _
                       & " Where PFaNum = @NumFac and PFaSer = @Serie and PFaAno = @Ano and PfaCod = CodMat " _

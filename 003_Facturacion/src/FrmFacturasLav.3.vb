@@ -180,7 +180,8 @@ Partial Public Class FrmFacturasLav
         dsc = ds.GetChanges
 
         If Not dsc Is Nothing Then
-            Ayuda.Listas.Ws.SaveAllFacturaslav(dsc)
+            ' The bound set itself is saved, so its new rows take the Ids the database gives them.
+            Ayuda.Listas.Ws.SaveAllFacturaslav(ds)
             ds.AcceptChanges()
         Else
             Me.Cursor = Cursors.Default

@@ -3,6 +3,8 @@
 // MySql.Data, whose classes are sealed, so they are wrapped rather than derived. The adapters' SQL
 // runs as written: its `:name` parameters become MySql.Data's `@name` at execution time.
 // Only the members the adapters call are here, besides the abstract members the base classes ask for.
+// When the data adapter inserts a row, the Id the database generated goes back into the row's
+// auto-increment column, so later updates and deletes of that row find it.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -129,6 +131,10 @@ namespace CoreLab.MySql
     public class MySqlCommand : DbCommandBase
     {
         private readonly MySqlParameterCollection _parameters = new MySqlParameterCollection();
+        private Client.MySqlCommand _last;
+
+        /// <summary>The Id that the last statement run by this command generated (0 if none).</summary>
+        internal long LastInsertedId { get { return _last == null ? 0 : _last.LastInsertedId; } }
 
         public new MySqlConnection Connection { get; set; }
         public new MySqlParameterCollection Parameters { get { return _parameters; } }
@@ -165,7 +171,7 @@ namespace CoreLab.MySql
             c.CommandType = CommandType;
             c.CommandTimeout = CommandTimeout;
             foreach (MySqlParameter p in _parameters) c.Parameters.Add(p.ToClient());
-            return c;
+            return _last = c;
         }
 
         /// <summary>Turns each `:name` into `@name`, leaving alone what stands inside quotes,
@@ -250,6 +256,33 @@ namespace CoreLab.MySql
         {
             get { return (MySqlCommand)base.DeleteCommand; }
             set { base.DeleteCommand = value; }
+        }
+
+        /// <summary>After an INSERT, the generated Id goes into the row's auto-increment column.
+        /// A pending new row of the same table that holds that value locally moves out of its way.</summary>
+        protected override void OnRowUpdated(RowUpdatedEventArgs value)
+        {
+            base.OnRowUpdated(value);
+            var command = value.Command as MySqlCommand;
+            if (value.StatementType != StatementType.Insert || value.Status != UpdateStatus.Continue
+                || value.Row == null || command == null || command.LastInsertedId <= 0) return;
+            DataTable table = value.Row.Table;
+            foreach (DataColumn column in table.Columns)
+            {
+                if (!column.AutoIncrement) continue;
+                long min = 0;
+                DataRow other = null;
+                foreach (DataRow r in table.Rows)
+                {
+                    if (r.RowState == DataRowState.Deleted || r.RowState == DataRowState.Detached || r[column] == DBNull.Value) continue;
+                    long v = Convert.ToInt64(r[column]);
+                    min = Math.Min(min, v);
+                    if (v == command.LastInsertedId && r != value.Row) other = r;
+                }
+                if (other != null && other.RowState == DataRowState.Added) other[column] = min - 1;
+                value.Row[column] = command.LastInsertedId;
+                return;
+            }
         }
     }
 }

@@ -9,15 +9,15 @@ Public Class ImprimirPruebas
 
     Public Sub New()
         Sql("UPDATE configuracion SET Puerto = 'USB', Impresora = 'TPV' WHERE Id = 1")
-        Bd.Producto("IMP1", "CAFE IMPRESO", 1.5D, 10)
-        Bd.Producto("IMP2", "TOSTADA IMPRESA", 2.42D, 21)
-        Bd.Producto("IMP3", "ZUMO IMPRESO", 2D, 10)
+        Bd.Producto("99821", "CAFE IMPRESO", 1.5D, 10)
+        Bd.Producto("99822", "TOSTADA IMPRESA", 2.42D, 21)
+        Bd.Producto("99823", "ZUMO IMPRESO", 2D, 10)
         Bd.Cliente(9201, "BAR PEPE PRUEBA")
     End Sub
 
     <Fact>
     Public Sub ElTicketSaleConSusLineasDesgloseYTotal()
-        Bd.Ticket(9201, 1, {"IMP1", "CAFE IMPRESO", 2, 1.5D, 10}, {"IMP2", "TOSTADA IMPRESA", 1, 2.42D, 21})
+        Bd.Ticket(9201, 1, {"99821", "CAFE IMPRESO", 2, 1.5D, 10}, {"99822", "TOSTADA IMPRESA", 1, 2.42D, 21})
         Dim desde As Date = Now
 
         ' Quick sale from the sales screen: no table, no customer, no invoice number.
@@ -38,7 +38,7 @@ Public Class ImprimirPruebas
 
     <Fact>
     Public Sub UnaMesaSaleConSuNumero()
-        Bd.Ticket(9201, 2, {"IMP3", "ZUMO IMPRESO", 1, 2D, 10})
+        Bd.Ticket(9201, 2, {"99823", "ZUMO IMPRESO", 1, 2D, 10})
         Dim desde As Date = Now
 
         Dim imp As New Ayuda.Imprimir
@@ -50,8 +50,8 @@ Public Class ImprimirPruebas
     ''' <summary>As the till control prints every ticket of a till through one Imprimir.</summary>
     <Fact>
     Public Sub CadaTicketLlevaSoloSusLineas()
-        Bd.Ticket(9201, 3, {"IMP1", "CAFE IMPRESO", 1, 1.5D, 10})
-        Bd.Ticket(9201, 4, {"IMP3", "ZUMO IMPRESO", 1, 2D, 10})
+        Bd.Ticket(9201, 3, {"99821", "CAFE IMPRESO", 1, 1.5D, 10})
+        Bd.Ticket(9201, 4, {"99823", "ZUMO IMPRESO", 1, 2D, 10})
         Dim imp As New Ayuda.Imprimir
         imp.ImprimirTicketTinUSB(21, 3, Now, 9201, 0, 1, False, False, "S", "")
         Dim desde As Date = Now
@@ -70,7 +70,7 @@ Public Class ImprimirPruebas
     ''' </summary>
     <Fact>
     Public Sub CadaCopiaLlevaLasMismasCabeceras()
-        Bd.Ticket(9201, 5, {"IMP3", "ZUMO IMPRESO", 1, 2D, 10})
+        Bd.Ticket(9201, 5, {"99823", "ZUMO IMPRESO", 1, 2D, 10})
         Dim imp As New Ayuda.Imprimir
         Dim desde As Date = Now
         imp.ImprimirTicketTinUSB(10, 5, Now, 9201, 0, 2, 9201, 0, "S", "")
@@ -103,7 +103,7 @@ Public Class ImprimirPruebas
     ''' <summary>With the port USB the ticket goes through libticket in the configured font.</summary>
     <Fact>
     Public Sub ElTicketUsbSaleConSusLineasYTotal()
-        Bd.Ticket(9201, 6, {"IMP1", "CAFE IMPRESO", 2, 1.5D, 10}, {"IMP3", "ZUMO IMPRESO", 1, 2D, 10})
+        Bd.Ticket(9201, 6, {"99821", "CAFE IMPRESO", 2, 1.5D, 10}, {"99823", "ZUMO IMPRESO", 1, 2D, 10})
         Dim desde As Date = Now
 
         Dim imp As New Ayuda.Imprimir

@@ -107,14 +107,15 @@ Public Class ServiceTests
         Dim prv As Integer = CInt(Sql("SELECT ifnull(max(ProNum), 0) + 1 FROM proveedores"))
         Dim num As Integer = Ws.GetNumMaxFacturaProv("F", "T2") + 1
         Sql("INSERT INTO proveedores (ProNum, ProNom) VALUES (@p0, 'HARINAS SL')", prv)
-        Sql("INSERT IGNORE INTO stockconsumible (CodMat, FacUnd) VALUES ('HAR', 5)")
+        Sql("DELETE FROM productos WHERE CodPro = 98701")
+        Sql("INSERT INTO productos (CodPro, DesPro) VALUES (98701, 'HARINA')")
         Sql("INSERT INTO facturasprov (FacSer, FacAno, FacNum, FacPrv, FacDat, FacIva, FacRet) VALUES ('F', 'T2', @p0, @p1, CURDATE(), 21, 0)", num, prv)
-        Sql("INSERT INTO productosfacturaprov (PFaSer, PFaAno, PFaNum, PFaCod, PFaUnd, PFaCos, PFaDto) VALUES ('F', 'T2', @p0, 'HAR', 2, 3, 10)", num)
+        Sql("INSERT INTO productosfacturaprov (PFaSer, PFaAno, PFaNum, PFaCod, PFaUnd, PFaCos, PFaDto) VALUES ('F', 'T2', @p0, '98701', 2, 3, 10)", num)
 
         Dim ds As ClassDatos.DsFacturasProv = Ws.GetImpFacturaprov(num, "F", "T2", prv)
 
         Assert.Equal(1, ds.Tables("facturasprov").Rows.Count)
-        Assert.Equal(27.0, CDbl(ds.Tables("productosfacturaprov").Rows(0)("Importe")), 6)
+        Assert.Equal(5.4, CDbl(ds.Tables("productosfacturaprov").Rows(0)("Importe")), 6)
         Assert.Equal("HARINAS SL", ds.Tables("proveedores").Rows(0)("ProNom"))
         Assert.Equal(1, ds.Tables("proveedores").Rows.Count)
         Assert.NotEqual(0, ds.Tables("empresa").Rows.Count)

@@ -7,14 +7,14 @@ Public Class FrmTicketsClienteTests
     Private Function Abrir() As FrmTicketsCliente
         Sql("delete from cliente where CliNum = 7")
         Sql("insert into cliente (CliNum, CliNom, CliLoc) values (7, 'ANA PÉREZ', 'SORIA')")
-        Sql("delete from productos where CodPro in ('TK-PAN', 'TK-VINO')")
-        Sql("insert into productos (CodPro, DesPro, PrePro, IvaPro) values ('TK-PAN', 'PAN', 1.10, 10), ('TK-VINO', 'VINO', 12.10, 21)")
+        Sql("delete from productos where CodPro in ('98601', '98602')")
+        Sql("insert into productos (CodPro, DesPro, PrePro, IvaPro) values ('98601', 'PAN', 1.10, 10), ('98602', 'VINO', 12.10, 21)")
         Sql("delete from tickets where cliente = 7 or TckCaj = 900")
         Sql("delete from productosticket where PtkCaj = 900")
         Sql("insert into tickets (TckNum, TckCaj, cliente, Fecha, NumCon, Anyo) values " &
             "(1, 900, 7, '2024-05-02', 1, '24'), (2, 900, 7, '2024-05-03', 2, '24'), (3, 900, 8, '2024-05-03', 3, '24')")
         Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto) values " &
-            "(1, 900, 'TK-PAN', 2, 1.10, 0), (2, 900, 'TK-VINO', 1, 12.10, 0), (3, 900, 'TK-PAN', 1, 1.10, 0)")
+            "(1, 900, '98601', 2, 1.10, 0), (2, 900, '98602', 1, 12.10, 0), (3, 900, '98601', 1, 1.10, 0)")
         Dim f As New FrmTicketsCliente With {.Numcli = 7, .Nomcli = "ANA PÉREZ"}
         f.Show()
         Return f
@@ -42,7 +42,7 @@ Public Class FrmTicketsClienteTests
         Assert.Equal(Format(14.3, "n"), f.TextBox1.Text)
 
         Sql("insert into tickets (TckNum, TckCaj, cliente, Fecha, NumCon, Anyo) values (4, 900, 7, '2024-05-04', 4, '24')")
-        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto) values (4, 900, 'TK-PAN', 3, 1.10, 0)")
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto) values (4, 900, '98601', 3, 1.10, 0)")
         f.AbrirToolStripButton.PerformClick()
 
         Assert.Equal({1, 2, 4}, Tickets(f))
@@ -79,7 +79,7 @@ Public Class FrmTicketsClienteTests
 
         Assert.Empty(vistos)
         Assert.Equal(fecha, CDate(Sql("select FacDat from facturaslav where FacCli = 7 and FacSer = 'B' and FacNum = @p0", numfac)))
-        Assert.Equal(2L, CLng(Sql("select count(*) from productosfacturalav where PFaNum = @p0 and PFaSer = 'B' and PFaCod in ('TK-PAN', 'TK-VINO')", numfac)))
+        Assert.Equal(2L, CLng(Sql("select count(*) from productosfacturalav where PFaNum = @p0 and PFaSer = 'B' and PFaCod in ('98601', '98602')", numfac)))
         Assert.Equal(0L, CLng(Sql("select count(*) from tickets where cliente = 7")))
         Dim rep = Application.OpenForms.OfType(Of FormRep).Single()
         Dim informe = DirectCast(rep.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)

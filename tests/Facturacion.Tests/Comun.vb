@@ -51,14 +51,14 @@ Friend Module Comun
         Next
     End Sub
 
-    ''' <summary>Un pedido a proveedor; cada línea: código (con su fila de stockconsumible), concepto, unidades, coste.</summary>
+    ''' <summary>Un pedido a proveedor; cada línea: código (de un producto, que se crea si falta), concepto, unidades, coste.</summary>
     Friend Sub Pedido(ByVal serie As String, ByVal num As String, ByVal prv As Integer, ByVal fecha As Date, ByVal ParamArray lineas()() As Object)
         Dim ano As String = Comun.Ano(fecha)
         Sql("DELETE FROM facturasprov WHERE FacSer = @p0 AND FacAno = @p1 AND FacNum = @p2", serie, ano, num)
         Sql("DELETE FROM productosfacturaprov WHERE PFaSer = @p0 AND PFaAno = @p1 AND PFaNum = @p2", serie, ano, num)
         Sql("INSERT INTO facturasprov (FacSer, FacAno, FacNum, FacPrv, FacDat, FacIva, FacRet, FacEst) VALUES (@p0, @p1, @p2, @p3, @p4, 0, 0, 'PC')", serie, ano, num, prv, fecha.Date)
         For Each l As Object() In lineas
-            Sql("INSERT IGNORE INTO stockconsumible (CodMat, FamMat, FacUnd) VALUES (@p0, 'PRUEBAS', 1)", l(0))
+            Sql("INSERT INTO productos (CodPro, DesPro, FamPro) SELECT @p0, @p1, 'PRUEBAS' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM productos WHERE CodPro = @p0)", l(0), l(1))
             Sql("INSERT INTO productosfacturaprov (PFaSer, PFaAno, PFaNum, PFaRef, PFaCod, PFaCon, PFaUnd, PFaCos, PFaVen, PFaBen, PFaDto) VALUES (@p0, @p1, @p2, 'SF', @p3, @p4, @p5, @p6, 0, 0, 0)",
                 serie, ano, num, l(0), l(1), l(2), l(3))
         Next

@@ -12,8 +12,8 @@ Public Class FacturasLavPruebas
     <Fact>
     Public Sub NuevaFacturaConLineasPorCodigoYPorBarras()
         Cliente(8101, "CLIENTE FACTURA NUEVA")
-        Producto("TF81", "LAVADO CAMISA", 12.1D, 3D, 21, "8400000081011")
-        Producto("TF82", "PLANCHADO TRAJE", 24.2D, 5D, 21, "8400000081028")
+        Producto("98101", "LAVADO CAMISA", 12.1D, 3D, 21, "8400000081011")
+        Producto("98102", "PLANCHADO TRAJE", 24.2D, 5D, 21, "8400000081028")
         Dim f As New FrmFacturasLav
         f.Show()
         Dim g = f.UltraGrid1
@@ -29,7 +29,7 @@ Public Class FacturasLavPruebas
             Assert.Equal(Ano(Today), cab.Cells("FacAno").Value)
 
             Dim l1 = g.DisplayLayout.Bands(1).AddNew()
-            Escribir(g, l1, "PFaCod", "TF81")
+            Escribir(g, l1, "PFaCod", "98101")
             Assert.Equal("LAVADO CAMISA", l1.Cells("PFaCon").Value)
             Escribir(g, l1, "PFaUnd", 3)
             Assert.Equal(30.0, CDbl(l1.Cells("Importe").Value), 3)
@@ -39,7 +39,7 @@ Public Class FacturasLavPruebas
             g.ActiveRow = cab
             Dim l2 = g.DisplayLayout.Bands(1).AddNew()
             Escribir(g, l2, "PFaCod", "8400000081028")
-            Assert.Equal("TF82", l2.Cells("PFaCod").Value)
+            Assert.Equal("98102", l2.Cells("PFaCod").Value)
             Assert.Equal(24.2, CDbl(l2.Cells("total").Value), 3)
 
             f.ToolStripButton7.PerformClick()
@@ -55,9 +55,9 @@ Public Class FacturasLavPruebas
     Public Sub CargarPorNumeroPorFechaPorClienteYPorAmbos()
         Cliente(8102, "CLIENTE CONSULTAS")
         Cliente(8103, "OTRO CLIENTE CONSULTAS")
-        FacturaLav("F", 981021, 8102, Today.AddDays(-3), New Object() {"TF81", "LAVADO", 1, 10, 21})
-        FacturaLav("F", 981022, 8102, Today, New Object() {"TF81", "LAVADO", 2, 10, 21}, New Object() {"TF82", "PLANCHADO", 1, 20, 21})
-        FacturaLav("F", 981023, 8103, Today, New Object() {"TF82", "PLANCHADO", 1, 20, 21})
+        FacturaLav("F", 981021, 8102, Today.AddDays(-3), New Object() {"98101", "LAVADO", 1, 10, 21})
+        FacturaLav("F", 981022, 8102, Today, New Object() {"98101", "LAVADO", 2, 10, 21}, New Object() {"98102", "PLANCHADO", 1, 20, 21})
+        FacturaLav("F", 981023, 8103, Today, New Object() {"98102", "PLANCHADO", 1, 20, 21})
         Dim f As New FrmFacturasLav
         f.Show()
         Dim g = f.UltraGrid1
@@ -91,7 +91,7 @@ Public Class FacturasLavPruebas
     <Fact>
     Public Sub EliminarFactura()
         Cliente(8104, "CLIENTE ELIMINAR")
-        FacturaLav("F", 981041, 8104, Today, New Object() {"TF81", "LAVADO", 1, 10, 21})
+        FacturaLav("F", 981041, 8104, Today, New Object() {"98101", "LAVADO", 1, 10, 21})
         Dim f As New FrmFacturasLav
         f.Show()
         f.TxtNUmfac.Text = "981041"
@@ -107,7 +107,7 @@ Public Class FacturasLavPruebas
     <Fact>
     Public Sub ImprimirTicketYA4()
         Cliente(8105, "CLIENTE IMPRIMIR")
-        FacturaLav("F", 981051, 8105, Today, New Object() {"TF81", "LAVADO", 2, 10, 21}, New Object() {"TF82", "PLANCHADO", 1, 20, 21})
+        FacturaLav("F", 981051, 8105, Today, New Object() {"98101", "LAVADO", 2, 10, 21}, New Object() {"98102", "PLANCHADO", 1, 20, 21})
         Dim f As New FrmFacturasLav
         f.Show()
         f.TxtNUmfac.Text = "981051"

@@ -26,8 +26,8 @@ Public Class FacturasProvPruebas
     <Fact>
     Public Sub ListarDesdeFechaYBuscarPorNumero()
         Proveedor(8301, "PROVEEDOR LISTA")
-        Pedido("F", "983011", 8301, Today.AddDays(-10), New Object() {"TF81", "DETERGENTE", 2, 3})
-        Pedido("F", "983012", 8301, Today, New Object() {"TF81", "DETERGENTE", 4, 3}, New Object() {"TF82", "SUAVIZANTE", 1, 5})
+        Pedido("F", "983011", 8301, Today.AddDays(-10), New Object() {"98101", "DETERGENTE", 2, 3})
+        Pedido("F", "983012", 8301, Today, New Object() {"98101", "DETERGENTE", 4, 3}, New Object() {"98102", "SUAVIZANTE", 1, 5})
         Dim f = Abrir()
         Using d As New Dialogos()
             f.UltraCalendarCombo1.Value = Today.AddDays(-1)
@@ -45,7 +45,7 @@ Public Class FacturasProvPruebas
     <Fact>
     Public Sub NuevoPedidoConLineasYGuardar()
         Proveedor(8302, "PROVEEDOR NUEVO")
-        Producto("TF81", "LAVADO CAMISA", 12.1D, 3D, 21, "8400000081011")
+        Producto("98101", "LAVADO CAMISA", 12.1D, 3D, 21, "8400000081011")
         Dim f = Abrir()
         Dim g = f.UltraGrid1
         Using d As New Dialogos()
@@ -55,7 +55,7 @@ Public Class FacturasProvPruebas
             Dim num As String = cab.Cells("FacNum").Value.ToString
             Assert.NotEqual("", num)
             Dim l = g.DisplayLayout.Bands(1).AddNew()
-            Escribir(g, l, "PFaCod", "TF81")
+            Escribir(g, l, "PFaCod", "98101")
             Assert.Equal("LAVADO CAMISA", l.Cells("PFaCon").Value)
             Assert.Equal(3.0, CDbl(l.Cells("PFaCos").Value), 3)
             Escribir(g, l, "PFaUnd", 5)
@@ -71,7 +71,7 @@ Public Class FacturasProvPruebas
     Public Sub EliminarPedidoSoloSinDetalle()
         Proveedor(8303, "PROVEEDOR ELIMINAR")
         Pedido("F", "983031", 8303, Today)
-        Pedido("F", "983032", 8303, Today, New Object() {"TF81", "DETERGENTE", 1, 3})
+        Pedido("F", "983032", 8303, Today, New Object() {"98101", "DETERGENTE", 1, 3})
         Dim f = Abrir()
         Buscar(f, "983032")
         Using d As New Dialogos()
@@ -92,7 +92,7 @@ Public Class FacturasProvPruebas
     <Fact>
     Public Sub ImprimirPedido()
         Proveedor(8304, "PROVEEDOR IMPRIMIR")
-        Pedido("F", "983041", 8304, Today, New Object() {"TF81", "DETERGENTE", 2, 3}, New Object() {"TF82", "SUAVIZANTE", 1, 5})
+        Pedido("F", "983041", 8304, Today, New Object() {"98101", "DETERGENTE", 2, 3}, New Object() {"98102", "SUAVIZANTE", 1, 5})
         Dim f = Abrir()
         Buscar(f, "983041")
         Using d As New Dialogos()

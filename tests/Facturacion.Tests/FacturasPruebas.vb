@@ -20,8 +20,8 @@ Public Class FacturasPruebas
     <Fact>
     Public Sub ListarYBuscarPorNumero()
         Cliente(8201, "CLIENTE FACTURAS")
-        FacturaVenta("F", 982011, 8201, Today, New Object() {"TF81", "LAVADO", 1, 10, 21})
-        FacturaVenta("F", 982012, 8201, Today, New Object() {"TF82", "PLANCHADO", 2, 20, 21})
+        FacturaVenta("F", 982011, 8201, Today, New Object() {"98101", "LAVADO", 1, 10, 21})
+        FacturaVenta("F", 982012, 8201, Today, New Object() {"98102", "PLANCHADO", 2, 20, 21})
         Dim f = Abrir()
         Using d As New Dialogos()
             f.ToolStripButton8.PerformClick()
@@ -39,7 +39,7 @@ Public Class FacturasPruebas
     <Fact>
     Public Sub EditarLineaCalculaImporteEIvaYGuardar()
         Cliente(8202, "CLIENTE LINEAS")
-        FacturaVenta("F", 982021, 8202, Today, New Object() {"TF81", "LAVADO", 1, 10, 21})
+        FacturaVenta("F", 982021, 8202, Today, New Object() {"98101", "LAVADO", 1, 10, 21})
         Dim f = Abrir()
         Dim g = f.UltraGrid1
         Using d As New Dialogos()
@@ -59,7 +59,7 @@ Public Class FacturasPruebas
     <Fact>
     Public Sub ImprimirFacturaYNota()
         Cliente(8203, "CLIENTE NOTA")
-        FacturaVenta("F", 982031, 8203, Today, New Object() {"TF81", "LAVADO", 3, 10, 21})
+        FacturaVenta("F", 982031, 8203, Today, New Object() {"98101", "LAVADO", 3, 10, 21})
         Dim f = Abrir()
         Using d As New Dialogos()
             f.ToolStripButton8.PerformClick()
@@ -88,7 +88,7 @@ Public Class FacturasPruebas
         Sql("DELETE FROM facturas WHERE FacSer = 'C'")
         Sql("DELETE FROM productosfactura WHERE PFaSer = 'C'")
         Sql("DELETE FROM facturaslav WHERE FacSer = 'C'")
-        FacturaVenta("C", 982041, 8204, fecha, New Object() {"TF81", "LAVADO", 2, 10, 21}, New Object() {"TF82", "PLANCHADO", 1, 20, 21})
+        FacturaVenta("C", 982041, 8204, fecha, New Object() {"98101", "LAVADO", 2, 10, 21}, New Object() {"98102", "PLANCHADO", 1, 20, 21})
         Dim f = Abrir()
         f.ToolStripButton8.PerformClick()
         f.UltraGrid1.ActiveRow = Fila(f.UltraGrid1, 982041)

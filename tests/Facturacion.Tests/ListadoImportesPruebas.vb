@@ -13,9 +13,9 @@ Public Class ListadoImportesPruebas
     <Fact>
     Public Sub ListadoEntreDosFechas()
         Cliente(8106, "CLIENTE LISTADO")
-        FacturaLav("F", 981061, 8106, New Date(2019, 6, 10), New Object() {"TF81", "LAVADO", 2, 10, 21})
-        FacturaLav("F", 981062, 8106, New Date(2019, 6, 20), New Object() {"TF82", "PLANCHADO", 1, 20, 10})
-        FacturaLav("F", 981063, 8106, New Date(2019, 6, 21), New Object() {"TF82", "PLANCHADO", 1, 20, 10})
+        FacturaLav("F", 981061, 8106, New Date(2019, 6, 10), New Object() {"98101", "LAVADO", 2, 10, 21})
+        FacturaLav("F", 981062, 8106, New Date(2019, 6, 20), New Object() {"98102", "PLANCHADO", 1, 20, 10})
+        FacturaLav("F", 981063, 8106, New Date(2019, 6, 21), New Object() {"98102", "PLANCHADO", 1, 20, 10})
         Dim f As New FrmFacturasLav
         f.Show()
         f.ListadoDeFacturasToolStripMenuItem.PerformClick()

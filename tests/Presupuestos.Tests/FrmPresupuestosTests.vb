@@ -8,14 +8,14 @@ Public Class FrmPresupuestosTests
     Private Function Abrir() As FrmPresupuestos
         Sql("delete from cliente where CliNum = 5")
         Sql("insert into cliente (CliNum, CliNom, CliLoc) values (5, 'FERRETERÍA SORIA', 'SORIA')")
-        Sql("delete from productos where CodPro in ('PR-TORNILLO', 'PR-TUERCA')")
+        Sql("delete from productos where CodPro in ('98501', '98502')")
         Sql("insert into productos (CodPro, DesPro, PreCom, PrePro, IvaPro, BarPro) values " &
-            "('PR-TORNILLO', 'TORNILLO', 0.50, 1.21, 21, '8410000000011'), ('PR-TUERCA', 'TUERCA', 0.10, 0.242, 21, '8410000000028')")
+            "('98501', 'TORNILLO', 0.50, 1.21, 21, '8410000000011'), ('98502', 'TUERCA', 0.10, 0.242, 21, '8410000000028')")
         Sql("delete from presupuestos")
         Sql("delete from detallepresupuesto")
         Sql("insert into presupuestos (NumPre, DatPre, CliPre, IvaPre) values (1, '2024-05-02', 5, 21), (2, '2024-05-03', 5, 21)")
         Sql("insert into detallepresupuesto (PPrNum, PPrCod, PPrCon, PPrUnd, PPrVen, PPrBen) values " &
-            "(1, 'PR-TORNILLO', 'TORNILLO', 2, 1, 21), (1, 'PR-TUERCA', 'TUERCA', 4, 0.2, 21), (2, 'PR-TUERCA', 'TUERCA', 10, 0.2, 21)")
+            "(1, '98501', 'TORNILLO', 2, 1, 21), (1, '98502', 'TUERCA', 4, 0.2, 21), (2, '98502', 'TUERCA', 10, 0.2, 21)")
         Dim f As New FrmPresupuestos
         f.Show()
         Return f
@@ -62,13 +62,13 @@ Public Class FrmPresupuestosTests
         nuevo.Cells("CliPre").Value = 5
 
         Dim vistos = ConDialogos(Sub()
-                                     Dim tornillo = NuevaLinea(f, "PR-TORNILLO")
+                                     Dim tornillo = NuevaLinea(f, "98501")
                                      Assert.Equal("TORNILLO", tornillo.Cells("PPrCon").Value)
                                      Assert.Equal(1.0, CDbl(tornillo.Cells("Base").Value), 6)
                                      Assert.Equal(1.21, CDbl(tornillo.Cells("Total").Value), 6)
                                      f.UltraGrid1.ActiveRow = nuevo
                                      Dim tuerca = NuevaLinea(f, "8410000000028")
-                                     Assert.Equal("PR-TUERCA", tuerca.Cells("PPrCod").Value)
+                                     Assert.Equal("98502", tuerca.Cells("PPrCod").Value)
                                      Assert.Equal(0.2, CDbl(tuerca.Cells("PPrVen").Value), 6)
                                      Assert.Equal(0.042, CDbl(tuerca.Cells("Iva").Value), 6)
                                  End Sub)
@@ -118,7 +118,7 @@ Public Class FrmPresupuestosTests
         Assert.Equal(1, vistos.Count)
         Assert.Contains("El producto no existe", vistos(0))
 
-        Dim tornillo = Fila(f, 1).ChildBands(0).Rows.Single(Function(r) CStr(r.Cells("PPrCod").Value) = "PR-TORNILLO")
+        Dim tornillo = Fila(f, 1).ChildBands(0).Rows.Single(Function(r) CStr(r.Cells("PPrCod").Value) = "98501")
         f.UltraGrid1.ActiveCell = tornillo.Cells("PPrUnd")
         f.UltraGrid1.PerformAction(UltraGridAction.EnterEditMode)
         tornillo.Cells("PPrUnd").Value = 3

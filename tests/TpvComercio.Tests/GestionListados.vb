@@ -11,15 +11,15 @@ Public Class GestionListadosTests
         Limpiar()
         Sql("insert into cajas (CajNum, CajDat, CajCer) values (@p0, @p1, 0)", Caja, Dia)
         Sql("insert into tickets (TckNum, TckCaj, TckPag, Fecha) values (1, @p0, 'EFECTIVO', @p1)", Caja, Dia)
-        Sql("insert into productos (CodPro, DesPro, PreCom, PrePro) values ('VC9301', 'LISTADO', 1, 2.5)")
-        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes) values (1, @p0, 'VC9301', 3, 2.5, 0, 'LISTADO')", Caja)
+        Sql("insert into productos (CodPro, DesPro, PreCom, PrePro) values ('99301', 'LISTADO', 1, 2.5)")
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes) values (1, @p0, '99301', 3, 2.5, 0, 'LISTADO')", Caja)
     End Sub
 
     Private Sub Limpiar()
         Sql("delete from productosticket where PtkCaj = @p0", Caja)
         Sql("delete from tickets where TckCaj = @p0", Caja)
         Sql("delete from cajas where CajNum = @p0", Caja)
-        Sql("delete from productos where CodPro = 'VC9301'")
+        Sql("delete from productos where CodPro = '99301'")
     End Sub
 
     <Fact>

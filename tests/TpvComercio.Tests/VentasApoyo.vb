@@ -6,8 +6,8 @@
 Friend Module VentasApoyo
     ''' <summary>
     ''' No till today (nor change, tickets or lines of a till no longer there); drinks families
-    ''' F01..F09 (hoja 1..9, two pages); family F01 holds 27 products P01..P27 (three pages of 13)
-    ''' at 1.50, stock 100, barcode 84000000000 and the number (P02: 8400000000002); salon tables
+    ''' F01..F09 (hoja 1..9, two pages); family F01 holds 27 products 101..127 (three pages of 13)
+    ''' at 1.50, stock 100, barcode 84000000000 and the number (102: 8400000000002); salon tables
     ''' M1..M15 and bar seats B1..B15, all free.
     ''' </summary>
     Public Sub DatosVenta()
@@ -28,7 +28,7 @@ Friend Module VentasApoyo
         Next
         For i As Integer = 1 To 27
             Sql("INSERT INTO productos (CodPro, DesPro, PrePro, StoPro, FamPro, IvaPro, ImgPro, BarPro, OrdPro) VALUES (@p0, @p1, 1.5, 100, 'F01', 10, '', @p2, @p3)",
-                "P" & i.ToString("00"), "PRODUCTO " & i, "84000000000" & i.ToString("00"), i)
+                CStr(100 + i), "PRODUCTO " & i, "84000000000" & i.ToString("00"), i)
         Next
         For i As Integer = 1 To 15
             Sql("INSERT INTO salon (Id, CodMes, DesMes, ImgMes, TckMes, hoja) VALUES (@p0, @p1, @p2, '', 0, 1)", i, "M" & i, "Mesa " & i)

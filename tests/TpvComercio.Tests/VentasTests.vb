@@ -71,7 +71,7 @@ Public Class VentasTests
         Abrir()
         Try
             v.BtnProd1.PerformClick()
-            Assert.Equal("P01", Codigos())
+            Assert.Equal("101", Codigos())
             Assert.Equal("PRODUCTO 1", v.UltraGrid1.Rows(0).Cells("PtkDes").Value)
             Assert.Equal("1,50", v.TxtTotal.Text)
             Assert.Empty(Mensajes)
@@ -87,9 +87,9 @@ Public Class VentasTests
     Public Sub CodigoOCodigoDeBarrasTecleadoEnLaRejilla()
         Abrir()
         Try
-            Teclear("P03")
+            Teclear("103")
             Teclear("8400000000004")
-            Assert.Equal("P03,P04", Codigos())
+            Assert.Equal("103,104", Codigos())
             Assert.Equal("PRODUCTO 4", v.UltraGrid1.Rows(1).Cells("PtkDes").Value)
             Assert.Equal("3,00", v.TxtTotal.Text)
             Assert.Empty(Mensajes)
@@ -134,7 +134,7 @@ Public Class VentasTests
             v.BtnProd2.PerformClick()
             v.UltraGrid1.ActiveRow = v.UltraGrid1.Rows(0)
             v.Button11.PerformClick()
-            Assert.Equal("P02", Codigos())
+            Assert.Equal("102", Codigos())
             Assert.Equal("1,50", v.TxtTotal.Text)
             Assert.Empty(Mensajes)
         Finally
@@ -186,19 +186,19 @@ Public Class VentasTests
         Abrir()
         Try
             AlAbrir(Of Ayuda.F4)(Sub(f)
-                                     f.Codpro = "P05"
+                                     f.Codpro = "105"
                                      f.Close()
                                  End Sub)
             v.Button10.PerformClick()
-            Assert.Equal("P05", Codigos())
+            Assert.Equal("105", Codigos())
             Assert.Equal("1,50", v.TxtTotal.Text)
             AlAbrir(Of Ayuda.F4)(Sub(f)
-                                     f.Codpro = "P06"
+                                     f.Codpro = "106"
                                      f.DesPro = "PRODUCTO 6"
                                      f.Close()
                                  End Sub)
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.UltraGrid1, {New KeyEventArgs(Keys.F4)})
-            Assert.Equal("P06", v.UltraGrid1.ActiveRow.Cells("PtkPro").Value)
+            Assert.Equal("106", v.UltraGrid1.ActiveRow.Cells("PtkPro").Value)
             Assert.Equal("PRODUCTO 6", v.UltraGrid1.ActiveRow.Cells("PtkDes").Value)
             Assert.Empty(Mensajes)
         Finally
@@ -227,7 +227,7 @@ Public Class VentasTests
             v.BtnCobrar.PerformClick()
             Assert.Equal("TARJETA", CStr(Sql("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja)), ignoreCase:=True)
             Assert.Equal(2, LineasGuardadas(ticket))
-            Assert.Equal(99D, Stock("P01"))
+            Assert.Equal(99D, Stock("101"))
             Assert.Equal("", Codigos())
             Assert.NotEqual(ticket.ToString, v.TxtNumTicket.Text)
             Assert.Equal(cajon + 1, Esperar(AddressOf Aperturas, cajon))
@@ -247,7 +247,7 @@ Public Class VentasTests
             v.BtnNuevo.PerformClick()
             Assert.Equal(1, LineasGuardadas(ticket))
             Assert.Equal("EFECTIVO", Sql("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja))
-            Assert.Equal(99D, Stock("P01"))
+            Assert.Equal(99D, Stock("101"))
             Assert.Equal("", Codigos())
             Assert.Equal("0,00", v.TxtTotal.Text)
             Assert.NotEqual(ticket.ToString, v.TxtNumTicket.Text)
@@ -274,7 +274,7 @@ Public Class VentasTests
             Assert.Equal("FACTURA", Sql("SELECT TckPag FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1", ticket, Caja))
             Assert.Equal(1, CInt(Sql("SELECT count(*) FROM facturaslav WHERE FacCli = 9002")))
             Assert.Equal(1, LineasGuardadas(ticket))
-            Assert.Equal(99D, Stock("P01"))
+            Assert.Equal(99D, Stock("101"))
             Assert.Equal("", Codigos())
             Assert.Empty(Mensajes)
         Finally
@@ -296,7 +296,7 @@ Public Class VentasTests
             AlAbrir(Of FrmSuspensos)(Sub(f) f.BtnAceptar.PerformClick())
             v.Button20.PerformClick()
             Assert.Equal(ticket.ToString, v.TxtNumTicket.Text)
-            Assert.Equal("P01,P02", Codigos())
+            Assert.Equal("101,102", Codigos())
             Assert.Equal("3,00", v.TxtTotal.Text)
             Assert.Empty(Mensajes)
         Finally
