@@ -1,6 +1,7 @@
 -- Database tpvman: the tables and columns that the SQL of ClassDatos (TableAdapters and Service)
 -- uses, and the rows the program needs to start. Safe to load again on an existing database:
--- tables are created only when missing and the seed rows are inserted only when their key is free.
+-- tables are created only when missing and the seed rows are inserted only when their key is free;
+-- a database made by an earlier version of this file gets the changes at the end.
 -- Load with: mysql -uroot < tpvman.sql (the server runs with lower_case_table_names=1).
 
 CREATE DATABASE IF NOT EXISTS tpvman CHARACTER SET utf8mb4;
@@ -107,9 +108,9 @@ CREATE TABLE IF NOT EXISTS familias (
 
 CREATE TABLE IF NOT EXISTS productos (
   Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  CodPro VARCHAR(50) NULL,
+  CodPro INT NULL,
   DesPro VARCHAR(100) NULL,
-  PreCom DECIMAL(12,4) NULL,
+  PreCom DECIMAL(12,4) NULL DEFAULT 0,
   PrePro DECIMAL(12,4) NULL,
   BenPro DECIMAL(12,4) NULL,
   StoPro DECIMAL(12,4) NULL,
@@ -320,7 +321,8 @@ CREATE TABLE IF NOT EXISTS presupuestos (
   ComPre VARCHAR(500) NULL,
   CliPre INT NULL,
   EstPre VARCHAR(1) NULL,
-  IvaPre INT NULL
+  IvaPre INT NULL,
+  KEY NumPre (NumPre)
 );
 
 CREATE TABLE IF NOT EXISTS detallepresupuesto (
@@ -333,7 +335,8 @@ CREATE TABLE IF NOT EXISTS detallepresupuesto (
   PPrBen DOUBLE NULL,
   PPrVen DOUBLE NULL,
   PPrDto DOUBLE NULL DEFAULT 0,
-  PPrCon TEXT NULL
+  PPrCon TEXT NULL,
+  CONSTRAINT det_pre_fk FOREIGN KEY (PPrNum) REFERENCES presupuestos (NumPre) ON DELETE CASCADE ON UPDATE CASCADE
 );
 
 -- Rows the program needs to start
@@ -356,6 +359,14 @@ INSERT IGNORE INTO estadosfactura (Id, CodEst, DesEst) VALUES
 -- Series F takes invoices with tax, series B those without.
 INSERT IGNORE INTO seriesfactura (Id, CodSer, DesSer) VALUES
   (1, 'F', 'FACTURAS CON IVA'), (2, 'B', 'FACTURAS SIN IVA');
+
+-- Changes to a database made by an earlier version of this file. Lines of quotes deleted
+-- before the foreign key existed belong to no quote; they go before the key is added.
+ALTER TABLE productos MODIFY CodPro INT NULL, MODIFY PreCom DECIMAL(12,4) NULL DEFAULT 0;
+ALTER TABLE presupuestos ADD KEY IF NOT EXISTS NumPre (NumPre);
+DELETE FROM detallepresupuesto WHERE NOT EXISTS (SELECT 1 FROM presupuestos WHERE NumPre = PPrNum);
+ALTER TABLE detallepresupuesto ADD CONSTRAINT det_pre_fk FOREIGN KEY IF NOT EXISTS (PPrNum)
+  REFERENCES presupuestos (NumPre) ON DELETE CASCADE ON UPDATE CASCADE;
 
 -- Some adapters name the database tpvnino; its tables are the tpvman ones.
 CREATE DATABASE IF NOT EXISTS tpvnino CHARACTER SET utf8mb4;

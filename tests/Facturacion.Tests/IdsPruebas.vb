@@ -42,6 +42,7 @@ Public Class IdsPruebas
         Cliente(8402, "CLIENTE IDS JUNTAS")
         ' Sin facturas, los Id que el DataSet da a las nuevas (0, 1) son los que la base dará (1, 2).
         Sql("TRUNCATE TABLE facturaslav")
+        Sql("TRUNCATE TABLE productosfacturalav")
         Dim f As New FrmFacturasLav
         f.Show()
         Dim g = f.UltraGrid1
