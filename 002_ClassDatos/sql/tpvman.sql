@@ -1,6 +1,7 @@
 -- Database tpvman: the tables and columns that the SQL of ClassDatos (TableAdapters and Service)
 -- uses, and the rows the program needs to start. Safe to load again on an existing database:
--- tables are created only when missing and the seed rows are inserted only when their key is free.
+-- tables are created only when missing and the seed rows are inserted only when their key is free;
+-- a database made by an earlier version of this file gets the changes at the end.
 -- Load with: mysql -uroot < tpvman.sql (the server runs with lower_case_table_names=1).
 
 CREATE DATABASE IF NOT EXISTS tpvman CHARACTER SET utf8mb4;
@@ -107,9 +108,9 @@ CREATE TABLE IF NOT EXISTS familias (
 
 CREATE TABLE IF NOT EXISTS productos (
   Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  CodPro VARCHAR(50) NULL,
+  CodPro INT NULL,
   DesPro VARCHAR(100) NULL,
-  PreCom DECIMAL(12,4) NULL,
+  PreCom DECIMAL(12,4) NULL DEFAULT 0,
   PrePro DECIMAL(12,4) NULL,
   BenPro DECIMAL(12,4) NULL,
   StoPro DECIMAL(12,4) NULL,
@@ -131,11 +132,9 @@ CREATE TABLE IF NOT EXISTS referencias (
   DesRef VARCHAR(15) NULL
 );
 
-CREATE TABLE IF NOT EXISTS stockconsumible (
-  CodMat VARCHAR(50) NOT NULL PRIMARY KEY,
-  FamMat VARCHAR(50) NULL,
-  FacUnd DOUBLE NULL
-);
+-- What purchase and invoice lines join on PFaCod = CodMat: each product, one unit a line.
+DROP TABLE IF EXISTS stockconsumible;
+CREATE OR REPLACE VIEW stockconsumible AS SELECT CodPro AS CodMat, FamPro AS FamMat, 1 AS FacUnd FROM productos;
 
 -- Customers, suppliers, company and settings
 
@@ -322,7 +321,8 @@ CREATE TABLE IF NOT EXISTS presupuestos (
   ComPre VARCHAR(500) NULL,
   CliPre INT NULL,
   EstPre VARCHAR(1) NULL,
-  IvaPre INT NULL
+  IvaPre INT NULL,
+  KEY NumPre (NumPre)
 );
 
 CREATE TABLE IF NOT EXISTS detallepresupuesto (
@@ -335,7 +335,8 @@ CREATE TABLE IF NOT EXISTS detallepresupuesto (
   PPrBen DOUBLE NULL,
   PPrVen DOUBLE NULL,
   PPrDto DOUBLE NULL DEFAULT 0,
-  PPrCon TEXT NULL
+  PPrCon TEXT NULL,
+  CONSTRAINT det_pre_fk FOREIGN KEY (PPrNum) REFERENCES presupuestos (NumPre) ON DELETE CASCADE ON UPDATE CASCADE
 );
 
 -- Rows the program needs to start
@@ -376,6 +377,14 @@ INSERT IGNORE INTO habitaciones (Id, CodMes, DesMes, TckMes) VALUES
   (16, 'B16', 'BARRA 16', 0), (17, 'B17', 'BARRA 17', 0), (18, 'B18', 'BARRA 18', 0), (19, 'B19', 'BARRA 19', 0), (20, 'B20', 'BARRA 20', 0),
   (21, 'B21', 'BARRA 21', 0), (22, 'B22', 'BARRA 22', 0), (23, 'B23', 'BARRA 23', 0), (24, 'B24', 'BARRA 24', 0), (25, 'B25', 'BARRA 25', 0),
   (26, 'B26', 'BARRA 26', 0), (27, 'B27', 'BARRA 27', 0), (28, 'B28', 'BARRA 28', 0), (29, 'B29', 'BARRA 29', 0), (30, 'B30', 'BARRA 30', 0);
+
+-- Changes to a database made by an earlier version of this file. Lines of quotes deleted
+-- before the foreign key existed belong to no quote; they go before the key is added.
+ALTER TABLE productos MODIFY CodPro INT NULL, MODIFY PreCom DECIMAL(12,4) NULL DEFAULT 0;
+ALTER TABLE presupuestos ADD KEY IF NOT EXISTS NumPre (NumPre);
+DELETE FROM detallepresupuesto WHERE NOT EXISTS (SELECT 1 FROM presupuestos WHERE NumPre = PPrNum);
+ALTER TABLE detallepresupuesto ADD CONSTRAINT det_pre_fk FOREIGN KEY IF NOT EXISTS (PPrNum)
+  REFERENCES presupuestos (NumPre) ON DELETE CASCADE ON UPDATE CASCADE;
 
 -- Some adapters name the database tpvnino; its tables are the tpvman ones.
 CREATE DATABASE IF NOT EXISTS tpvnino CHARACTER SET utf8mb4;
