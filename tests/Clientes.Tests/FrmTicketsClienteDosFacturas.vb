@@ -8,14 +8,14 @@ Public Class FrmTicketsClienteDosFacturasTests
     Public Sub DosFacturasSeguidasLlevanDosNumeros()
         Sql("delete from cliente where CliNum = 17")
         Sql("insert into cliente (CliNum, CliNom) values (17, 'LUIS GIL')")
-        Sql("delete from productos where CodPro = 'TK-SAL'")
-        Sql("insert into productos (CodPro, DesPro, PrePro, IvaPro) values ('TK-SAL', 'SAL', 1.21, 21)")
+        Sql("delete from productos where CodPro = 98611")
+        Sql("insert into productos (CodPro, DesPro, PrePro, IvaPro) values (98611, 'SAL', 1.21, 21)")
         Sql("delete from productosfacturalav where PFaNum in (select FacNum from facturaslav where FacCli = 17)")
         Sql("delete from facturaslav where FacCli = 17")
         Sql("delete from tickets where cliente = 17 or TckCaj = 901")
         Sql("delete from productosticket where PtkCaj = 901")
         Sql("insert into tickets (TckNum, TckCaj, cliente, Fecha, NumCon, Anyo) values (1, 901, 17, '2024-05-02', 1, '24'), (2, 901, 17, '2024-05-03', 2, '24')")
-        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto) values (1, 901, 'TK-SAL', 1, 1.21, 0), (2, 901, 'TK-SAL', 2, 1.21, 0)")
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto) values (1, 901, 98611, 1, 1.21, 0), (2, 901, 98611, 2, 1.21, 0)")
         Dim f As New FrmTicketsCliente With {.Numcli = 17, .Nomcli = "LUIS GIL"}
         f.Show()
         For Each tck In {1, 2}

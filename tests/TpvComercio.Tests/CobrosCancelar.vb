@@ -37,7 +37,7 @@ Public Class CobrosCancelarTests
             Assert.Equal("Falta asignar el cliente", Mensajes(1))
             Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM productosticket WHERE PtkNum = @p0 AND PtkCaj = @p1", ticket, CInt(v.TxtNumCaja.Text))))
             Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM tickets WHERE TckNum = @p0 AND TckCaj = @p1 AND TckPag = 'FACTURA'", ticket, CInt(v.TxtNumCaja.Text))))
-            Assert.Equal(100D, CDec(Sql("SELECT StoPro FROM productos WHERE CodPro = 'P01'")))
+            Assert.Equal(100D, CDec(Sql("SELECT StoPro FROM productos WHERE CodPro = 101")))
             Assert.Equal(facturas, CLng(Sql("SELECT count(*) FROM facturaslav")))
             Assert.Equal(ticket.ToString, v.TxtNumTicket.Text)
         Finally

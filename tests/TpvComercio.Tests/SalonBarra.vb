@@ -64,10 +64,10 @@ Public Class SalonBarraTests
             v.BtnProd1.PerformClick()
             v.Button1.PerformClick()
             v.Button7.PerformClick()
-            Assert.Equal("P01", Lineas(v))
+            Assert.Equal("101", Lineas(v))
             v.Button13.PerformClick()
             v.Button15.PerformClick()
-            Assert.Equal("P01", Lineas(v))
+            Assert.Equal("101", Lineas(v))
             Assert.Equal("FAMILIA 1", v.LB0.Text)
             Assert.Empty(Mensajes)
         Finally
