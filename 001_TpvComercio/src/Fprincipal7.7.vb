@@ -469,13 +469,13 @@ Partial Public Class Fprincipal7
 
     Private Sub UltraGrid1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UltraGrid1.KeyDown
         Try
-            Dim cfrm As Ayuda.F4
-            cfrm = New Ayuda.F4
             Select Case e.KeyCode
                 Case Keys.F4
-                    cfrm.ShowDialog()
-                    UltraGrid1.ActiveRow.Cells("PtkPro").Value = cfrm.Codpro
-                    UltraGrid1.ActiveRow.Cells("PtkDes").Value = cfrm.DesPro
+                    Using cfrm As New Ayuda.F4
+                        cfrm.ShowDialog()
+                        UltraGrid1.ActiveRow.Cells("PtkPro").Value = cfrm.Codpro
+                        UltraGrid1.ActiveRow.Cells("PtkDes").Value = cfrm.DesPro
+                    End Using
             End Select
 
 

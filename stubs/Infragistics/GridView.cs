@@ -189,10 +189,12 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         // Puts the current cell where the grid's active cell is, and starts typing there when the
-        // grid is in edit mode.
+        // grid is in edit mode. Not while Mono ends an edit (the editor is still there): taking the
+        // editor away hands the focus back to this grid, and an edit begun then would lose its editor
+        // and leave the cell in edit mode for good.
         internal void ShowActive(bool focus)
         {
-            if (rows == null || dgv.IsCurrentCellInEditMode) return;
+            if (rows == null || dgv.IsCurrentCellInEditMode || dgv.EditingControl != null) return;
             syncing++;
             try
             {
@@ -223,6 +225,14 @@ namespace Infragistics.Win.UltraWinGrid
             try { dgv.EndEdit(); }
             catch (InvalidOperationException) { }
             if (focused && !dgv.ContainsFocus && grid.ContainsFocus) dgv.Focus();
+        }
+
+        // Enter on the fixed add-row: the row typed there is added, and the add-row takes the next one.
+        private void EnterKey()
+        {
+            UltraGridCell added = editing != null && editing.Row.IsTemplateAddRow && Band.AllowAddNewResolved == AllowAddNew.FixedAddRowOnTop ? editing : null;
+            EndEdit();
+            if (added != null && grid.ActiveRowInternal != added.Row) grid.EditAddRow(added);
         }
 
         internal void CommitEdit()
@@ -405,7 +415,13 @@ namespace Infragistics.Win.UltraWinGrid
             e.Control.KeyDown += OnEditingKeyDown;
         }
 
-        public void Dispose() { dgv.Dispose(); }
+        // Disposing the DataGridView clears its selection and may paint it; the rows shown stop being
+        // read first, as a new binding may have given their band another relation.
+        public void Dispose()
+        {
+            rows = null;
+            dgv.Dispose();
+        }
 
         // The DataGridView of a band. Taking the focus makes its first cell current; that is not
         // a choice of the user, so it does not change the grid's active row.
@@ -431,7 +447,7 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 if (keyData == Keys.Enter && IsCurrentCellInEditMode)
                 {
-                    view.EndEdit();
+                    view.EnterKey();
                     return true;
                 }
                 bool focused = ContainsFocus;
@@ -444,7 +460,7 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 if (e.KeyData == Keys.Enter && IsCurrentCellInEditMode)
                 {
-                    view.EndEdit();
+                    view.EnterKey();
                     return true;
                 }
                 bool focused = ContainsFocus;

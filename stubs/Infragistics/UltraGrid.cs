@@ -367,6 +367,14 @@ namespace Infragistics.Win.UltraWinGrid
 
         internal void EndEditFromView() { ExitEdit(); }
 
+        // The edit a handler of AfterExitEditMode began on the row just added ends without events.
+        internal void EditAddRow(UltraGridCell cell)
+        {
+            editCell = null;
+            SetActive(cell.Row, cell);
+            EnterEdit();
+        }
+
         internal void ActivateFromView(UltraGridCell cell)
         {
             if (cell != activeCell) SetActive(cell.Row, cell);
