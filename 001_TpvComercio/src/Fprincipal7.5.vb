@@ -268,6 +268,7 @@ Partial Public Class Fprincipal7
                 IniFila()
             End If
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub ProcCobrarFactura2(ByVal NUMCLI As Integer)
@@ -293,6 +294,7 @@ Partial Public Class Fprincipal7
                 IniFila()
             End If
         End If
+        frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -327,6 +329,7 @@ Partial Public Class Fprincipal7
             actstock(CStr(NumCajaActual), TxtNumTicket.Text)
             finAccionesCobro()
         End If
+        frm.Dispose()
     End Sub
 
     ''' <summary>

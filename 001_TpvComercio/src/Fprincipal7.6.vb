@@ -267,6 +267,7 @@ Partial Public Class Fprincipal7
                     IniFila()
                     CalculoTotalTicket()
                 End If
+                ptv.Dispose()
                 btnActivateCellwithCode_Click()
             End If
         Catch ex As Exception

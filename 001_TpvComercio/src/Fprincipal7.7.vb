@@ -282,6 +282,7 @@ Partial Public Class Fprincipal7
                 IniFila()
 
             End If
+            cfrm.Dispose()
 
             Exit Sub
 
