@@ -38,7 +38,7 @@ CREATE TABLE IF NOT EXISTS tickets (
   Iva INT NULL DEFAULT 0,
   SwtEst INT NULL DEFAULT 0,
   Fecha2 DATE NULL,
-  mesa VARCHAR(50) NULL,
+  mesa VARCHAR(50) NULL DEFAULT '0',
   comensales VARCHAR(50) NULL
 );
 
@@ -381,6 +381,7 @@ INSERT IGNORE INTO habitaciones (Id, CodMes, DesMes, TckMes) VALUES
 -- Changes to a database made by an earlier version of this file. Lines of quotes deleted
 -- before the foreign key existed belong to no quote; they go before the key is added.
 ALTER TABLE productos MODIFY CodPro INT NULL, MODIFY PreCom DECIMAL(12,4) NULL DEFAULT 0;
+ALTER TABLE tickets MODIFY mesa VARCHAR(50) NULL DEFAULT '0';
 ALTER TABLE presupuestos ADD KEY IF NOT EXISTS NumPre (NumPre);
 DELETE FROM detallepresupuesto WHERE NOT EXISTS (SELECT 1 FROM presupuestos WHERE NumPre = PPrNum);
 ALTER TABLE detallepresupuesto ADD CONSTRAINT det_pre_fk FOREIGN KEY IF NOT EXISTS (PPrNum)

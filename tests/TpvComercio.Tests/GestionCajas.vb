@@ -74,6 +74,27 @@ Public Class GestionCajasTests
         Assert.True(SeImprime(antes))
     End Sub
 
+    ''' <summary>Un ticket nuevo de la venta (sin mesa) se reimprime con sus líneas y sin mesa ni barra.</summary>
+    <Fact>
+    Public Sub TicketDeMostradorSeReimprimeSinMesa()
+        Dim num As Integer = New ClassDatos.Service().GetMaxNumTicket(Caja)
+        Sql("update tickets set Fecha = @p1 where TckCaj = @p0 and TckNum = @p2", Caja, Dia.AddHours(12), num)
+        Sql("insert into productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes, PtkIva) values (@p1, @p0, '99401', 4, 10, 0, 'MENU', 10)", Caja, num)
+        Dim antes As Integer = Impresos()
+        Using f As FrmControlTickets = Abrir()
+            f.UltraGrid1.ActiveRow = FilaDe(f.UltraGrid1, "TckNum", num)
+            Using dlg As New Dialogos()
+                f.ToolStripButton2.PerformClick()
+                Assert.Empty(dlg.Inesperadas)
+            End Using
+        End Using
+        Dim t As String = TextoImpreso(antes)
+        Assert.Contains("TICKET Nº: " & num, t)
+        Assert.Contains("MENU 4 10,00 40,00", t)
+        Assert.DoesNotContain("MESA", t)
+        Assert.DoesNotContain("BARRA", t)
+    End Sub
+
     <Fact>
     Public Sub DetalleDelTicketEditadoSeGuarda()
         Dim vistas As Integer

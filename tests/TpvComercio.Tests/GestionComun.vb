@@ -64,6 +64,18 @@ Friend Module GestionComun
         Next
         Return False
     End Function
+
+    ''' <summary>El texto del PDF más nuevo de ~/PDF, una vez que la cola ha dejado uno más.</summary>
+    Friend Function TextoImpreso(ByVal antes As Integer) As String
+        If Not SeImprime(antes) Then Return ""
+        Threading.Thread.Sleep(1000)
+        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim ultimo As String = IO.Directory.GetFiles(dir, "*.pdf").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()
+        Dim p As New ProcessStartInfo("pdftotext", "-layout """ & ultimo & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using pr As Process = Process.Start(p)
+            Return Text.RegularExpressions.Regex.Replace(pr.StandardOutput.ReadToEnd(), " {2,}", " ")
+        End Using
+    End Function
 End Module
 
 ''' <summary>
