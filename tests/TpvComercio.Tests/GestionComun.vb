@@ -49,11 +49,12 @@ Friend Module GestionComun
         Return Nothing
     End Function
 
+    Private ReadOnly CarpetaPdf As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+
     ''' <summary>Los PDF que la cola TPV ha dejado en ~/PDF.</summary>
     Friend Function Impresos() As Integer
-        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        If Not IO.Directory.Exists(dir) Then Return 0
-        Return IO.Directory.GetFiles(dir, "*.pdf").Length
+        If Not IO.Directory.Exists(CarpetaPdf) Then Return 0
+        Return IO.Directory.GetFiles(CarpetaPdf, "*.pdf").Length
     End Function
 
     ''' <summary>Espera (hasta 20 s) a que la cola TPV deje un PDF más de los que había.</summary>
@@ -69,8 +70,7 @@ Friend Module GestionComun
     Friend Function TextoImpreso(ByVal antes As Integer) As String
         If Not SeImprime(antes) Then Return ""
         Threading.Thread.Sleep(1000)
-        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim ultimo As String = IO.Directory.GetFiles(dir, "*.pdf").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()
+        Dim ultimo As String = IO.Directory.GetFiles(CarpetaPdf, "*.pdf").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()
         Dim p As New ProcessStartInfo("pdftotext", "-layout """ & ultimo & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using pr As Process = Process.Start(p)
             Return Text.RegularExpressions.Regex.Replace(pr.StandardOutput.ReadToEnd(), " {2,}", " ")
