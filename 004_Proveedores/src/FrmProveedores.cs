@@ -665,10 +665,11 @@ namespace Proveedores {
         }
         
         private void ImprimirToolStripButton_Click(object sender, System.EventArgs e) {
-            Proveedor f1 = new Proveedor();
-            f1.ShowDialog();
-            if ((f1.r == 1)) {
-                this.consulta();
+            using (Proveedor f1 = new Proveedor()) {
+                f1.ShowDialog();
+                if ((f1.r == 1)) {
+                    this.consulta();
+                }
             }
         }
     }
