@@ -75,6 +75,7 @@ Public Class Buscar
         Dim dtTable As New DataTable
 
         Cursor = Cursors.WaitCursor
+        Try
         ' Any other TipoBusqueda leaves dtTable as an empty new table, so the grid shows no rows.
         ' A Nothing TipoBusqueda throws here, and BtnBuscar_Click shows the message.
         Select Case TipoBusqueda.ToUpper()
@@ -95,7 +96,9 @@ Public Class Buscar
         End Select
 
 
-        Cursor = Cursors.Default
+        Finally
+            Cursor = Cursors.Default
+        End Try
 
         ' Bind the results first and call InicializarGrid after, since it looks the columns up by
         ' name.
