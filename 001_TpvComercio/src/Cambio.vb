@@ -74,6 +74,7 @@ Public Class Cambio
         For tx = 0 To IndexNum - 1
             value &= Cant.GetValue(tx)
         Next
+        IndexNum = 0
         TxtTotalCambio.Text = Format(CDbl(value), "##,##0.00")
         ' Only slots 0 to 9 are zeroed. Slot 10 is never read again, because IndexNum is reset and
         ' only IndexNum slots are joined.
