@@ -124,9 +124,15 @@ Public Class CerrarCaja
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim f As Date
-        f = DateTimePicker1.Value
-        Datos(CDate(f.ToString))
+        Try
+            Dim f As Date
+            f = DateTimePicker1.Value
+            Datos(CDate(f.ToString))
+            v_Numcaja = CInt(txtNumCaja.Text)
+            TxtReal_TextChanged(TxtReal, EventArgs.Empty)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
