@@ -13,7 +13,7 @@ Public Class Cliente
                     ProcAceptar()
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
