@@ -57,7 +57,7 @@ Public Class Form1
 
       Me.ReportViewer1.RefreshReport()
     Catch ex As Exception
-      Console.WriteLine(Err.Description)
+      MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 
