@@ -34,8 +34,7 @@ Partial Public Class Fprincipal7
                 ' A missing image file is not an error. The button shows the description (DesFam,
                 ' or DesMes for tables and bar seats) as text instead.
                 If exi = True Then 'Si el archivo existe... la cargamos
-                    obj.GetType.GetProperty("BackgroundImage").SetValue(obj, _
-                    System.Drawing.Image.FromFile(Afam.Rows(x).Item(p_imgfam).ToString()), Nothing)
+                    CambiarFondo(obj, System.Drawing.Image.FromFile(Afam.Rows(x).Item(p_imgfam).ToString()))
                 Else  'Sino existe salir de aqui con un boton sin imagen.
                     obj.GetType.GetProperty("Text").SetValue(obj, Afam.Rows(x).Item(If(p_codfam = "CodMes", "DesMes", "desfam")).ToString(), Nothing)
                 End If
@@ -61,13 +60,13 @@ Partial Public Class Fprincipal7
                     obj.GetType.GetProperty("Font").SetValue(obj, New Font("Microsoft Sans Serif", p_tamfont, p_estilo, _
                         GraphicsUnit.Point, CType(0, Byte)), Nothing)
                     obj.GetType.GetProperty("BackColor").SetValue(obj, Color.LightGreen, Nothing)
-                    obj.GetType.GetProperty("BackgroundImage").SetValue(obj, Image.FromFile(v_imgmesav), Nothing)
+                    CambiarFondo(obj, Image.FromFile(v_imgmesav))
                 End If
                 If Afam.Rows(x).Item("CodMes").Substring(0, 1) = "B" Then
                     obj.GetType.GetProperty("Font").SetValue(obj, New Font("Microsoft Sans Serif", p_tamfont, p_estilo, _
                                         GraphicsUnit.Point, CType(0, Byte)), Nothing)
                     obj.GetType.GetProperty("BackColor").SetValue(obj, Color.LightGreen, Nothing)
-                    obj.GetType.GetProperty("BackgroundImage").SetValue(obj, Image.FromFile(v_imgfam), Nothing)
+                    CambiarFondo(obj, Image.FromFile(v_imgfam))
                 End If
             End If
         End If
@@ -113,6 +112,14 @@ Partial Public Class Fprincipal7
         End Select
 
 
+    End Sub
+
+    'Asigna la imagen de fondo y libera la anterior
+    Private Sub CambiarFondo(ByVal obj As Object, ByVal img As Image)
+        Dim prop As System.Reflection.PropertyInfo = obj.GetType.GetProperty("BackgroundImage")
+        Dim anterior As Image = CType(prop.GetValue(obj, Nothing), Image)
+        prop.SetValue(obj, img, Nothing)
+        If anterior IsNot Nothing AndAlso anterior IsNot img Then anterior.Dispose()
     End Sub
 
     'Funcion que saca los botones con las imagenes o rotulos
@@ -172,7 +179,7 @@ Partial Public Class Fprincipal7
         For Each obj In TblArticulos.Controls
             elenomb = obj.Name
             If elenomb.Substring(0, 3) = "btn" Then
-                obj.GetType.GetProperty("BackgroundImage").SetValue(obj, Nothing, Nothing)
+                CambiarFondo(obj, Nothing)
                 obj.GetType.GetProperty("Tag").SetValue(obj, "", Nothing)
             End If
         Next
@@ -364,14 +371,20 @@ Partial Public Class Fprincipal7
 
         'AÑADO FILA AL ALBARAN
         dt3.Rows.Add()
-        ' A blank row is added first. Counting the non-deleted rows that already have a product
-        ' gives the index the new line is written to. With 3 filled rows, the added row is number
-        ' 4 and indice is 3. This holds only while every filled row comes before the blank one.
+        ' A blank row is added first. Counting the deleted rows and the rows that already have a
+        ' product gives the index the new line is written to. With 3 filled rows, the added row is
+        ' number 4 and indice is 3. This holds only while every filled or deleted row comes before
+        ' the blank one.
         Dim n = dt3.Rows.Count
         Dim i As Integer = 0
         Dim indice As Integer
+        Dim borradas As Integer
         For x = i To n - 1
-            If dt3.Rows(x).RowState = DataRowState.Deleted Then Continue For
+            If dt3.Rows(x).RowState = DataRowState.Deleted Then
+                indice = indice + 1
+                borradas = borradas + 1
+                Continue For
+            End If
             If dt3.Rows(x).Item("PtkPro").ToString <> "" Then indice = indice + 1
         Next
         dt3.Rows(indice).Item("PtkNum") = Me.TxtNumTicket.Text
@@ -383,9 +396,9 @@ Partial Public Class Fprincipal7
         dt3.Rows(indice).Item("PtkDto") = Format(0, cadnum)
         dt3.Rows(indice).Item("PtkIva") = iva
         dt3.Rows(indice).Item("PtkPre") = Format(Precio, cadnum)
-        ' Here the amount goes to the grid cell rather than to dt3, so grid row indice must match
-        ' dt3 row indice.
-        UltraGrid1.Rows(indice).Cells("Importe").Value = Format(Precio * cantidad, cadnum)
+        ' Here the amount goes to the grid cell rather than to dt3. The grid leaves out deleted
+        ' rows, so its row index is indice less borradas.
+        UltraGrid1.Rows(indice - borradas).Cells("Importe").Value = Format(Precio * cantidad, cadnum)
     End Sub
 
     Private Sub llenarGrid(ByVal Codpro As String, ByVal Despro As String, ByVal cantidad As Integer, ByVal Precio As Double, ByVal iva As Integer)
@@ -396,7 +409,10 @@ Partial Public Class Fprincipal7
         Dim i As Integer = 0
         Dim indice As Integer
         For x = i To n - 1
-            If dt3.Rows(x).RowState = DataRowState.Deleted Then Continue For
+            If dt3.Rows(x).RowState = DataRowState.Deleted Then
+                indice = indice + 1
+                Continue For
+            End If
             If dt3.Rows(x).Item("PtkPro").ToString <> "" Then indice = indice + 1
         Next
         dt3.Rows(indice).Item("PtkNum") = Me.TxtNumTicket.Text
@@ -500,7 +516,7 @@ Partial Public Class Fprincipal7
             End If
 
             'Volvemos a la resolución anterior
-            Resolution.SetResolution(OldWidth, OldHeight)
+            If Not e.Cancel Then Resolution.SetResolution(OldWidth, OldHeight)
         Catch ex As Exception
             ' Any error is only shown to the user. The close goes ahead unless Cancel was already
             ' set.
