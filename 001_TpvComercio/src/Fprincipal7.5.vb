@@ -188,6 +188,7 @@ Partial Public Class Fprincipal7
         Dim resultado As Integer
         Try
             Dim num As Integer = C_datos.GetMaxNumCaja()
+            resultado = num
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -287,7 +288,7 @@ Partial Public Class Fprincipal7
                 FormaP = frm.FPago
                 NuevoTicket()
                 imp = New Ayuda.Imprimir
-                imp.ImprimirTicketTinUSB(21, CInt(TxtNumTicket.Text), Now, NumCajaActual, CDec("CONTADO"), 1, NUMCLI, 0, TxtNumMesa.Text, LbMesas.Text)
+                imp.ImprimirTicketTinUSB(21, CInt(TxtNumTicket.Text), Now, NumCajaActual, CDec(frm.TotalTicket), 1, NUMCLI, 0, TxtNumMesa.Text, LbMesas.Text)
                 actstock(CStr(NumCajaActual), TxtNumTicket.Text)
                 finAccionesCobro()
             Else
