@@ -15,7 +15,7 @@ Partial Public Class Fprincipal7
             ' The last row may be a blank one, in which case the row before it becomes active.
             If UltraGrid1.Rows(k).Cells("PtkDes").Value.ToString <> "" Then
                 UltraGrid1.ActiveRow = UltraGrid1.Rows(k)
-            Else
+            ElseIf k > 0 Then
                 UltraGrid1.ActiveRow = UltraGrid1.Rows(k - 1)
             End If
             UltraGrid1.Focus()
@@ -124,11 +124,15 @@ Partial Public Class Fprincipal7
                 p_cajonPalas = Chr(27) + Chr(105)
         End Select
 
-        sp.PortName = puertoserie
-        sp.Close()
-        sp.Open()
-        sp.Write(p_cajonPalas)
-        sp.Close()
+        Try
+            sp.PortName = puertoserie
+            sp.Close()
+            sp.Open()
+            sp.Write(p_cajonPalas)
+        Finally
+            sp.Close()
+            sp.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -616,7 +620,7 @@ Partial Public Class Fprincipal7
             End Select
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Function Obtproductohoja() As Integer
