@@ -91,11 +91,9 @@ Public Class FrmControlTickets
         datfin = Format(dtfin.Value, "yyyy/MM/dd")
 
         DsCT = Ayuda.Listas.Ws.GetCajas222(datini, datfin)
-        ' With no sessions in the range, the grid is not rebound and keeps showing the previous
-        ' results, although DsCT now holds the new, empty set.
-        If DsCT.Tables(Dc).Rows.Count > 0 Then
-            enlaceDatos()
-        End If
+        ' The grid is rebound even with no sessions in the range, so it shows the new, empty set
+        ' held in DsCT.
+        enlaceDatos()
         Me.Cursor = System.Windows.Forms.Cursors.Default
 
     End Sub
@@ -328,16 +326,15 @@ Public Class FrmControlTickets
                         ' its message is shown.
                         Dim cad As String = mesa.Substring(0, 1)
                         ' A location starting with "M" prints as MESA, and one starting with "B"
-                        ' prints as BARRA. Only the single character after the prefix is kept, so
-                        ' "M3" gives "3". Any other prefix prints with "0" and no label. An "M" or
-                        ' "B" location needs at least two characters.
+                        ' prints as BARRA. Everything after the prefix is kept, so "M3" gives "3"
+                        ' and "M12" gives "12". Any other prefix prints with "0" and no label.
                         Select Case cad
                             Case "M"
                                 MesaOBarra = "MESA"
-                                mesabarra = mesa.Substring(1, 1)
+                                mesabarra = mesa.Substring(1)
                             Case "B"
                                 MesaOBarra = "BARRA"
-                                mesabarra = mesa.Substring(1, 1)
+                                mesabarra = mesa.Substring(1)
                         End Select
                         imp.ImprimirTicketTinUSB(10, Numticket, FechaTicket, Numcaja, 0, 1, False, False, mesabarra, MesaOBarra)
 
