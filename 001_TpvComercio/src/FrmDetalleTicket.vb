@@ -15,11 +15,16 @@ Public Class FrmDetalleTicket
     Private Sub FrmDetalleTicket_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Try
-                ' Any failure here is reported as duplicate products. The form then stays open
-                ' with the empty dataset.
+                ' A constraint failure is reported as duplicate products; any other failure shows
+                ' its own message. The form is then closed.
                 Ds = Cdatos.GetProdTicket(g_numcaja, g_numticket)
-            Catch ex As Exception
+            Catch ex As ConstraintException
                 MsgBox("Hay productos duplicados. Consulte con su soporte técnico")
+                Me.Close()
+                Exit Sub
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Me.Close()
                 Exit Sub
             End Try
             DataGridView1.DataSource = Ds.Tables("productosticket")
@@ -45,6 +50,7 @@ Public Class FrmDetalleTicket
             ' Reloading replaces the dataset and discards any unsaved edits.
             Ds = Cdatos.GetProdTicket(g_numcaja, g_numticket)
             DataGridView1.DataSource = Ds.Tables("productosticket")
+            bs.DataSource = Ds.Tables("productosticket")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
