@@ -44,7 +44,7 @@ Public Class FrmProd2
         ComboBox1.DataSource = DTP.Tables(0)
         ComboBox1.DisplayMember = "desFam"
         ComboBox1.ValueMember = "codFam"
-        ComboBox1.SelectedValue = fam
+        If fam IsNot Nothing Then ComboBox1.SelectedValue = fam
 
 
     End Sub
@@ -156,7 +156,7 @@ Public Class FrmProd2
         ' While the data source is being bound, SelectedValue can be the row object itself rather
         ' than a codFam. Its type name is compared so the service is not queried with it, and the
         ' order then stays 1.
-        If ComboBox1.SelectedValue.ToString <> "System.Data.DataRowView" Then
+        If ComboBox1.SelectedValue IsNot Nothing AndAlso ComboBox1.SelectedValue.ToString <> "System.Data.DataRowView" Then
             ord = Ws.GetMaxOrdProd(ComboBox1.SelectedValue)
         End If
         ' The next order is the family's highest plus one, e.g. 7 gives 8.
