@@ -358,6 +358,8 @@ Public Class Frmhab
         Next
         If Numticket = "" Then
             BuscarLabel(i).Text = stb & CodMesa & stb
+            ValTck(i) = 0
+            ValPre(i) = 0
         Else
             ' Format follows the current culture's separators, so 1234.5 shows as 1,234.50 under
             ' an English culture.
@@ -416,6 +418,9 @@ Public Class Frmhab
 
         ' The total shown on the label is charged, while the product lines are read again from the
         ' data layer.
+        If ValTck(i) = 0 Then
+            Exit Sub
+        End If
         Cb.TotalTicket = ValPre(i)
         Cb.Numcaja = Numcaja
         dsp = C_datos.GetProductosTicket(ValTck(i), Numcaja)   ''Ojo 
@@ -461,6 +466,8 @@ Public Class Frmhab
             ' Empties the grid, restores the Gold label and repaints the grid white so the place
             ' no longer looks open.
             Call Inicializargrid(i)
+            ValTck(i) = 0
+            ValPre(i) = 0
         End If
     End Sub
     Private Sub AbrirCajon(ByVal p_puerto As Integer)
