@@ -12,6 +12,7 @@ Partial Public Class ImprimirCaja
     Public nomfileT As String = "C:/ticketT.txt"
     WithEvents pd As New PrintDocument
     Dim numl As Single
+    Dim lineaInicio As Integer = 0
     Friend TextToBePrinted As String
 
 
@@ -59,6 +60,7 @@ Partial Public Class ImprimirCaja
         pd.PrinterSettings.PrinterName = nomimpresora ' selecciono la impresora 
         newPageSettings = pd.PrinterSettings.DefaultPageSettings ' aplico la configuracion de pagina por defecto en la impresora 
 
+        lineaInicio = 0
         pd.Print()
     End Sub
 
@@ -70,6 +72,9 @@ Partial Public Class ImprimirCaja
         Dim fuente As Font = New Font("Courier New", 6, FontStyle.Bold)
         ' Obtiene el fichero
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(nomfileT)
+        For i As Integer = 1 To lineaInicio
+            sr.ReadLine()
+        Next
 
         ' Size
         Dim x As Single = 0.0
@@ -80,7 +85,7 @@ Partial Public Class ImprimirCaja
         numeroLineas = e.MarginBounds.Height / fuente.GetHeight(e.Graphics)
 
 
-        ' Each PrintPage call reopens nomfileT from its start and draws at most the lines that fit
+        ' Each PrintPage call reopens nomfileT, skips the lines already printed and draws at most the lines that fit
         ' in the margin height.
         While numeroLinea < numeroLineas
             ' Procesamos linea a linea el documento
@@ -100,6 +105,10 @@ Partial Public Class ImprimirCaja
             numeroLinea += 1
         End While
 
+        e.HasMorePages = numeroLinea > 0 AndAlso sr.Peek() >= 0
+        If e.HasMorePages Then lineaInicio += numeroLinea Else lineaInicio = 0
+        sr.Close()
+        fuente.Dispose()
 
     End Sub
 
