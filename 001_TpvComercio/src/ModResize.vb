@@ -32,7 +32,10 @@ Module ModResize
         'cambio la fuente del formulario
         Try
             ' Fonts follow the height ratio only: 10 pt times 1.5 gives 15 pt.
-            Control.Font = New Font(Control.Font.OriginalFontName, (Control.Font.Size * (YPropAux)), Control.Font.Style, GraphicsUnit.Point)
+            ' A font inherited from the parent was already scaled with the parent.
+            If TypeOf Control Is Form OrElse Control.Parent Is Nothing OrElse Control.Font IsNot Control.Parent.Font Then
+                Control.Font = New Font(Control.Font.OriginalFontName, (Control.Font.Size * (YPropAux)), Control.Font.Style, GraphicsUnit.Point)
+            End If
         Catch ex As Exception
             'si no esta agregado el nombre original de la
         End Try
@@ -45,8 +48,10 @@ Module ModResize
             Else
 
                 Try
-                    Ctr.Font = New Font(Ctr.Font.OriginalFontName, (Ctr.Font.Size * (YPropAux)), _
-                                        Ctr.Font.Style, GraphicsUnit.Point)
+                    If Ctr.Font IsNot Control.Font Then
+                        Ctr.Font = New Font(Ctr.Font.OriginalFontName, (Ctr.Font.Size * (YPropAux)), _
+                                            Ctr.Font.Style, GraphicsUnit.Point)
+                    End If
                 Catch ex As Exception
                     'si no esta agregado el nombre original de la 
                 End Try
