@@ -29,6 +29,7 @@ Public Class Reporte2
             ds2 = ds.Tables("Tickets")
 
             TicketBS.DataSource = ds2
+            CType(TicketBS, System.ComponentModel.ISupportInitialize).EndInit()
 
             ' This name must match the dataset name declared in the .rdlc layout.
             Dim ventas As New ReportDataSource("DsControlTickets_Tickets")
@@ -60,7 +61,7 @@ Public Class Reporte2
             Me.ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
 
         Catch ex As Exception
-            Console.WriteLine(Err.Description)
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
