@@ -63,7 +63,11 @@ Public Class Retirada
         Atajo = e.KeyCode
         ' Enter accepts whatever modifiers are held.
         If Atajo = Keys.Enter Then
-            ProcAceptar()
+            Try
+                ProcAceptar()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
 
 
@@ -397,10 +401,10 @@ Public Class Retirada
         End Try
     End Sub
     Private Sub ProcAceptar()
-        ret = True
         ' Both values come from TxtSalida at accept time, including any text typed by hand.
         SalidaActual = CDbl(TxtSalida.Text)
         Acumulado += CDbl(TxtSalida.Text)
+        ret = True
         ' The caller reads ret, SalidaActual and Acumulado after the form closes.
         Me.Close()
     End Sub
