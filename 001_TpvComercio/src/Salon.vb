@@ -82,8 +82,7 @@ Public Class Salon
                 'Inicializar los labels con colores y ticket
                 IniLabel(dr + 1, DtM.Rows(dr).Item("CodMes"), DtM.Rows(dr).Item("TckMes"), Pre)
             Else
-                ' A free table only gets its code and no colour. ValTck, ValPre and ValMes keep
-                ' whatever an earlier ticket left in them.
+                ' A free table only gets its code and no colour, and no ticket to charge.
                 IniLabel(dr + 1, DtM.Rows(dr).Item("CodMes"), "", "")
             End If
         Next
@@ -370,6 +369,8 @@ Public Class Salon
         Next
         If Numticket = "" Then
             BuscarLabel(i).Text = tex + CodMesa + tex
+            ValTck(i) = 0
+            ValPre(i) = 0
         Else
             BuscarLabel(i).Text = tex + CodMesa + tex + "TICKET " + Numticket + tex + Format(CDbl(Importe), "##,##0.00")
             ' Aqua marks a table with an open ticket. LimpiarGrid turns it back to white once the
@@ -424,6 +425,9 @@ Public Class Salon
         Dim DtFinal As New DataTable
         ' The total shown in the payment dialog is the one computed by InmTicket when the page was
         ' drawn, not read again from the data source.
+        If ValTck(i) = 0 Then
+            Exit Sub
+        End If
         Frm.TotalTicket = CDec(ValPre(i))
         Frm.Numcaja = Numcaja
         datos = C_datos.GetProductosTicket(ValTck(i), Numcaja)
@@ -457,6 +461,8 @@ Public Class Salon
             ' Assigning ticket 0 frees the table, matching the TckMes > 0 test that EstadoSalon
             ' uses to decide whether a table is occupied.
             C_datos.AsignarTicketMesa(0, ValMes(i))
+            ValTck(i) = 0
+            ValPre(i) = 0
             'Limpiar grid y color
             Inicializargrid(i)
         End If
