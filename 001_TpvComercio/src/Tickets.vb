@@ -66,7 +66,7 @@ Public Class Tickets
         Me.DataGridView1.Columns("CajCer").DisplayIndex = 2
         Me.DataGridView1.Columns("CajCer").HeaderText = "ESTADO CAJA"
         Me.DataGridView1.Columns("CajCer").Width = 140
-        Me.DataGridView1.Columns("CajDat").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Me.DataGridView1.Columns("CajCer").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
         Me.DataGridView1.Columns("Expr1").DisplayIndex = 3
         Me.DataGridView1.Columns("Expr1").HeaderText = "IMPORTE"
@@ -332,7 +332,7 @@ Public Class Tickets
                  & "FROM         (ProductosTicket INNER JOIN " _
                  & " Productos ON ProductosTicket.PtkPro = Productos.CodPro) " _
                  & "WHERE ProductosTicket.PtkNum = " & p_NumTicket _
-                 & "and ProductosTicket.PtkCaj = " & p_CajaNum _
+                 & " and ProductosTicket.PtkCaj = " & p_CajaNum _
                  & " order by ProductosTicket.Id"
 
         Me.bs3.DataSource = db.GetProdTicket(strSql)
@@ -362,7 +362,7 @@ Public Class Tickets
         ' Procedimiento para actualizar la informacion de Tickets en función de 
         ' la selección en el grid de cajas
         '-----------------------------------------------------------------------
-        If Not Me.DataGridView1.CurrentRow.Cells("CajNum") Is Nothing Then
+        If Not Me.DataGridView1.CurrentRow Is Nothing AndAlso Not Me.DataGridView1.CurrentRow.Cells("CajNum") Is Nothing AndAlso Not Me.DataGridView1.CurrentRow.Cells("CajNum").Value Is Nothing Then
             If Me.DataGridView1.CurrentRow.Cells("CajNum").Value.ToString <> "" Then
                 Me.Tickets_Caja(CInt(Me.DataGridView1.CurrentRow.Cells("CajNum").Value))
                 If Me.DataGridView2.Rows.Count >= 1 Then
