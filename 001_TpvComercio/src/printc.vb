@@ -40,6 +40,9 @@ Partial Public Class printc
                 pd.Print()
             Finally
                 streamToPrint.Close()
+                If Not (printFont Is Nothing) Then
+                    printFont.Dispose()
+                End If
             End Try
 
         Catch ex As Exception
@@ -62,10 +65,14 @@ Partial Public Class printc
 
         ' Iterate over the file, printing each line.
         While (count < linesPerPage)
-            printFont = New Font("Courier New", 8, FontStyle.Bold)
+            If Not (printFont Is Nothing) Then
+                printFont.Dispose()
+            End If
             ' Only the first line of each page uses the larger 9-point font.
             If count = 0 Then
                 printFont = New Font("Courier New", 9, FontStyle.Bold)
+            Else
+                printFont = New Font("Courier New", 8, FontStyle.Bold)
             End If
 
 
@@ -85,7 +92,7 @@ Partial Public Class printc
         End While
 
         ' If more lines exist, print another page.
-        If Not (line Is Nothing) Then
+        If Not (line Is Nothing) AndAlso streamToPrint.Peek() <> -1 Then
             ev.HasMorePages = True
         Else
             ev.HasMorePages = False
