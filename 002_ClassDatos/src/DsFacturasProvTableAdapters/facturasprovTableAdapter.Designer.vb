@@ -298,7 +298,7 @@ Namespace DsFacturasProvTableAdapters
             Me._commandCollection(0) = New Global.CoreLab.MySql.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT  Id, FacNum, FacPrv, FacDat, FacIva, FacEst, FacSer, FacRet, FacAno, FacOb"& _ 
-                "s"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     facturasprov"
+                "s, FacBas"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM     facturasprov"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
