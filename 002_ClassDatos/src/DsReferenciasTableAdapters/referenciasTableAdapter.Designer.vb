@@ -105,6 +105,8 @@ Namespace DsReferenciasTableAdapters
             param.ParameterName = "IsNull_DesRef"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "DesRef"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -166,6 +168,8 @@ Namespace DsReferenciasTableAdapters
             param.ParameterName = "IsNull_DesRef"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "DesRef"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
