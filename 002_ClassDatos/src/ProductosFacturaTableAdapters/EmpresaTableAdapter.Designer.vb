@@ -170,7 +170,7 @@ Namespace ProductosFacturaTableAdapters
             param.ParameterName = "IsNull_Cod_Postal"
             param.DbType = System.Data.DbType.Int32
             param.IsNullable = true
-            param.SourceColumn = "Cod Postal"
+            param.SourceColumn = "CodPostal"
             param.SourceVersion = System.Data.DataRowVersion.Original
             param.SourceColumnNullMapping = true
             Me._adapter.DeleteCommand.Parameters.Add(param)
@@ -178,7 +178,7 @@ Namespace ProductosFacturaTableAdapters
             param.ParameterName = "Original_Cod_Postal"
             param.DbType = System.Data.DbType.[String]
             param.IsNullable = true
-            param.SourceColumn = "Cod Postal"
+            param.SourceColumn = "CodPostal"
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New CoreLab.MySql.MySqlParameter
@@ -284,7 +284,7 @@ Namespace ProductosFacturaTableAdapters
             param.ParameterName = "Cod_Postal"
             param.DbType = System.Data.DbType.[String]
             param.IsNullable = true
-            param.SourceColumn = "Cod Postal"
+            param.SourceColumn = "CodPostal"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New CoreLab.MySql.MySqlParameter
             param.ParameterName = "Provincia"
@@ -325,7 +325,7 @@ Namespace ProductosFacturaTableAdapters
             Me._adapter.UpdateCommand = New CoreLab.MySql.MySqlCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE    Empresa"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SET              Nombre = ?,"& _ 
-                " Direccion = ?, Localidad = ?, [Cod Postal] = ?, Provincia = ?, CIF = ?, Telefon"& _ 
+                " Direccion = ?, Localidad = ?, `Cod Postal` = ?, Provincia = ?, CIF = ?, Telefon"& _ 
                 "o = ?, Fax = ?, Logo = ?"
             Me._adapter.UpdateCommand.CommandType = System.Data.CommandType.Text
             param = New CoreLab.MySql.MySqlParameter
@@ -354,7 +354,7 @@ Namespace ProductosFacturaTableAdapters
             param.DbType = System.Data.DbType.[String]
             param.Size = 50
             param.IsNullable = true
-            param.SourceColumn = "Cod Postal"
+            param.SourceColumn = "CodPostal"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New CoreLab.MySql.MySqlParameter
             param.ParameterName = "Provincia"
@@ -404,7 +404,7 @@ Namespace ProductosFacturaTableAdapters
             Me._commandCollection = New CoreLab.MySql.MySqlCommand(0) {}
             Me._commandCollection(0) = New CoreLab.MySql.MySqlCommand
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT     Id, Nombre, Direccion, Localidad, CodPostal, Provincia, CIF, Telefono"& _ 
+            Me._commandCollection(0).CommandText = "SELECT     Id, Nombre, Direccion, Localidad, `Cod Postal` AS CodPostal, Provincia, CIF, Telefono"& _ 
                 ", Fax, Logo, Imagen"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         empresa"
             Me._commandCollection(0).CommandType = System.Data.CommandType.Text
         End Sub
