@@ -9,15 +9,15 @@ Partial Public Class Service
 
         Dim Ds As Dsfacturaslav = New Dsfacturaslav
         Try
-            ' The header totals use units times price with no PFaDto, so they differ from the sum
-            ' of the line Importe whenever a line carries a discount. The LEFT JOIN keeps invoices
+            ' The header totals use units times price less the PFaDto percentage, so they match the
+            ' sum of the line Importe. The LEFT JOIN keeps invoices
             ' without lines; their SUMs are NULL and ifnull turns them into 0.
             sqlStr = "SELECT facturaslav.Id, facturaslav.FacSer, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, " + _
                     "facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacRet, facturaslav.FacEmp, facturaslav.FacTar, " + _
                     "facturaslav.FacEst, facturaslav.FacObs, " + _
-                    " ifnull(SUM(PFaUnd * PFaVen),0) AS EXPR1, " + _
-                    " ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS impiva, " + _
-                    "  ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS EXPR2 " + _
+                    " ifnull(SUM(PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))),0) AS EXPR1, " + _
+                    " ifnull(SUM((PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS impiva, " + _
+                    "  ifnull(SUM(PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))),0) + ifnull(SUM((PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS EXPR2 " + _
                     " FROM facturaslav LEFT JOIN " + _
                     " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " + _
                     " where FacCli = ?cliente " + _
@@ -77,9 +77,9 @@ Partial Public Class Service
             sqlStr = "SELECT facturaslav.Id, facturaslav.FacSer, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, " + _
                     "facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacRet, facturaslav.FacEmp, facturaslav.FacTar, " + _
                     "facturaslav.FacEst, facturaslav.FacObs, " + _
-                    " ifnull(SUM(PFaUnd * PFaVen),0) AS EXPR1, " + _
-                    " ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS impiva, " + _
-                    "  ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS EXPR2 " + _
+                    " ifnull(SUM(PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))),0) AS EXPR1, " + _
+                    " ifnull(SUM((PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS impiva, " + _
+                    "  ifnull(SUM(PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))),0) + ifnull(SUM((PFaUnd * PFaVen -((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS EXPR2 " + _
                     " FROM facturaslav LEFT JOIN " + _
                     " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " + _
                     " where FacDat >= ?fe and FacCli = ?cliente " + _
