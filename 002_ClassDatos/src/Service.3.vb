@@ -19,7 +19,7 @@ Partial Public Class Service
             "(SUM(productosfactura.PFaVen * PFaUnd) * (facturas.FacIva / 100)) AS EXPR2, " & _
             "facturas.FacEst, facturas.FacObs " & _
             " FROM facturas LEFT JOIN  " & _
-            "productosfactura ON facturas.FacNum = productosfactura.PFaNum " & _
+            "productosfactura ON facturas.FacNum = productosfactura.PFaNum and FacAno = PFaAno and FacSer = PFaSer " & _
             " Where facturas.FacNum = " & NumFac & " and FacSer = ?Serie and FacAno = ?Ano " & _
             "GROUP BY facturas.Id, facturas.FacAno, facturas.FacNum, " & _
             "facturas.FacCli, facturas.FacDat, facturas.FacIva, " & _
@@ -123,7 +123,7 @@ Partial Public Class Service
             "(SUM(productosfactura.PFaVen * PFaUnd) * (facturas.FacIva / 100)) AS EXPR2, " & _
             "facturas.FacEst, facturas.FacObs " & _
             "FROM facturas LEFT JOIN  " & _
-            "productosfactura ON facturas.FacNum = productosfactura.PFaNum and FacAno = PFaAno " & _
+            "productosfactura ON facturas.FacNum = productosfactura.PFaNum and FacAno = PFaAno and FacSer = PFaSer " & _
             "GROUP BY facturas.Id, facturas.FacAno, facturas.FacNum, " & _
             "facturas.FacCli, facturas.FacDat, facturas.FacIva, " & _
             "facturas.FacEst, facturas.FacRet, facturas.FacSer, facturas.FacObs " & _
@@ -407,8 +407,8 @@ Partial Public Class Service
                 SqlConsulta = "SELECT Id, CodFam, DesFam, ImgFam " & _
                 " FROM familias where plato = ?Plato and hoja > " & ORDEN & " order by hoja LIMIT 7"
             Case 1   'Descendente
-                ' For an ORDEN of 1 or less, num stays 0, so the page starts at the first row.
-                If ORDEN > 1 Then
+                ' For an ORDEN of 8 or less, num stays 0, so the page starts at the first row.
+                If ORDEN > 8 Then
                     num = ORDEN - 8
                 End If
                 SqlConsulta = "SELECT Id, CodFam, DesFam, ImgFam " & _
