@@ -351,7 +351,7 @@ Partial Public Class Service
     ''' </summary>
     Public Function ModificarCambio(ByVal p_ImpCam As String, ByVal p_NumCaja As Integer) As Double
         Try
-            Dim sqlInsert As String = "Update Cambio set CamImp = convert(@CamImp, decimal) where CamCaj = " & p_NumCaja
+            Dim sqlInsert As String = "Update Cambio set CamImp = @CamImp where CamCaj = " & p_NumCaja
             Cmd.CommandText = sqlInsert
             Cmd.Parameters.Clear()
             Cmd.Parameters.AddWithValue("@CamImp", p_ImpCam)
