@@ -30,7 +30,7 @@ Partial Public Class Service
         ' CDbl throws on text that is not numeric before the connection opens, so bad input never
         ' reaches the UPDATE.
         dblVal = CDbl(p_ImpSal)
-        strSql = "Update Cambio set CamSal = convert(@ImpSal,decimal) where CamCaj = " & p_NumCaja
+        strSql = "Update Cambio set CamSal = @ImpSal where CamCaj = " & p_NumCaja
         Try
             Cmd.CommandText = strSql
             Cmd.Parameters.Clear()
@@ -257,7 +257,7 @@ Partial Public Class Service
         ' Returns a single column of distinct IvaPro rates for products sold in the range. An
         ' empty range gives an empty table rather than an error.
         strSql = "Select distinct(IvaPro) from Tickets,productosticket,productos where fecha >= @FECHAINI" & _
-                    " and fecha <= @FECHAFIN and TckNum=PtkNum and TckCaj=PtkCaj and PtkPro=CodPro order by iva"
+                    " and fecha <= @FECHAFIN and TckNum=PtkNum and TckCaj=PtkCaj and PtkPro=CodPro order by IvaPro"
         Try
             Cmd.CommandText = strSql
             Cmd.Parameters.Clear()
