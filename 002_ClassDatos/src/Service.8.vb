@@ -134,8 +134,8 @@ Partial Public Class Service
 
             Cmd.CommandText = sqlStr
             Cmd.Parameters.Clear()
-            Cmd.Parameters.AddWithValue("@DatIni", DatIni)
-            Cmd.Parameters.AddWithValue("@datfin", datfin)
+            Cmd.Parameters.AddWithValue("@DatIni", Format(CDate(DatIni), "yyyy-MM-dd"))
+            Cmd.Parameters.AddWithValue("@datfin", Format(CDate(datfin), "yyyy-MM-dd"))
             Adapter.SelectCommand = Cmd
             Cn.ConnectionString = GetConexion()
             Adapter.SelectCommand.Connection = Cn
@@ -355,6 +355,8 @@ Partial Public Class Service
             Cn.Open()
             Dim valor As Integer = Adapter.SelectCommand.ExecuteScalar
             Return valor
+        Catch ex As InvalidCastException
+            Return 0
         Finally
             If Adapter.SelectCommand.Connection.State = ConnectionState.Open Then Adapter.SelectCommand.Connection.Close()
         End Try
