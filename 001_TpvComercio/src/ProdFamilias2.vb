@@ -17,8 +17,7 @@ Public Class ProdFamilias2
     End Sub
 
     Private Sub CargarProductos(ByVal fam As String)
-        ' GetProductosfamiliaOrden llena su DataSet con Adapter.Fill, que deja las filas en una
-        ' tabla propia ("Table") detrás de la tabla productos.
+        ' GetProductosfamiliaOrden deja las filas en la tabla productos, la última de su DataSet.
         Dim Ds As DataSet = Ws.GetProductosfamiliaOrden(fam)
         ListBox1.Items.Clear()
         Codigos.Clear()

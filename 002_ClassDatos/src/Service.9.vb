@@ -463,7 +463,7 @@ Partial Public Class Service
             Adapter.SelectCommand.Connection = Cn
             Cn.Open()
             Dim ds As New DsProductosFamiliaNew
-            Adapter.Fill(ds)
+            Adapter.Fill(ds.Tables(0))
             Return ds
         Finally
             If Adapter.SelectCommand.Connection.State = ConnectionState.Open Then
