@@ -23,7 +23,7 @@ Partial Public Class Service
             ' line query below.
             Me.sqlStr = "SELECT facturasprov.Id, FacSer, FacAno, FacNum, FacPrv, FacDat, FacIva, FacRet, " _
                       & "ifnull(SUM(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100)))),0) AS EXPR1, " _
-                      & "ifnull(SUM(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100)))) - (SUM(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100)))) * (FacRet / 100)) + (SUM(((PFaUnd * FacUnd) * PFaCos -((PFaUnd * PFaVen) * (PFaDto / 100)))) * (FacIva / 100)),0) AS EXPR2, " _
+                      & "ifnull(SUM(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100)))) - (SUM(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100)))) * (FacRet / 100)) + (SUM(((PFaUnd * FacUnd) * PFaCos -(((PFaUnd * FacUnd) * PFaCos) * (PFaDto / 100)))) * (FacIva / 100)),0) AS EXPR2, " _
                       & "FacEst, FacObs  FROM facturasprov LEFT JOIN " _
                       & " productosfacturaprov ON FacNum = PFaNum AND FACSER=PFASER AND FACANO=PFAANO  LEFT JOIN " _
                       & " stockconsumible ON productosfacturaprov.PFaCod = stockconsumible.CodMat " _
@@ -73,7 +73,7 @@ Partial Public Class Service
             ' @fe is passed as given and compared with FacDat.
             sqlStr = "SELECT facturasprov.Id, FacSer, FacAno, FacNum, FacPrv, FacDat, FacIva, FacRet, " _
                       & "ifnull(SUM(((PFaUnd) * PFaCos -(((PFaUnd) * PFaCos) * (PFaDto / 100)))),0) AS EXPR1, " _
-                      & "ifnull(SUM(((PFaUnd) * PFaCos -(((PFaUnd ) * PFaCos) * (PFaDto / 100)))) - (SUM(((PFaUnd) * PFaCos -(((PFaUnd) * PFaCos) * (PFaDto / 100)))) * (FacRet / 100)) + (SUM(((PFaUnd) * PFaCos -((PFaUnd * PFaVen) * (PFaDto / 100)))) * (FacIva / 100)),0) AS EXPR2, " _
+                      & "ifnull(SUM(((PFaUnd) * PFaCos -(((PFaUnd ) * PFaCos) * (PFaDto / 100)))) - (SUM(((PFaUnd) * PFaCos -(((PFaUnd) * PFaCos) * (PFaDto / 100)))) * (FacRet / 100)) + (SUM(((PFaUnd) * PFaCos -(((PFaUnd) * PFaCos) * (PFaDto / 100)))) * (FacIva / 100)),0) AS EXPR2, " _
                       & "FacEst, FacObs FROM facturasprov LEFT JOIN " _
                       & " productosfacturaprov ON FacNum = PFaNum AND FACSER=PFASER AND FACANO=PFAANO  where FacDat >= @fe " _
                       & "GROUP BY facturasprov.Id, FacAno, FacNum, FacPrv, FacDat, FacIva, FacEst, FacRet, FacSer, FacObs ORDER BY FacNum"
@@ -343,9 +343,9 @@ Partial Public Class Service
             ' EXPR1 30, impiva 6.3 and EXPR2 36.3. An invoice with no lines still returns, with
             ' all three at 0.
             Me.sqlStr = "SELECT facturaslav.Id, facturaslav.FacSer, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacRet, facturaslav.FacEmp, facturaslav.FacTar, facturaslav.FacEst, facturaslav.FacObs, " _
-                      & " ifnull(SUM(PFaUnd * PFaVen),0) AS EXPR1, " _
-                      & " ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS impiva, " _
-                      & "  ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS EXPR2 " _
+                      & " ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) AS EXPR1, " _
+                      & " ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS impiva, " _
+                      & "  ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) + ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS EXPR2 " _
                       & " FROM facturaslav LEFT JOIN " _
                       & " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " _
                       & " Where facturaslav.FacNum = @NumFac and FacSer = @Serie and FacAno = @Ano" _
@@ -359,9 +359,9 @@ Partial Public Class Service
             ' This gives one row per PFaBen rate. Lines at 21 and 10 make two rows, each with its
             ' own base, iva and base-plus-iva total. The rows go to productosfacturalav1.
             Dim SqlIva As String = "SELECT PFaBen, " _
-                                      & " ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) as Importe, " _
-                                      & " ifnull(SUM(PFaUnd * PFaVen),0) as base, " _
-                                      & " ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) as iva " _
+                                      & " ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) + ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) as Importe, " _
+                                      & " ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) as base, " _
+                                      & " ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) as iva " _
                                       & " FROM ProductosFacturalav" _
                                       & " Where PFaNum = @NumFac and PFaSer = @Serie and PFaAno = @Ano group by pfaben "
 
@@ -404,14 +404,15 @@ Partial Public Class Service
                       & "  ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS EXPR2 " _
                       & " FROM facturaslav LEFT JOIN " _
                       & " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " _
-                      & " Where facturaslav.FacNum = @NumFac and FacSer = @Serie GROUP BY facturaslav.Id, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacEst, facturaslav.FacRet, facturaslav.FacSer, facturaslav.FacObs, facturaslav.FacEmp, facturaslav.FacTar "
+                      & " Where facturaslav.FacNum = @NumFac and FacSer = @Serie and FacAno = @Ano GROUP BY facturaslav.Id, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacEst, facturaslav.FacRet, facturaslav.FacSer, facturaslav.FacObs, facturaslav.FacEmp, facturaslav.FacTar "
             Me.sqlStr2 = "SELECT productosfacturalav.Id, productosfacturalav.PFaSer, productosfacturalav.PFaAno, productosfacturalav.PFaNum, productosfacturalav.PFaRef, productosfacturalav.PFaCod, productosfacturalav.PFaUnd, productosfacturalav.PFaCos, productosfacturalav.PFaBen, productosfacturalav.PFaDto, productosfacturalav.PFaVen, productosfacturalav.PFaCon, PFaALB, PFaASE, PFaAAN, ifnull(((PFaUnd) * PFaVen -(((PFaUnd) * PFaVen) * (PFaDto / 100))),0) as Importe, ifnull(((PFaUnd) * PFaVen -(((PFaUnd) * PFaVen) * (PFaDto / 100))),0) * (PFaBen / 100) as impiva, (ifnull(((PFaUnd) * PFaVen -(((PFaUnd) * PFaVen) * (PFaDto / 100))),0) + ifnull(((PFaUnd) * PFaVen -(((PFaUnd) * PFaVen) * (PFaDto / 100))),0) * (PFaBen / 100)) as total " _
                      & " FROM productosfacturalav " _
-                     & " Where productosfacturalav.PFaNum = @NumFac and PFaSer = @Serie ORDER BY productosfacturalav.PFaCod"
+                     & " Where productosfacturalav.PFaNum = @NumFac and PFaSer = @Serie and PFaAno = @Ano ORDER BY productosfacturalav.PFaCod"
             Cmd.CommandText = Me.sqlStr
             Cmd.Parameters.Clear()
             Cmd.Parameters.AddWithValue("@NumFac", NumFac)
             Cmd.Parameters.AddWithValue("@Serie", Serie)
+            Cmd.Parameters.AddWithValue("@Ano", ano)
             Adapter.SelectCommand = Cmd
             Cn.ConnectionString = Me.GetConexion
             Adapter.SelectCommand.Connection = Cn
