@@ -8,14 +8,19 @@ Public Class Dialog1
     Public ff As Date
     Public imp As Double
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' The form closes only after this handler returns, so the fields below still get set.
-        Me.DialogResult = Windows.Forms.DialogResult.OK
+        ' Converted using the current culture; empty or non-numeric text leaves the dialog open,
+        ' with no field or result set.
+        Dim importe As Double
+        If Not Double.TryParse(TextBox1.Text, importe) Then
+            TextBox1.Focus()
+            Exit Sub
+        End If
 
         Me.fi = UltraCalendarCombo1.Value
         Me.ff = UltraCalendarCombo2.Value
-        ' Converted using the current culture; empty or non-numeric text throws
-        ' InvalidCastException.
-        Me.imp = TextBox1.Text
+        Me.imp = importe
+        ' The result is set only after all the fields above are set.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
