@@ -41,9 +41,10 @@ Public Class FrmFacturas
     Private Sub GuardarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripButton.Click
         Try
             Me.Cursor = Cursors.WaitCursor
-            ' Only "T" sends anything to the service. In "C" nothing is saved.
+            ' Both "C" and "T" send the data set to the service.
             Select Case Me.Frel
                 Case "C"
+                    Ws.SaveAllFacturas(DsPre)
                 Case "T"
                     ' Unlike ToolStripButton7, this leaves row states and Guardado alone, so
                     ' closing still asks about the same changes.
@@ -109,9 +110,9 @@ Public Class FrmFacturas
         End Try
     End Sub
     Private Sub Salir()
-        ' Once a save through ToolStripButton7 sets Guardado, it is never reset. Closing then
-        ' skips the prompt for the rest of the form's life.
-        If Me.Guardado Then Exit Sub
+        ' Once a save through ToolStripButton7 sets Guardado, closing skips the prompt only
+        ' while no later changes are pending.
+        If Me.Guardado AndAlso Not Me.DsPre.HasChanges Then Exit Sub
         If Me.DsPre.HasChanges Then
             Dim msg As MsgBoxResult
             msg = MsgBox("Hay modificaciones pendientes. ¿ Desea guardar los cambios ?", MsgBoxStyle.YesNo)
@@ -350,7 +351,7 @@ Public Class FrmFacturas
                     If Me.UltraGrid1.ActiveCell.Column.Key = "FacDat" Then
                         ' Number and year are derived only when a series is set and the date is
                         ' not empty.
-                        If Me.UltraGrid1.ActiveRow.Cells("FacSer").Value <> "" Then
+                        If Me.UltraGrid1.ActiveRow.Cells("FacSer").Value.ToString <> "" Then
                             If Not Me.UltraGrid1.ActiveRow.Cells("FacDat").Value.ToString = "" Then
                                 Dim Dt As Date = CDate(Me.UltraGrid1.ActiveRow.Cells("FacDat").Value)
                                 ' The year comes from the invoice date, not the current date: its
@@ -358,9 +359,12 @@ Public Class FrmFacturas
                                 Me.UltraGrid1.ActiveRow.Cells("FacAno").Value = Dt.Year.ToString.Substring(2)
                                 Dim serie As String = CStr(Me.UltraGrid1.ActiveRow.Cells("FacSer").Value)
                                 ' The number is the current maximum for this series and two-digit
-                                ' year plus one. Example: a maximum of 41 gives 42. Every later
-                                ' edit of FacDat asks again, so it can assign a new number.
-                                Me.UltraGrid1.ActiveRow.Cells("FacNum").Value = Ws.GetNumMaxFactura(serie, Dt.Year.ToString.Substring(2)) + 1
+                                ' year plus one. Example: a maximum of 41 gives 42. Later edits
+                                ' of FacDat ask again only while the invoice is new.
+                                Dim drv As DataRowView = TryCast(Me.UltraGrid1.ActiveRow.ListObject, DataRowView)
+                                If drv Is Nothing OrElse Not drv.Row.HasVersion(DataRowVersion.Original) Then
+                                    Me.UltraGrid1.ActiveRow.Cells("FacNum").Value = Ws.GetNumMaxFactura(serie, Dt.Year.ToString.Substring(2)) + 1
+                                End If
                             End If
                         End If
                     End If
@@ -381,7 +385,7 @@ Public Class FrmFacturas
                                     Me.UltraGrid1.ActiveRow.Cells("PFaCon").Value = Ds.Tables(0).Rows(0).Item("DesPro")
                                     ' With more than one unit already entered, only the
                                     ' description is refreshed and the existing prices stay.
-                                    If Me.UltraGrid1.ActiveRow.Cells("PFaUnd").Value > 1 Then
+                                    If Not Me.UltraGrid1.ActiveRow.Cells("PFaUnd").Value.ToString = "" AndAlso Me.UltraGrid1.ActiveRow.Cells("PFaUnd").Value > 1 Then
                                     Else
                                         ' With one unit, Importe equals the sale price, so Prepro
                                         ' is copied straight into it.

@@ -167,6 +167,18 @@ namespace Infragistics.Win.UltraWinGrid
 
         public object GetCellValue(UltraGridColumn column) { return GetValue(column); }
 
+        // The DataRowView the row stands for in its bound view; null for the add row.
+        public object ListObject
+        {
+            get
+            {
+                if (template || dataRow == null) return null;
+                DataView view = ParentRow == null && grid.RootView != null ? grid.RootView : dataRow.Table.DefaultView;
+                foreach (DataRowView drv in view) if (drv.Row == dataRow) return drv;
+                return null;
+            }
+        }
+
         internal bool IsStale
         {
             get
