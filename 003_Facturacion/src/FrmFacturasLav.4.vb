@@ -17,6 +17,8 @@ Private Sub Impfacturasimporte(ByVal fi As Date, ByVal ff As Date, ByVal imp As 
     Dsn = Ws.GetFacturasImporte(imp, fi, ff)
     If Dsn.Tables("facturaslav").Rows.Count = 0 Then
         MsgBox("No hay datos de facturas", MsgBoxStyle.Information, "Información")
+        reporte.Dispose()
+        Frepor.Dispose()
     Else
         ' lee el informe
         reporte.Load(ficheroReporte)
@@ -30,9 +32,15 @@ Private Sub Impfacturasimporte(ByVal fi As Date, ByVal ff As Date, ByVal imp As 
         ' lo envia al report
         Frepor.CrystalReportViewer1.ReportSource = reporte
         ' muestra el report
+        AddHandler Frepor.FormClosed, AddressOf Frepor_FormClosed
         Frepor.Show()
     End If
 
+End Sub
+Private Sub Frepor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Dim rep As ReportDocument = DirectCast(DirectCast(sender, FrmPreview).CrystalReportViewer1.ReportSource, ReportDocument)
+    rep.Close()
+    rep.Dispose()
 End Sub
 Private Sub UltraGrid1_AfterRowInsert(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.RowEventArgs)
 
@@ -121,6 +129,7 @@ Private Sub UltraGrid1_AfterExitEditMode(ByVal sender As Object, ByVal e As Syst
                 End If
                 If UltraGrid1.ActiveCell.Column.Key = "total" Then
                     controlnulos("PFaCos")
+                    If Convert.ToString(UltraGrid1.ActiveRow.Cells("total").Value) = "" Then UltraGrid1.ActiveRow.Cells("total").Value = 0
                     calculottotal("total")
                 End If
 

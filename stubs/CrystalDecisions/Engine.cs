@@ -43,6 +43,12 @@ namespace CrystalDecisions.CrystalReports.Engine
             DataSource = dataSet;
         }
 
+        /// <summary>Lets go of the data set; there is no open layout to close.</summary>
+        public void Close()
+        {
+            DataSource = null;
+        }
+
         /// <summary>Sets (or adds) the named parameter's value.</summary>
         public void SetParameterValue(string name, object val)
         {
