@@ -13,14 +13,15 @@ Partial Public Class FrmFacturasLav
         Try
             Select Case e.Cell.Column.Key
                 Case "boton"
-                    Dim ayuda As New Ayuda.Buscar
-                    ayuda.TipoBusqueda = "ARTICULO"
-                    ayuda.ShowDialog()
-                    ' Cells are written only when the search dialog was accepted; cancelling
-                    ' leaves the row unchanged.
-                    If ayuda.P_ACEPTAR = True Then
-                        poner(ayuda.Cod, ayuda.Desc)
-                    End If
+                    Using ayuda As New Ayuda.Buscar
+                        ayuda.TipoBusqueda = "ARTICULO"
+                        ayuda.ShowDialog()
+                        ' Cells are written only when the search dialog was accepted; cancelling
+                        ' leaves the row unchanged.
+                        If ayuda.P_ACEPTAR = True Then
+                            poner(ayuda.Cod, ayuda.Desc)
+                        End If
+                    End Using
                 Case "botondel"
                     ' With no active row this throws and the message box shows it.
                     UltraGrid1.ActiveRow.Delete()
@@ -47,12 +48,13 @@ Partial Public Class FrmFacturasLav
             Select Case e.KeyCode
 
                 Case Keys.F4
-                    Dim ayuda As New Ayuda.Buscar
-                    ayuda.TipoBusqueda = "ARTICULO"
-                    ayuda.ShowDialog()
-                    If ayuda.P_ACEPTAR = True Then
-                        poner(ayuda.Cod, ayuda.Desc)
-                    End If
+                    Using ayuda As New Ayuda.Buscar
+                        ayuda.TipoBusqueda = "ARTICULO"
+                        ayuda.ShowDialog()
+                        If ayuda.P_ACEPTAR = True Then
+                            poner(ayuda.Cod, ayuda.Desc)
+                        End If
+                    End Using
 
             End Select
 
