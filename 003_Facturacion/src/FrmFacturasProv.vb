@@ -96,6 +96,7 @@ Public Class FrmFacturasProv
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -122,7 +123,7 @@ Public Class FrmFacturasProv
             End Select
         End If
         ' oim shows the MDI parent's "TableLayoutPanel1" again. It needs MdiParent to be set.
-        ' Otherwise the exception is caught silently in FormClosed.
+        ' Otherwise FormClosed shows the exception's message.
         oim()
     End Sub
 
@@ -358,7 +359,7 @@ Public Class FrmFacturasProv
 
     Private Sub oim()
         ' The control is looked up by its name in the parent's control collection.
-        Dim controles As Form.ControlCollection = CType(Me.MdiParent.Controls, Form.ControlCollection)
+        Dim controles As Control.ControlCollection = Me.MdiParent.Controls
         controles("TableLayoutPanel1").Visible = True
     End Sub
 
@@ -599,7 +600,9 @@ Public Class FrmFacturasProv
                 If UltraGrid1.ActiveRow.Band.Key = "facturasprov" Then
                     If UltraGrid1.ActiveCell.Column.Key = "FacDat" Then
                         If UltraGrid1.ActiveRow.Cells("FacSer").Value <> "" Then
-                            If UltraGrid1.ActiveRow.Cells("FacDat").Value.ToString <> "" Then
+                            Dim vista As DataRowView = TryCast(UltraGrid1.ActiveRow.ListObject, DataRowView)
+                            If UltraGrid1.ActiveRow.Cells("FacDat").Value.ToString <> "" AndAlso _
+                               (vista Is Nothing OrElse vista.Row.RowState = DataRowState.Added OrElse vista.Row.RowState = DataRowState.Detached) Then
 
                                 'Cambiar el año
                                 Fecha = UltraGrid1.ActiveRow.Cells("FacDat").Value
@@ -613,8 +616,8 @@ Public Class FrmFacturasProv
                                 serie = UltraGrid1.ActiveRow.Cells("FacSer").Value
                                 ' The number is the highest stored for this series and two-digit
                                 ' year plus one. If the service returns 57, the row gets 58. This
-                                ' runs on every FacDat edit, so changing the date of an existing
-                                ' invoice also gives it a new number.
+                                ' runs only for invoices not yet saved, so an existing invoice
+                                ' keeps its number.
                                 UltraGrid1.ActiveRow.Cells("FacNum").Value = Ws.GetNumMaxFacturaProv(serie, Fecha.Year.ToString.Substring(2)) + 1
                             End If
                         End If
@@ -646,7 +649,7 @@ Public Class FrmFacturasProv
                                     ' A line that already has more than one unit keeps its units
                                     ' and cost. Only a line with one unit or fewer takes the
                                     ' catalogue cost. The empty branch leaves the row as it is.
-                                    If UltraGrid1.ActiveRow.Cells("PFaUnd").Value > 1 Then
+                                    If UltraGrid1.ActiveRow.Cells("PFaUnd").Value.ToString <> "" AndAlso UltraGrid1.ActiveRow.Cells("PFaUnd").Value > 1 Then
 
                                     Else
                                         UltraGrid1.ActiveRow.Cells("PFaUnd").Value = 1
