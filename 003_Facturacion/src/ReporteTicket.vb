@@ -45,6 +45,11 @@ Public Class ReporteTicket
             Bsfacturaslav.DataSource = Facturaslav
             Bsproductosfacturalav.DataSource = Productosfacturalav
 
+            CType(BsEmpresa, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Bscliente, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Bsfacturaslav, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Bsproductosfacturalav, System.ComponentModel.ISupportInitialize).EndInit()
+
             ' These names must match the dataset names declared in the .rdlc layout; a mismatch
             ' leaves that part of the ticket without data.
             Dim ReportDataSource1 As New Microsoft.Reporting.WinForms.ReportDataSource("Dsfacturaslav_empresa")
