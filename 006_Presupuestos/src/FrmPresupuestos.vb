@@ -68,6 +68,7 @@ Public Class FrmPresupuestos
     Private Sub IniciarDatos(ByVal Numpre As String)
         ' A non-empty number loads one quote and sets Frel to "C". An empty string loads every
         ' quote and sets Frel to "T".
+        If DsPre IsNot Nothing Then Salir()
         If Numpre <> "" Then
             DsPre = Listas.Ws.GetPresupuesto(Numpre)
             Frel = "C"
@@ -172,6 +173,7 @@ Public Class FrmPresupuestos
             End If
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -555,7 +557,7 @@ Public Class FrmPresupuestos
             coste = row.GetCellValue(summarySettings.SourceColumn.Band.Columns("Coste"))
             Dim importe As Object = row.GetCellValue(summarySettings.SourceColumn.Band.Columns("Importe"))
             ' Lines with an empty or zero rate add nothing to either sum.
-            If iva Is DBNull.Value Or iva = 0 Then
+            If iva Is DBNull.Value OrElse iva = 0 Then
 
             Else
                 Try
@@ -689,7 +691,7 @@ Public Class FrmPresupuestos
             Dim clv As Object = row.GetCellValue(summarySettings.SourceColumn.Band.Columns("Coste"))
             Dim codref As Object = row.GetCellValue(summarySettings.SourceColumn.Band.Columns("PPrTip"))
             Dim valor As Decimal
-            If clv Is DBNull.Value Or clv = 0 Then
+            If clv Is DBNull.Value OrElse clv = 0 Then
 
             Else
                 Try
@@ -737,7 +739,7 @@ Public Class FrmPresupuestos
             Dim clv As Object = row.GetCellValue(summarySettings.SourceColumn.Band.Columns("Importe"))
             Dim codref As Object = row.GetCellValue(summarySettings.SourceColumn.Band.Columns("PPrTip"))
             Dim valor As Decimal
-            If clv Is DBNull.Value Or clv = 0 Then
+            If clv Is DBNull.Value OrElse clv = 0 Then
 
             Else
                 Try
@@ -799,7 +801,7 @@ Public Class FrmPresupuestos
         Try
             EliminarPresupuesto()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
