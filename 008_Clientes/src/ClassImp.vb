@@ -124,8 +124,10 @@ Public Class ClassImp
 
             ' The baud rate is read from the configuration column named stockminimo.
             Puerto.BaudRate = stockminimo
+            Puerto.PortName = Nomimpresora
             Puerto.Close()
             Puerto.Open()
+            Try
 
             Dim unidadeskilo As Decimal
             Dim preciobruto, preciorealkilo As Decimal
@@ -156,7 +158,9 @@ Public Class ClassImp
 
             Next
 
-            Puerto.Close()
+            Finally
+                Puerto.Close()
+            End Try
 
         Else
 
