@@ -64,9 +64,9 @@ Public Class FrmClientesnew
         If Not TxtNomCli.Text = "" Then SNom = "%" & TxtNomCli.Text & "%" Else SNom = ""
         If Not TxtLoc.Text = "" Then SLoc = "%" & TxtLoc.Text & "%" Else SLoc = "Null"
 
+        If Ds.HasChanges() AndAlso MsgBox("Hay modificaciones pendientes. ¿ Desea guardar los cambios ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Ayuda.Listas.Ws.SaveClientes(Ds)
         Cursor = Cursors.WaitCursor
-        ' This replaces Ds. Unsaved edits in the previous result are then outside what FormClosed
-        ' checks.
+        ' This replaces Ds. Pending edits in the previous result are offered for saving first.
         Ds = Ayuda.Listas.Ws.GetClientes(SCli, SCpo, SNom, SLoc)
         ClienteBindingSource.DataSource = Ds
         ' Rows whose client number is 0 are kept in Ds but hidden from the grid.
@@ -79,6 +79,7 @@ Public Class FrmClientesnew
         Try
             consulta()
         Catch ex As Exception
+            Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -121,7 +122,12 @@ Public Class FrmClientesnew
         Dim f As New Cliente()
         f.ShowDialog()
         ' The list reloads with the current search boxes only when the dialog sets r to 1.
-        If f.r = 1 Then Call consulta()
+        Try
+            If f.r = 1 Then Call consulta()
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 
@@ -139,14 +145,15 @@ Public Class FrmClientesnew
         Dim f As Form
         ' An invoices window already open under this name is brought forward instead of opening
         ' another.
-        For Each f In MyBase.MdiChildren
-            If f.Name = "frmFacturaslav" Then
+        For Each f In Application.OpenForms
+            If f.Name = "FrmFacturasLav" Then
                 f.Activate()
                 Return
             End If
         Next
 
         Dim NewMDIChild As New Facturacion.FrmFacturasLav
+        NewMDIChild.MdiParent = Me.MdiParent
         NewMDIChild.Show()
         Return
 
