@@ -30,6 +30,8 @@ Public Class FrmTicketsCliente
         enlaceDatos()
         total()
         GetIva()
+        If IsNumeric(CmbIVA.Text) AndAlso CInt(CmbIVA.Text) <= 0 Then tipo = "B"
+        Clase = tipo
         ' Substring(2) keeps the last two digits of the year. The next number is the current
         ' maximum plus one.
         TxtNumfac.Text = Ws.GetNumMaxFactura(tipo, Date.Now.Year.ToString.Substring(2)) + 1
@@ -96,6 +98,10 @@ Public Class FrmTicketsCliente
             ' Tickets are taken off the customer only if printing returned without an exception;
             ' otherwise they stay listed.
             Ws.QuitarTicketsCliente(Numcli, CADTck, CADTckCaja)
+            DsCT = Ws.GetticketsClente(Numcli)
+            enlaceDatos()
+            total()
+            CmbIVA_TextChanged(CmbIVA, EventArgs.Empty)
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
