@@ -116,6 +116,7 @@ Public Class Retirada
         For i = 0 To IndexNum - 1
             tickets &= Cant.GetValue(i)
         Next
+        IndexNum = 0
 
         ' This replaces the amount built from note and coin clicks; it does not add to it.
         TxtSalida.Text = Format(CDbl(tickets), "##,##0.00")
