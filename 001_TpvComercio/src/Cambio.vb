@@ -324,15 +324,15 @@ Public Class Cambio
         Try
             Select Case p_accion
                 Case "PONER"
-                    ret = True
                     ' Implicit conversion from the formatted text, with the same culture rules as
                     ' CDbl.
                     a = TxtTotalCambio.Text
                     Acumulado += CDbl(TxtTotalCambio.Text)
-                Case "SACAR"
                     ret = True
+                Case "SACAR"
                     SalidaActual = TxtTotalCambio.Text
                     Acumulado += CDbl(TxtTotalCambio.Text)
+                    ret = True
             End Select
             Me.Close()
         Catch ex As Exception
