@@ -209,7 +209,7 @@ Partial Public Class Fprincipal7
                 fich = Afam.Rows(x).Item(p_imgpro).ToString()
                 exi = System.IO.File.Exists(fich)
                 If exi = True Then 'Si el archivo existe... la cargamos
-                    obj.GetType.GetProperty("BackgroundImage").SetValue(obj, Image.FromFile(Afam.Rows(x).Item(p_imgpro).ToString()), Nothing)
+                    CambiarFondo(obj, Image.FromFile(Afam.Rows(x).Item(p_imgpro).ToString()))
                 Else  'Sino existe salir de aqui con un boton sin imagen.
                     obj.GetType.GetProperty("Text").SetValue(obj, Afam.Rows(x).Item(p_despro).ToString(), Nothing)
                     ' Colour is applied only when the product is shown as text, not when its image
@@ -301,31 +301,31 @@ Partial Public Class Fprincipal7
         ' the previous one runs throws ("WebClient does not support concurrent I/O operations").
         If PBPsig.ImageLocation <> locflecha1 Then PBPsig.ImageLocation = locflecha1
         BtnProd1.Text = ""
-        BtnProd1.BackgroundImage = Nothing
+        CambiarFondo(BtnProd1, Nothing)
         BtnProd2.Text = ""
-        BtnProd2.BackgroundImage = Nothing
+        CambiarFondo(BtnProd2, Nothing)
         BtnProd3.Text = ""
-        BtnProd3.BackgroundImage = Nothing
+        CambiarFondo(BtnProd3, Nothing)
         BtnProd4.Text = ""
-        BtnProd4.BackgroundImage = Nothing
+        CambiarFondo(BtnProd4, Nothing)
         BtnProd5.Text = ""
-        BtnProd5.BackgroundImage = Nothing
+        CambiarFondo(BtnProd5, Nothing)
         BtnProd6.Text = ""
-        BtnProd6.BackgroundImage = Nothing
+        CambiarFondo(BtnProd6, Nothing)
         BtnProd7.Text = ""
-        BtnProd7.BackgroundImage = Nothing
+        CambiarFondo(BtnProd7, Nothing)
         BtnProd8.Text = ""
-        BtnProd8.BackgroundImage = Nothing
+        CambiarFondo(BtnProd8, Nothing)
         BtnProd9.Text = ""
-        BtnProd9.BackgroundImage = Nothing
+        CambiarFondo(BtnProd9, Nothing)
         BtnProd10.Text = ""
-        BtnProd10.BackgroundImage = Nothing
+        CambiarFondo(BtnProd10, Nothing)
         BtnProd11.Text = ""
-        BtnProd11.BackgroundImage = Nothing
+        CambiarFondo(BtnProd11, Nothing)
         BtnProd12.Text = ""
-        BtnProd12.BackgroundImage = Nothing
+        CambiarFondo(BtnProd12, Nothing)
         BtnProd13.Text = ""
-        BtnProd13.BackgroundImage = Nothing
+        CambiarFondo(BtnProd13, Nothing)
         If PBPant.ImageLocation <> locflecha2 Then PBPant.ImageLocation = locflecha2
     End Sub
     Public Sub IniImagenesFamilia()
