@@ -146,10 +146,14 @@ Partial Public Class Fprincipal7
         ds = Ws.GetConfig()
         puertoserie = ds.Tables(0).Rows(0).Item("portcajon")
         p_cajonPalas = Chr(27) + Chr(112) + Chr(48) + Chr(55) + Chr(121)
-        sp.PortName = puertoserie
-        sp.Open()
-        sp.Write(p_cajonPalas)
-        sp.Close()
+        Try
+            sp.PortName = puertoserie
+            sp.Open()
+            sp.Write(p_cajonPalas)
+        Finally
+            sp.Close()
+            sp.Dispose()
+        End Try
     End Sub
     Private Sub aperturacajon()
 
