@@ -305,6 +305,30 @@ Public Class VentasTests
     End Sub
 
     ''' <summary>
+    ''' On a recovered sale a deleted line stays in the table as deleted; the next product goes to
+    ''' a new line and leaves the others as they were.
+    ''' </summary>
+    <Fact>
+    Public Sub RecuperarVentaBorrarLineaYAnadirOtra()
+        Abrir()
+        Try
+            v.BtnProd1.PerformClick()
+            v.BtnProd2.PerformClick()
+            v.Button18.PerformClick()
+            AlAbrir(Of FrmSuspensos)(Sub(f) f.BtnAceptar.PerformClick())
+            v.Button20.PerformClick()
+            v.UltraGrid1.ActiveRow = v.UltraGrid1.Rows(0)
+            v.Button11.PerformClick()
+            v.BtnProd3.PerformClick()
+            Assert.Equal("102,103", Codigos())
+            Assert.Equal("3,00", v.TxtTotal.Text)
+            Assert.Empty(Mensajes)
+        Finally
+            Cerrar(mdi)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A suspended sale is kept when the sales screen closes and listed when it opens again on
     ''' the same till.
     ''' </summary>
