@@ -122,6 +122,23 @@ Public Class GestionCobrosTests
         End Using
     End Sub
 
+    ''' <summary>Un número mal tecleado (dos comas) se rechaza y el siguiente empieza de cero.</summary>
+    <Fact>
+    Public Sub CambioMalTecleadoSePuedeTeclearDeNuevo()
+        Using dlg As New Dialogos(Sub(m) m.DialogResult = DialogResult.OK, Sub(m) m.DialogResult = DialogResult.OK)
+            Using f As New Cambio With {.p_accion = "SACAR", .Acumulado = 30}
+                f.Show()
+                f.Num1.PerformClick()
+                f.BtnDec.PerformClick()
+                f.BtnDec.PerformClick()
+                f.BtnOK.PerformClick()
+                f.Num5.PerformClick()
+                f.BtnOK.PerformClick()
+                Assert.Equal(Format(5, "##,##0.00"), f.TxtTotalCambio.Text)
+            End Using
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Limpiar()
     End Sub
