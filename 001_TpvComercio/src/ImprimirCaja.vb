@@ -137,9 +137,12 @@ Partial Public Class ImprimirCaja
     Private Sub PrintPageHandler(ByVal sender As Object, ByVal args As PrintPageEventArgs)
 
         Dim printFont As New System.Drawing.Font("Microsoft San Serif", 8)
+        Dim fuente As New System.Drawing.Font(printFont, FontStyle.Regular)
 
         ' The whole text goes in one call at (50, 50), with no paging.
-        args.Graphics.DrawString(TextToBePrinted, New System.Drawing.Font(printFont, FontStyle.Regular), Brushes.Black, 50, 50)
+        args.Graphics.DrawString(TextToBePrinted, fuente, Brushes.Black, 50, 50)
+        fuente.Dispose()
+        printFont.Dispose()
 
 
     End Sub
