@@ -155,6 +155,27 @@ Public Class GestionCajasTests
         Assert.True(SeImprime(antes))
     End Sub
 
+    <Fact>
+    Public Sub CierreDeCajaDeOtraFechaCierraLaCajaMostrada()
+        Sql("insert into cajas (CajNum, CajDat, CajCer) values (@p0, @p1, 0)", Caja + 1, Dia.AddDays(1))
+        Sql("insert into cambio (CamImp, CamSal, CamCaj) values (50, 0, @p0)", Caja + 1)
+        Try
+            Using f As New CerrarCaja With {.v_Numcaja = Caja, .v_fechaCaja = Dia}
+                f.Show()
+                f.TxtReal.Text = "105"
+                f.DateTimePicker1.Value = Dia.AddDays(1)
+                f.Button2.PerformClick()
+                f.BtnCerrar.PerformClick()
+            End Using
+            Assert.Equal(0, CInt(Sql("select CajCer from cajas where CajNum = @p0", Caja)))
+            Assert.Equal(1, CInt(Sql("select CajCer from cajas where CajNum = @p0", Caja + 1)))
+            Assert.Equal(55D, CDec(Sql("select CajDes from cajas where CajNum = @p0", Caja + 1)))
+        Finally
+            Sql("delete from cambio where CamCaj = @p0", Caja + 1)
+            Sql("delete from cajas where CajNum = @p0", Caja + 1)
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Limpiar()
     End Sub

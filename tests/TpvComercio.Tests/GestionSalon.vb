@@ -56,6 +56,19 @@ Public Class GestionSalonTests
     End Sub
 
     <Fact>
+    Public Sub SalonNoVuelveACobrarLaMesaCobrada()
+        OcuparPrimera("salon", Function() New Ayuda.Datos().GetSalon())
+        Using dlg As New Dialogos(), f As New Salon With {.Numcaja = Caja}
+            f.Show()
+            dlg.Y(Of Cobros)(AddressOf CobrarConAceptar)
+            DobleClic(f.DataGridView1)
+            DobleClic(f.DataGridView1)
+            Assert.True(dlg.Respondidas)
+            Assert.Empty(dlg.Inesperadas)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BarraMuestraLaPlazaOcupadaYLaCobra()
         Dim cod As String = OcuparPrimera("habitaciones", Function() New ClassDatos.Service().GetHabitacion().Tables(0))
         Using dlg As New Dialogos(), f As New Frmhab With {.Numcaja = Caja}
@@ -73,6 +86,19 @@ Public Class GestionSalonTests
         End Using
         Assert.Equal("EFECTIVO", CStr(Sql("select TckPag from tickets where TckCaj = @p0 and TckNum = @p1", Caja, Ticket)))
         Assert.Equal(0, CInt(Sql("select TckMes from habitaciones where CodMes = @p0", cod)))
+    End Sub
+
+    <Fact>
+    Public Sub BarraNoVuelveACobrarLaPlazaCobrada()
+        OcuparPrimera("habitaciones", Function() New ClassDatos.Service().GetHabitacion().Tables(0))
+        Using dlg As New Dialogos(), f As New Frmhab With {.Numcaja = Caja}
+            f.Show()
+            dlg.Y(Of Cobros)(AddressOf CobrarConAceptar)
+            DobleClic(f.DataGridView1)
+            DobleClic(f.DataGridView1)
+            Assert.True(dlg.Respondidas)
+            Assert.Empty(dlg.Inesperadas)
+        End Using
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
