@@ -381,7 +381,7 @@ Public Class Tickets
         ' Procedimiento para actualizar la informacion de productos en función de 
         ' la selección en el Grid de tickets
         '-----------------------------------------------------------------------
-        If Not Me.DataGridView2.CurrentRow.Cells("TckNum") Is Nothing Then
+        If Not Me.DataGridView2.CurrentRow Is Nothing AndAlso Not Me.DataGridView2.CurrentRow.Cells("TckNum").Value Is Nothing Then
             If Me.DataGridView2.CurrentRow.Cells("TckNum").Value.ToString <> "" Then
                 Me.Productos_Tickets(CInt(Me.DataGridView2.CurrentRow.Cells("TckNum").Value), CInt(Me.DataGridView1.CurrentRow.Cells("CajNum").Value))
             End If
