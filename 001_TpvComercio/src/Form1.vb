@@ -25,6 +25,7 @@ Public Class Form1
       ' Only the first table of ds feeds the report.
       dt = ds.Tables(0)
       datas.DataSource = dt '4º detapa: Establece como Origen de Datos el objeto BindingSource
+      CType(datas, System.ComponentModel.ISupportInitialize).EndInit()
 
       ' This name must match the dataset name inside the report file, or the report cannot bind
       ' its rows.
