@@ -52,6 +52,17 @@ Public Class GestionCajasTests
         End Using
     End Sub
 
+    ''' <summary>Una consulta sin cajas tras otra con filas deja la lista vacía, no la anterior.</summary>
+    <Fact>
+    Public Sub ConsultaSinCajasTrasOtraConFilasVaciaLaLista()
+        Using f As FrmControlTickets = Abrir()
+            f.dtini.Value = New Date(1990, 1, 1)
+            f.dtfin.Value = New Date(1990, 1, 1)
+            f.AbrirToolStripButton.PerformClick()
+            Assert.Equal(0, f.UltraGrid1.Rows.Count)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TicketEditadoSeGuarda()
         Using f As FrmControlTickets = Abrir()
@@ -95,6 +106,21 @@ Public Class GestionCajasTests
         Assert.DoesNotContain("BARRA", t)
     End Sub
 
+    ''' <summary>El ticket de la mesa M12 se reimprime con la mesa 12, no la 1.</summary>
+    <Fact>
+    Public Sub TicketDeMesaDeDosCifrasSeReimprimeConSuNumero()
+        Sql("update tickets set mesa = 'M12' where TckCaj = @p0 and TckNum = 1", Caja)
+        Dim antes As Integer = Impresos()
+        Using f As FrmControlTickets = Abrir()
+            f.UltraGrid1.ActiveRow = FilaDe(f.UltraGrid1, "TckNum", 1)
+            Using dlg As New Dialogos()
+                f.ToolStripButton2.PerformClick()
+                Assert.Empty(dlg.Inesperadas)
+            End Using
+        End Using
+        Assert.Contains("MESA Nº: 12", TextoImpreso(antes))
+    End Sub
+
     <Fact>
     Public Sub DetalleDelTicketEditadoSeGuarda()
         Dim vistas As Integer
@@ -115,6 +141,25 @@ Public Class GestionCajasTests
         End Using
         Assert.Equal(1, vistas)
         Assert.Equal(5, CInt(Sql("select PtkCan from productosticket where PtkCaj = @p0 and PtkNum = 1", Caja)))
+    End Sub
+
+    ''' <summary>Tras Recargar, la línea borrada con el navegador se borra al guardar.</summary>
+    <Fact>
+    Public Sub DetalleRecargadoBorraLaLineaAlGuardar()
+        Using f As FrmControlTickets = Abrir()
+            f.UltraGrid1.ActiveRow = FilaDe(f.UltraGrid1, "TckNum", 1)
+            Using dlg As New Dialogos(Sub(d)
+                                          Dim det As FrmDetalleTicket = CType(d, FrmDetalleTicket)
+                                          det.AbrirToolStripButton.PerformClick()
+                                          det.BindingNavigatorDeleteItem.PerformClick()
+                                          det.GuardarToolStripButton.PerformClick()
+                                          det.Close()
+                                      End Sub)
+                f.ToolStripButton4.PerformClick()
+                Assert.Empty(dlg.Inesperadas)
+            End Using
+        End Using
+        Assert.Equal(0, CInt(Sql("select count(*) from productosticket where PtkCaj = @p0 and PtkNum = 1", Caja)))
     End Sub
 
     <Fact>
