@@ -212,9 +212,7 @@ Public Class FrmFacturas
         Try
             Me.Cursor = Cursors.WaitCursor
             Select Case Me.Frel
-                Case "C"
-
-                Case "T"
+                Case "C", "T"
                     Ws.SaveAllFacturas(DsPre)
                     ' Accepting after the save clears the pending-change marks, so HasChanges is
                     ' false when the form closes.
