@@ -179,6 +179,7 @@ Public Class FrmFacturas
             End If
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -235,6 +236,7 @@ Public Class FrmFacturas
             End If
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
