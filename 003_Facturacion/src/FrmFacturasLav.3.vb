@@ -106,6 +106,7 @@ Partial Public Class FrmFacturasLav
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
