@@ -601,7 +601,7 @@ Public Class FrmFacturasProv
             If Not UltraGrid1.ActiveRow Is Nothing Then
                 If UltraGrid1.ActiveRow.Band.Key = "facturasprov" Then
                     If UltraGrid1.ActiveCell.Column.Key = "FacDat" Then
-                        If UltraGrid1.ActiveRow.Cells("FacSer").Value <> "" Then
+                        If UltraGrid1.ActiveRow.Cells("FacSer").Value.ToString <> "" Then
                             Dim vista As DataRowView = TryCast(UltraGrid1.ActiveRow.ListObject, DataRowView)
                             If UltraGrid1.ActiveRow.Cells("FacDat").Value.ToString <> "" AndAlso _
                                (vista Is Nothing OrElse vista.Row.RowState = DataRowState.Added OrElse vista.Row.RowState = DataRowState.Detached) Then
