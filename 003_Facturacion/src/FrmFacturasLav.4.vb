@@ -67,7 +67,7 @@ Private Sub UltraGrid1_AfterExitEditMode(ByVal sender As Object, ByVal e As Syst
         If UltraGrid1.ActiveRow IsNot Nothing Then
             If UltraGrid1.ActiveRow.Band.Key = "facturaslav" Then
                 If UltraGrid1.ActiveCell.Column.Key = "FacDat" Then
-                    If UltraGrid1.ActiveRow.Cells("FacSer").Value <> "" Then
+                    If UltraGrid1.ActiveRow.Cells("FacSer").Value.ToString <> "" Then
 
                         If UltraGrid1.ActiveRow.Cells("FacDat").Value.ToString <> "" Then
                             Dim fecha As Date = CDate(UltraGrid1.ActiveRow.Cells("FacDat").Value)
