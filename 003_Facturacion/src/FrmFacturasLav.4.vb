@@ -77,8 +77,11 @@ Private Sub UltraGrid1_AfterExitEditMode(ByVal sender As Object, ByVal e As Syst
                             Dim serie As String = UltraGrid1.ActiveRow.Cells("FacSer").Value
                             ' The new number is one above the highest number the service returns
                             ' for this series and two-digit year. A header with an empty FacSer
-                            ' gets no number.
-                            UltraGrid1.ActiveRow.Cells("FacNum").Value = Ws.GetNumMaxFacturalav(serie, fecha.Year.ToString.Substring(2)) + 1
+                            ' gets no number, and a saved invoice keeps its own.
+                            Dim drv As DataRowView = TryCast(UltraGrid1.ActiveRow.ListObject, DataRowView)
+                            If drv Is Nothing OrElse Not drv.Row.HasVersion(DataRowVersion.Original) Then
+                                UltraGrid1.ActiveRow.Cells("FacNum").Value = Ws.GetNumMaxFacturalav(serie, fecha.Year.ToString.Substring(2)) + 1
+                            End If
                         End If
                     End If
                 End If
