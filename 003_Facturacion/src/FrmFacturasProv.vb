@@ -569,6 +569,8 @@ Public Class FrmFacturasProv
         ' An empty result shows a message and opens no report.
         If Dsn.Tables("facturasprov").Rows.Count = 0 Then
             MsgBox("No hay datos del pedido", MsgBoxStyle.Information, "Información")
+            reporte.Dispose()
+            vistaprevia.Dispose()
             Exit Sub
         End If
 
@@ -583,7 +585,13 @@ Public Class FrmFacturasProv
         reporte.SetParameterValue("@fecha", Format(Now, "dd-MM-yyyy"))
         reporte.SetParameterValue("@imp", imp)
         vistaprevia.CrystalReportViewer1.ReportSource = reporte
+        AddHandler vistaprevia.FormClosed, AddressOf vistaprevia_FormClosed
         vistaprevia.Show()
+    End Sub
+    Private Sub vistaprevia_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Dim rep As CrystalDecisions.CrystalReports.Engine.ReportDocument = DirectCast(DirectCast(sender, FrmPreview).CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        rep.Close()
+        rep.Dispose()
     End Sub
 
     Private Sub UltraGrid1_AfterExitEditMode(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraGrid1.AfterExitEditMode
