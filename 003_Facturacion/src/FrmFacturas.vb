@@ -152,6 +152,9 @@ Public Class FrmFacturas
             End Select
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Bss.Dispose()
+            If FrmF4 IsNot Nothing Then FrmF4.Dispose()
         End Try
     End Sub
 
