@@ -129,16 +129,17 @@ Public Class FrmFacturasProv
 
     Private Sub FrmFacturas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
-            Dim f4form As New Ayuda.F4
-            Select Case e.KeyCode
-                Case Keys.F4
-                    f4form.ShowDialog()
-                    ' The product chosen in the dialog is written to the active row. If that row
-                    ' is a header, the PFaCod cell does not exist and the error is shown in a
-                    ' message.
-                    UltraGrid1.ActiveRow.Cells("PFaCod").Value = f4form.Codpro
-                    UltraGrid1.ActiveRow.Cells("PFaCon").Value = f4form.DesPro
-            End Select
+            Using f4form As New Ayuda.F4
+                Select Case e.KeyCode
+                    Case Keys.F4
+                        f4form.ShowDialog()
+                        ' The product chosen in the dialog is written to the active row. If that row
+                        ' is a header, the PFaCod cell does not exist and the error is shown in a
+                        ' message.
+                        UltraGrid1.ActiveRow.Cells("PFaCod").Value = f4form.Codpro
+                        UltraGrid1.ActiveRow.Cells("PFaCon").Value = f4form.DesPro
+                End Select
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
