@@ -133,12 +133,13 @@ Public Class FrmPresupuestos
         Try
             Select Case e.KeyCode
                 Case Keys.F4 'Buscar Refernecia 
-                    Dim bus As New Buscar
-                    bus.TipoBusqueda = "ARTICULO"
-                    bus.ShowDialog()
-                    If bus.P_ACEPTAR = True Then
-                        poner(bus.Cod, bus.Desc)
-                    End If
+                    Using bus As New Buscar
+                        bus.TipoBusqueda = "ARTICULO"
+                        bus.ShowDialog()
+                        If bus.P_ACEPTAR = True Then
+                            poner(bus.Cod, bus.Desc)
+                        End If
+                    End Using
 
             End Select
         Catch ex As Exception
@@ -767,13 +768,14 @@ Public Class FrmPresupuestos
             Select Case e.Cell.Column.Key
                 Case "boton"
 
-                    Dim bus As New Buscar
-                    bus.TipoBusqueda = "ARTICULO"
-                    bus.ShowDialog()
+                    Using bus As New Buscar
+                        bus.TipoBusqueda = "ARTICULO"
+                        bus.ShowDialog()
 
-                    If bus.P_ACEPTAR = True Then
-                        poner(bus.Cod, bus.Desc)
-                    End If
+                        If bus.P_ACEPTAR = True Then
+                            poner(bus.Cod, bus.Desc)
+                        End If
+                    End Using
                 Case "botondel"
                     UltraGrid1.ActiveRow.Delete()
             End Select
