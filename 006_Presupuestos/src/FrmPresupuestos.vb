@@ -359,7 +359,7 @@ Public Class FrmPresupuestos
                                 ' A line that already has more than one unit keeps its data.
                                 ' Otherwise the description, cost, price and rate are loaded and
                                 ' units are reset to 1.
-                                If UltraGrid1.ActiveRow.Cells("PPrUnd").Value > 1 Then
+                                If UltraGrid1.ActiveRow.Cells("PPrUnd").Value.ToString <> "" AndAlso UltraGrid1.ActiveRow.Cells("PPrUnd").Value > 1 Then
 
                                 Else
 
