@@ -68,6 +68,20 @@ Public Class FacturasProvPruebas
     End Sub
 
     <Fact>
+    Public Sub CorregirLaFechaDeUnPedidoGuardadoConservaSuNumero()
+        Proveedor(8303, "PROVEEDOR FECHA")
+        Pedido("F", "983031", 8303, Today, New Object() {"98101", "DETERGENTE", 2, 3})
+        Dim f = Abrir()
+        Using d As New Dialogos()
+            Buscar(f, "983031")
+            Dim cab = f.UltraGrid1.ActiveRow
+            Escribir(f.UltraGrid1, cab, "FacDat", Today.AddDays(-1))
+            Assert.Equal("983031", cab.Cells("FacNum").Value.ToString)
+            Assert.Empty(d.Inesperadas)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EliminarPedidoSoloSinDetalle()
         Proveedor(8303, "PROVEEDOR ELIMINAR")
         Pedido("F", "983031", 8303, Today)

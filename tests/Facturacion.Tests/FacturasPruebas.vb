@@ -57,6 +57,54 @@ Public Class FacturasPruebas
     End Sub
 
     <Fact>
+    Public Sub GuardarUnaFacturaBuscadaPorNumero()
+        Cliente(8205, "CLIENTE UNA FACTURA")
+        FacturaVenta("F", 982051, 8205, Today, New Object() {"98101", "LAVADO", 1, 10, 21})
+        Dim f = Abrir()
+        Dim g = f.UltraGrid1
+        Using d As New Dialogos()
+            f.tBuscar.Text = "982051"
+            f.ToolStripButton10.PerformClick()
+            Escribir(g, Fila(g, 982051).ChildBands(0).Rows(0), "PFaUnd", 3)
+            f.ToolStripButton7.PerformClick()
+            Assert.Empty(d.Inesperadas)
+        End Using
+        Assert.Equal(3.0, CDbl(Sql("SELECT PFaUnd FROM productosfactura WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = 982051", Ano(Today))), 3)
+    End Sub
+
+    <Fact>
+    Public Sub CerrarConCambiosTrasGuardarPreguntaYLosGuarda()
+        Cliente(8206, "CLIENTE CIERRE")
+        FacturaVenta("F", 982061, 8206, Today, New Object() {"98101", "LAVADO", 1, 10, 21})
+        Dim f = Abrir()
+        Dim g = f.UltraGrid1
+        f.ToolStripButton8.PerformClick()
+        Dim linea = Fila(g, 982061).ChildBands(0).Rows(0)
+        Escribir(g, linea, "PFaUnd", 2)
+        f.ToolStripButton7.PerformClick()
+        Escribir(g, linea, "PFaUnd", 5)
+        Using d As New Dialogos(Dialogos.Responder(DialogResult.Yes))
+            f.Close()
+            Assert.Contains("modificaciones pendientes", String.Join("|", d.Textos))
+        End Using
+        Assert.Equal(5.0, CDbl(Sql("SELECT PFaUnd FROM productosfactura WHERE PFaSer = 'F' AND PFaAno = @p0 AND PFaNum = 982061", Ano(Today))), 3)
+    End Sub
+
+    <Fact>
+    Public Sub CorregirLaFechaDeUnaFacturaGuardadaConservaSuNumero()
+        Cliente(8207, "CLIENTE FECHA")
+        FacturaVenta("F", 982071, 8207, Today, New Object() {"98101", "LAVADO", 1, 10, 21})
+        Dim f = Abrir()
+        Using d As New Dialogos()
+            f.ToolStripButton8.PerformClick()
+            Dim cab = Fila(f.UltraGrid1, 982071)
+            Escribir(f.UltraGrid1, cab, "FacDat", Today.AddDays(-1))
+            Assert.Equal(982071, CInt(cab.Cells("FacNum").Value))
+            Assert.Empty(d.Inesperadas)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImprimirFacturaYNota()
         Cliente(8203, "CLIENTE NOTA")
         FacturaVenta("F", 982031, 8203, Today, New Object() {"98101", "LAVADO", 3, 10, 21})

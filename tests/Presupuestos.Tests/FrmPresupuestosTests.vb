@@ -53,6 +53,24 @@ Public Class FrmPresupuestosTests
     End Sub
 
     <Fact>
+    Public Sub BuscarConCambiosPendientesPreguntaSiGuardarlos()
+        Dim f = Abrir()
+        f.AbrirToolStripButton.PerformClick()
+        Dim tornillo = Fila(f, 1).ChildBands(0).Rows.Single(Function(r) CStr(r.Cells("PPrCod").Value) = "98501")
+        f.UltraGrid1.ActiveCell = tornillo.Cells("PPrUnd")
+        f.UltraGrid1.PerformAction(UltraGridAction.EnterEditMode)
+        tornillo.Cells("PPrUnd").Value = 3
+        f.UltraGrid1.PerformAction(UltraGridAction.ExitEditMode)
+
+        f.TxtBuscar.Text = "2"
+        Dim vistos = ConDialogos(Sub() f.BuscarToolStripButton1.PerformClick())
+        Assert.Equal(1, vistos.Count)
+        Assert.Equal({2}, Numeros(f))
+        Assert.Equal(3.0, CDbl(Sql("select PPrUnd from detallepresupuesto where PPrNum = 1 and PPrCod = '98501'")), 6)
+        Assert.Empty(ConDialogos(AddressOf f.Close))
+    End Sub
+
+    <Fact>
     Public Sub NuevoPresupuestoConLineasPorCodigoYPorCodigoDeBarrasSeGuarda()
         Dim f = Abrir()
         f.AbrirToolStripButton.PerformClick()
