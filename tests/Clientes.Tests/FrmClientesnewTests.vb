@@ -3,12 +3,12 @@ Imports Clientes
 
 Public Class FrmClientesnewTests
 
-    Private Function Abrir() As FrmClientesnew
+    Private Function Abrir(Optional ByVal principal As Form = Nothing) As FrmClientesnew
         Sql("delete from cliente")
         Sql("insert into cliente (CliNum, CliNom, CliNif, CliLoc, CliTel) values " &
             "(1, 'ANA PÉREZ', '12345678Z', 'SORIA', '975000001'), (2, 'LUIS GARCÍA', '87654321X', 'ÁGREDA', '976000002'), " &
             "(3, 'MARTA RUIZ', '11111111H', 'ALMAZÁN', '975000003')")
-        Dim f As New FrmClientesnew
+        Dim f As New FrmClientesnew With {.MdiParent = principal}
         f.Show()
         Return f
     End Function
@@ -67,6 +67,19 @@ Public Class FrmClientesnewTests
     End Sub
 
     <Fact>
+    Public Sub BuscarOtraVezConCambiosSinGuardarPreguntaYGuardaAlResponderSi()
+        Dim f = Abrir()
+        Buscar(f, "3", "", "", "")
+        f.UltraGrid1.Rows(0).Cells("CliTel").Value = "975888888"
+        Dim vistos = ConDialogos(Sub() Buscar(f, "1", "", "", ""))
+
+        Assert.Equal(1, vistos.Count)
+        Assert.Equal("975888888", Sql("select CliTel from cliente where CliNum = 3"))
+        Assert.Equal({"ANA PÉREZ"}, Nombres(f))
+        Assert.Empty(ConDialogos(AddressOf f.Close))
+    End Sub
+
+    <Fact>
     Public Sub FacturasAbreLaPantallaDeFacturas()
         Dim f = Abrir()
         Dim vistos = ConDialogos(Sub() f.ToolStripButton2.PerformClick())
@@ -76,6 +89,22 @@ Public Class FrmClientesnewTests
         ConDialogos(AddressOf facturas.Close)
         ConDialogos(AddressOf f.Close)
         Assert.Empty(vistos)
+    End Sub
+
+    <Fact>
+    Public Sub FacturasDosVecesAbreUnaSolaPantallaHijaDeLaVentanaPrincipal()
+        Dim principal As New Form With {.IsMdiContainer = True}
+        principal.Show()
+        Dim f = Abrir(principal)
+        ConDialogos(Sub() f.ToolStripButton2.PerformClick())
+        ConDialogos(Sub() f.ToolStripButton2.PerformClick())
+
+        Dim facturas = Application.OpenForms.OfType(Of Facturacion.FrmFacturasLav).ToList()
+        Dim padres = facturas.Select(Function(x) x.MdiParent).ToList()
+        facturas.ForEach(Sub(x) ConDialogos(AddressOf x.Close))
+        ConDialogos(AddressOf f.Close)
+        principal.Close()
+        Assert.Equal({principal}, padres)
     End Sub
 
 End Class

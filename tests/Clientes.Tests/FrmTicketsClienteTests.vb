@@ -90,6 +90,43 @@ Public Class FrmTicketsClienteTests
     End Sub
 
     <Fact>
+    Public Sub ConUnPrimerTipoCeroElNumeroEsElSiguienteDeLaSerieB()
+        Dim ano = Today.Year.ToString.Substring(2)
+        Sql("delete from facturaslav where FacCli = 7")
+        Sql("insert into facturaslav (FacSer, FacAno, FacNum, FacCli) values ('F', @p0, 500, 7)", ano)
+        Dim siguienteB = CInt(Sql("select coalesce(max(FacNum), 0) + 1 from facturaslav where FacSer = 'B' and FacAno = @p0", ano))
+        Sql("update iva set Valor = 0 where Id = 4")
+        Try
+            Dim f = Abrir()
+            Assert.Equal(Format(0, "0.00"), f.CmbIVA.Text)
+            Assert.Equal(siguienteB, CInt(f.TxtNumfac.Text))
+            Seleccionar(f, 1)
+            Assert.Empty(ConDialogos(Sub() f.ImprimirToolStripButton.PerformClick()))
+            Application.OpenForms.OfType(Of FormRep).Single().Close()
+            Assert.Equal(1L, CLng(Sql("select count(*) from facturaslav where FacCli = 7 and FacSer = 'B' and FacNum = @p0", siguienteB)))
+            f.Close()
+        Finally
+            Sql("update iva set Valor = 5.2 where Id = 4")
+            Sql("delete from productosfacturalav where PFaNum in (select FacNum from facturaslav where FacCli = 7)")
+            Sql("delete from facturaslav where FacCli = 7")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FacturarQuitaDeLaListaLosTicketsFacturadosYPasaAlNumeroSiguiente()
+        Dim f = Abrir()
+        Dim numfac = CInt(f.TxtNumfac.Text)
+        Seleccionar(f, 1)
+
+        Assert.Empty(ConDialogos(Sub() f.ImprimirToolStripButton.PerformClick()))
+        Application.OpenForms.OfType(Of FormRep).Single().Close()
+
+        Assert.Equal({2}, Tickets(f))
+        Assert.Equal(numfac + 1, CInt(f.TxtNumfac.Text))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub FacturarSinTicketsSeleccionadosNoFacturaNiDesasignaNada()
         Dim f = Abrir()
         Dim facturas = CLng(Sql("select count(*) from facturaslav"))
