@@ -588,6 +588,7 @@ Partial Public Class Fprincipal7
     Private Sub CalculoTotalTicket2()
         Dim totalprods As Decimal
         For i As Integer = 0 To dt3.Rows.Count - 1
+            If dt3.Rows(i).RowState = DataRowState.Deleted Then Continue For
             If dt3.Rows(i).Item("PtkPro") <> "" Then
 
                 totalprods = Decimal.Add(totalprods, dt3.Rows(i).Item("Importe"))
