@@ -143,6 +143,7 @@ Public Class Cobros
         For i = 0 To IndexNum - 1
             stri = stri & Cant.GetValue(i)
         Next
+        IndexNum = Nothing
         TxtEntrega.Text = Format(CDbl(stri), "###0.00")
         For i = 0 To 9
             Cant.SetValue(0, i)

@@ -173,6 +173,7 @@ Public Class CobrosFac2
             ' With IndexNum at 0 the string is empty and CDbl throws.
             entregastr = entregastr & Cant.GetValue(i)
         Next
+        IndexNum = 0
 
         TxtEntrega.Text = Format(CDbl(entregastr), "###0.00")
 
