@@ -472,11 +472,15 @@ Public Class Frmhab
     End Sub
     Private Sub AbrirCajon(ByVal p_puerto As Integer)
         Dim myport As IO.Ports.SerialPort = New IO.Ports.SerialPort
-        myport.PortName = "COM1"
-        myport.Open()
-        Dim cadena As String = Chr(27) & "p" & Chr(0) & Chr(10) & "d"
-        myport.Write(cadena)
-        myport.Close()
+        Try
+            myport.PortName = "COM1"
+            myport.Open()
+            Dim cadena As String = Chr(27) & "p" & Chr(0) & Chr(10) & "d"
+            myport.Write(cadena)
+        Finally
+            myport.Close()
+            myport.Dispose()
+        End Try
     End Sub
     Private Sub QuitarDeAbiertos(ByVal p_NumTicket As String)
         abiertosBarra.Remove(p_NumTicket)

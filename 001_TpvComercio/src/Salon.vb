@@ -470,10 +470,14 @@ Public Class Salon
 
     Private Sub AbrirCajon(ByVal p_puerto As Integer)
         Dim Cajon As New SerialPort
-        Cajon.PortName = "COM1"
-        Cajon.Open()
-        Cajon.Write(Chr(27) & Chr(112) & Chr(0) & Chr(10) & Chr(100))
-        Cajon.Close()
+        Try
+            Cajon.PortName = "COM1"
+            Cajon.Open()
+            Cajon.Write(Chr(27) & Chr(112) & Chr(0) & Chr(10) & Chr(100))
+        Finally
+            Cajon.Close()
+            Cajon.Dispose()
+        End Try
     End Sub
 
     Private Sub QuitarDeAbiertos(ByVal p_NumTicket As String)
