@@ -260,6 +260,7 @@ Public Class Imprimir
             PrinterPort.BaudRate = cadock
             PrinterPort.Close()
             PrinterPort.Open()
+            Try
             ' Every copy is written through the same open port. The running totals are reset for
             ' each copy, so every copy shows the same figures.
             For i = 1 To copias
@@ -364,8 +365,10 @@ Public Class Imprimir
                 PrinterPort.WriteLine("Gracias por su visita")
                 PrinterPort.WriteLine(ChrW(27) & "d" & ChrW(6))
             Next
-            'directamente a la impresora 
-            PrinterPort.Close()
+            Finally
+                'directamente a la impresora 
+                PrinterPort.Close()
+            End Try
         Else
             ' The file is overwritten on every call and then sent to COM1 with the print command,
             ' whatever port was configured. This branch writes a single copy, puts the logo field
@@ -486,6 +489,7 @@ Public Class Imprimir
             PrinterPort.PortName = puerto
             PrinterPort.BaudRate = cadock
             PrinterPort.Open()
+            Try
             PrinterPort.WriteLine(nombre) 'nombre de la empresa
             PrinterPort.WriteLine("CAJA Nº: " & txtNumCaja)
             PrinterPort.WriteLine("FECHA: " & TxtFechaCaja)
@@ -496,7 +500,9 @@ Public Class Imprimir
             PrinterPort.WriteLine("SALIDA EFECTIVO: " & TxtSalida)
             PrinterPort.WriteLine("IMPORTE CAJA: " & TxtTotal)
             PrinterPort.WriteLine("IMPORTE TOTAL: " & TxtNewTotal)
-            PrinterPort.Close()
+            Finally
+                PrinterPort.Close()
+            End Try
         End If
     End Sub
 
@@ -936,6 +942,7 @@ Public Class Imprimir
             PrinterPort.BaudRate = cadock
             PrinterPort.Close()
             PrinterPort.Open()
+            Try
             For i = 1 To copias
                 PrinterPort.WriteLine(nombre)
                 PrinterPort.WriteLine(dir)
@@ -955,7 +962,9 @@ Public Class Imprimir
                 PrinterPort.WriteLine("Gracias por su visita")
                 PrinterPort.WriteLine(ChrW(27) & "d" & ChrW(6))
             Next
-            PrinterPort.Close()
+            Finally
+                PrinterPort.Close()
+            End Try
         End If
     End Sub
 
