@@ -627,7 +627,7 @@ Public Class Imprimir
             curLine = streamToPrint.ReadLine()
             'No hay más texto 
             If curLine Is Nothing Then
-                Exit Sub
+                Exit While
             End If
             yPosition = 1.0F + (i * printFont.GetHeight(e.Graphics))
 
@@ -636,7 +636,8 @@ Public Class Imprimir
             i += 1
 
         End While
-
+        streamToPrint.Close()
+        printFont.Dispose()
 
     End Sub
 
@@ -673,9 +674,12 @@ Public Class Imprimir
 
         ' Crea  familia
         Dim TextFont As New Font("Microsoft San Serif", 8)
+        Dim fuente As New Drawing.Font(TextFont, FontStyle.Regular)
         ' Escribe TextToBePrinted en el canal de salida con formato 
-        args.Graphics.DrawString(TextToBePrinted, New Drawing.Font(TextFont, FontStyle.Regular), _
+        args.Graphics.DrawString(TextToBePrinted, fuente, _
              System.Drawing.Brushes.Black, 50, 50)
+        fuente.Dispose()
+        TextFont.Dispose()
 
 
     End Sub
@@ -1343,6 +1347,7 @@ Public Class Imprimir
                     VerSizeL = fu1.GetHeight(e.Graphics)
                     e.Graphics.DrawString(cad, fu1, System.Drawing.Brushes.Black, XCad, separador)
                     separador = separador + VerSizeL
+                    fu1.Dispose()
                     'avanzo el cursor 
                     indice2 = indice2 + m_maxChar
                     lcad = lcad - m_maxChar
@@ -1355,6 +1360,7 @@ Public Class Imprimir
                 VerSizeL = fu.GetHeight(e.Graphics)
                 e.Graphics.DrawString(cad.Substring(indice2, cad.Length - indice2), fu, System.Drawing.Brushes.Black, XCad, separador)
                 separador = separador + VerSizeL
+                fu.Dispose()
 
             Else
                 fuente2 = New Font(dsD.datos.Item(indice).fuente, dsD.datos.Item(indice).size, estilos(dsD.datos.Item(indice).estilo))
@@ -1363,9 +1369,11 @@ Public Class Imprimir
                 VerSizeL = fu3.GetHeight(e.Graphics)
                 e.Graphics.DrawString(dsD.datos.Item(indice).cad, fu3, System.Drawing.Brushes.Black, XCad, separador)
                 separador = separador + VerSizeL
+                fu3.Dispose()
             End If
 
         Loop Until separador >= e.MarginBounds.Bottom OrElse indice >= dsD.datos.Rows.Count - 1
+        printFont.Dispose()
     End Sub
 
     Private Sub cabecera(ByVal e As PaintEventArgs, ByVal pic As PictureBox)

@@ -57,6 +57,7 @@ Public Class libticket
             indice += 1
         Loop
         e.HasMorePages = indice < trozos.Count
+        fuente.Dispose()
     End Sub
 
 End Class
