@@ -25,6 +25,7 @@ namespace Proveedores
             }
             catch (Exception ex)
             {
+                Microsoft.VisualBasic.Interaction.MsgBox(ex.Message);
             }
         }
 
