@@ -75,8 +75,7 @@ Public Class ReporteTicket
             ReportViewer1.RefreshReport()
 
         Catch ex As Exception
-            ' Any failure is only written to the console, so the form still opens.
-            Console.WriteLine(Err.Description)
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
