@@ -159,11 +159,12 @@ Public Class Factura
 
     Private Sub Orden_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
-            Dim f4 As New Ayuda.F4
+            Using f4 As New Ayuda.F4
             Select Case e.KeyCode
                 Case Keys.F4
                     f4.ShowDialog()
             End Select
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
