@@ -399,9 +399,9 @@ Partial Public Class Service
         Dim Ds As New Dsfacturaslav
         Try
             Me.sqlStr = "SELECT facturaslav.Id, facturaslav.FacSer, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacRet, facturaslav.FacEmp, facturaslav.FacTar, facturaslav.FacEst, facturaslav.FacObs, " _
-                      & " ifnull(SUM(PFaUnd * PFaVen),0) AS EXPR1, " _
-                      & " ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS impiva, " _
-                      & "  ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS EXPR2 " _
+                      & " ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) AS EXPR1, " _
+                      & " ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS impiva, " _
+                      & "  ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) + ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS EXPR2 " _
                       & " FROM facturaslav LEFT JOIN " _
                       & " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " _
                       & " Where facturaslav.FacNum = @NumFac and FacSer = @Serie and FacAno = @Ano GROUP BY facturaslav.Id, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacEst, facturaslav.FacRet, facturaslav.FacSer, facturaslav.FacObs, facturaslav.FacEmp, facturaslav.FacTar "
@@ -436,9 +436,9 @@ Partial Public Class Service
         Dim Ds As New Dsfacturaslav
         Try
             sqlStr = "SELECT facturaslav.Id, facturaslav.FacSer, facturaslav.FacAno, facturaslav.FacNum, facturaslav.FacCli, facturaslav.FacDat, facturaslav.FacIva, facturaslav.FacRet, facturaslav.FacEmp, facturaslav.FacTar, facturaslav.FacEst, facturaslav.FacObs, " _
-                      & " ifnull(SUM(PFaUnd * PFaVen),0) AS EXPR1, " _
-                      & " ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS impiva, " _
-                      & "  ifnull(SUM(PFaUnd * PFaVen),0) + ifnull(SUM((PFaUnd * PFaVen) * (PFaBen / 100)),0) AS EXPR2 " _
+                      & " ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) AS EXPR1, " _
+                      & " ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS impiva, " _
+                      & "  ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) + ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))) * (PFaBen / 100)),0) AS EXPR2 " _
                       & " FROM facturaslav LEFT JOIN " _
                       & " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " _
                       & " where FacDat >= @fe" _
