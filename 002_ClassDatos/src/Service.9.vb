@@ -225,8 +225,8 @@ Partial Public Class Service
             ' without lines, counted as 0 by ifnull, and invoices whose client has no cliente row,
             ' with empty client fields.
             sqlStr = "SELECT FacNum, FacDat, FacCli, clinom, clinif, clidir, " & _
-                "cliLoc, cliCpo,  ifnull(SUM(PFaUnd * PFaVen),0) AS EXPR1," & _
-                "  ifnull(SUM((PFaUnd * PFaVen)* (PFaBen / 100)),0) AS IVA " & _
+                "cliLoc, cliCpo,  ifnull(SUM(PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100))),0) AS EXPR1," & _
+                "  ifnull(SUM((PFaUnd * PFaVen - ((PFaUnd * PFaVen) * (PFaDto / 100)))* (PFaBen / 100)),0) AS IVA " & _
                 " FROM facturaslav LEFT JOIN " & _
                 " productosfacturalav ON facturaslav.FacNum = productosfacturalav.PFaNum AND FACSER=PFASER AND FACANO=PFAANO " & _
                 " LEFT JOIN  cliente ON FacCli = cliente.CliNum " & _
