@@ -16,6 +16,16 @@ Public Class ServiceTests
     End Sub
 
     <Fact>
+    Public Sub Cambio_ConCentimosGuardaLosCentimos()
+        Dim caja As Integer = Ws.GetMaxNumCaja() + 1
+        Ws.AsignarCambio(100, caja)
+
+        Ws.ModificarCambio("42.5", caja)
+
+        Assert.Equal(42.5, Ws.GetCambio(caja), 6)
+    End Sub
+
+    <Fact>
     Public Sub Ticket_GuardaSusLineasYLasDevuelve()
         Dim caja As Integer = Ws.GetMaxNumCaja() + 1
         Dim ticket As Integer = Ws.GetMaxNumTicket(caja)
@@ -100,6 +110,28 @@ Public Class ServiceTests
         Assert.Equal(91.3, CDbl(cab("EXPR2")), 6)
         Assert.Equal(2, leido.Tables("productosfacturalav").Rows.Count)
         Assert.Equal(2, leido.Tables("productosfacturalav1").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FacturasDeUnCliente_TotalesConElDescuentoDeLaLinea()
+        Dim num As Integer = Ws.GetNumMaxFacturalav("F", "T3") + 1
+        Sql("INSERT INTO facturaslav (FacSer, FacAno, FacNum, FacCli, FacDat, FacIva, FacRet, FacEst) VALUES ('F', 'T3', @p0, 8501, CURDATE(), 21, 0, 'PC')", num)
+        Sql("INSERT INTO productosfacturalav (PFaSer, PFaAno, PFaNum, PFaCod, PFaUnd, PFaVen, PFaBen, PFaDto) VALUES ('F', 'T3', @p0, 'A1', 3, 20, 21, 10)", num)
+
+        Dim cab As DataRow = Ws.GetFacturaslavCli("8501").Tables("facturaslav").Rows(0)
+
+        Assert.Equal(54.0, CDbl(cab("EXPR1")), 6)
+        Assert.Equal(65.34, CDbl(cab("EXPR2")), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Factura_NoSumaLasLineasDelMismoNumeroDeOtroAno()
+        Sql("INSERT INTO facturas (FacSer, FacAno, FacNum, FacCli, FacDat, FacIva, FacRet, FacEst) VALUES ('F', 'T4', 985001, 1, CURDATE(), 21, 0, 'PC'), ('F', 'T5', 985001, 1, CURDATE(), 21, 0, 'PC')")
+        Sql("INSERT INTO productosfactura (PFaSer, PFaAno, PFaNum, PFaCod, PFaUnd, PFaVen, PFaIva) VALUES ('F', 'T4', 985001, 'A1', 1, 10, 21), ('F', 'T5', 985001, 'B2', 2, 50, 21)")
+
+        Dim cab As DataRow = Ws.GetFactura(985001, "F", "T4", 1).Tables("facturas").Rows(0)
+
+        Assert.Equal(10.0, CDbl(cab("EXPR1")), 6)
     End Sub
 
     <Fact>
