@@ -112,12 +112,16 @@ Namespace DsIVATableAdapters
             param.ParameterName = "IsNull_NomIva"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "NomIva"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
             param.ParameterName = "IsNull_Valor"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Valor"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -190,12 +194,16 @@ Namespace DsIVATableAdapters
             param.ParameterName = "IsNull_NomIva"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "NomIva"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
             param.ParameterName = "IsNull_Valor"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Valor"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()

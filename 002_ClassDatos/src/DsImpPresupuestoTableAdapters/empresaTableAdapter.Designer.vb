@@ -124,6 +124,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Nombre"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Nombre"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -138,6 +140,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Direccion"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Direccion"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -152,6 +156,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Localidad"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Localidad"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -166,6 +172,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Cod_Postal"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Cod Postal"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -180,6 +188,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Provincia"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Provincia"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -194,6 +204,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_CIF"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "CIF"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -208,6 +220,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Telefono"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Telefono"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -222,6 +236,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Fax"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Fax"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -236,6 +252,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Logo"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Logo"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -423,6 +441,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Nombre"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Nombre"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -437,6 +457,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Direccion"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Direccion"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -451,6 +473,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Localidad"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Localidad"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -465,6 +489,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Cod_Postal"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Cod Postal"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -479,6 +505,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Provincia"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Provincia"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -493,6 +521,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_CIF"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "CIF"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -507,6 +537,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Telefono"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Telefono"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -521,6 +553,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Fax"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Fax"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -535,6 +569,8 @@ Namespace DsImpPresupuestoTableAdapters
             param.ParameterName = "IsNull_Logo"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "Logo"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()

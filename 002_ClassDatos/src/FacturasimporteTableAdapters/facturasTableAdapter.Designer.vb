@@ -256,6 +256,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacCli"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacCli"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -270,6 +272,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacDat"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacDat"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -284,6 +288,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacIva"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacIva"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -298,6 +304,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacEst"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacEst"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -312,6 +320,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacSer"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacSer"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -326,6 +336,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacRet"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacRet"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
@@ -340,6 +352,8 @@ Namespace FacturasimporteTableAdapters
             param.ParameterName = "IsNull_FacAno"
             param.Size = 1024
             param.IsNullable = true
+            param.SourceColumn = "FacAno"
+            param.SourceColumnNullMapping = true
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.CoreLab.MySql.MySqlParameter()
