@@ -411,6 +411,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         private void OnEditingControlShowing(object sender, DataGridViewEditingControlShowingEventArgs e)
         {
+            // Mono shows no editing control for a combo cell of the add row.
+            if (e.Control == null) return;
             e.Control.KeyDown -= OnEditingKeyDown;
             e.Control.KeyDown += OnEditingKeyDown;
         }
