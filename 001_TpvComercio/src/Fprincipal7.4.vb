@@ -414,15 +414,15 @@ Partial Public Class Fprincipal7
     ''' reloaded before the ticket lookup.
     ''' </summary>
     Private Sub ProcProdFamilias(ByVal familia As String, ByVal panel As String)
-        eTaCT = familia
+        FamiliaMostrada = familia
         IniImagenesProductosFamilia()
         IniEtiquetasProductosFamilia()
         Select Case panel
             Case "SALON"
-                Dim FichaSelecci As Integer
+                Dim comensales As Integer
                 Dim NumTkMesa As Integer
 
-                NtAC = TxtNumTicket.Text
+                TicketAnterior = TxtNumTicket.Text
                 IniImagenesFamilia()
                 IniEtiquetasFamilia()
 
@@ -444,16 +444,16 @@ Partial Public Class Fprincipal7
                     ActComensales(0)
                 Else
                     CambiarTicket(NumTkMesa)
-                    FichaSelecci = Ws.ObtNumcom(NumTkMesa, NumCajaActual)
-                    ActComensales(FichaSelecci)
+                    comensales = Ws.ObtNumcom(NumTkMesa, NumCajaActual)
+                    ActComensales(comensales)
                 End If
 
                 ValorEtMesas(familia)
                 ActComensales(0)
             Case "BARRA"
-                Dim FichaSelecci As Integer
+                Dim comensales As Integer
                 Dim NumTkHab As Integer
-                NtAC = TxtNumTicket.Text
+                TicketAnterior = TxtNumTicket.Text
                 IniImagenesFamilia()
                 IniEtiquetasFamilia()
                 Dim dsfam As DataSet = Me.Familias("BEBIDA", 0, -1)
@@ -473,8 +473,8 @@ Partial Public Class Fprincipal7
                     ActComensales(0)
                 Else
                     CambiarTicket(NumTkHab)
-                    FichaSelecci = Ws.ObtNumcom(NumTkHab, NumCajaActual)
-                    ActComensales(FichaSelecci)
+                    comensales = Ws.ObtNumcom(NumTkHab, NumCajaActual)
+                    ActComensales(comensales)
                 End If
 
                 ValorEtMesas(familia)

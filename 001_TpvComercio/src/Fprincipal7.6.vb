@@ -607,7 +607,7 @@ Partial Public Class Fprincipal7
 
         End Select
         ' Remembers the label of the first family button after the page is redrawn.
-        eTaCT = LB0.Text
+        FamiliaMostrada = LB0.Text
     End Sub
     Private Sub flechaant(ByVal hojaactual As Integer, ByVal tipovista As String, ByVal direccion As Integer)
         Try

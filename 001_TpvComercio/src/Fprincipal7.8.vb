@@ -332,7 +332,7 @@ Partial Public Class Fprincipal7
     Private Sub PBP17()
         Try
             ' The second page is built from the cached dtProdFam, while going back rebuilds the
-            ' first page through ProductosFamilia with eTaCT.
+            ' first page through ProductosFamilia with FamiliaMostrada.
             If PBPsig.ImageLocation = locflecha1 Then
                 ' Images and labels are cleared first so buttons the new page leaves unused show
                 ' no product from the previous page.
@@ -345,7 +345,7 @@ Partial Public Class Fprincipal7
             ElseIf PBPsig.ImageLocation = locflecha2 Then
                 IniImagenesProductosFamilia()
                 IniEtiquetasProductosFamilia()
-                ProductosFamilia(eTaCT, "")
+                ProductosFamilia(FamiliaMostrada, "")
                 PBPsig.ImageLocation = locflecha1
             End If
 

@@ -107,7 +107,7 @@ Partial Public Class Fprincipal7
     Public Retorno As String
 
     Private FormaP As String
-    Private eTaCT, NtAC As String
+    Private FamiliaMostrada, TicketAnterior As String
 
     Private ultimoTicket As Integer
     Public Numcomensales As Integer

@@ -127,7 +127,7 @@ Public Class Buscar
     End Sub
 
     Private Sub color()
-        Dim ColQOJ2 As System.Drawing.Color = System.Drawing.Color.FromArgb(rcolor, gcolor, bcolor)
+        Dim ColorBorde As System.Drawing.Color = System.Drawing.Color.FromArgb(rcolor, gcolor, bcolor)
     End Sub
 
     Private Sub BtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAceptar.Click

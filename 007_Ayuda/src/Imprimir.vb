@@ -596,7 +596,7 @@ Public Class Imprimir
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pd.PrintPage
         ' Imprimir el fichero de texto con StreamReader 
-        Dim numericalValuePerText As Single = 0
+        Dim linesPerPage As Single = 0
         Dim curLine As String = String.Empty
         Dim i As Integer = 0
         Dim yPosition As Single
@@ -621,9 +621,9 @@ Public Class Imprimir
 
         yPosition = 0.0F
         e.PageSettings.Margins.Right = 20
-        numericalValuePerText = numl * 2 + 5
+        linesPerPage = numl * 2 + 5
         'Mientras hay texto en archivo de texto y cabe en la pagina 
-        While (i < numericalValuePerText)
+        While (i < linesPerPage)
             curLine = streamToPrint.ReadLine()
             'No hay más texto 
             If curLine Is Nothing Then
