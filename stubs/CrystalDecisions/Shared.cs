@@ -1,5 +1,5 @@
 // Stand-in types of the report engine's shared namespace and of its cached-report contract, as
-// far as this project's generated report classes (002 Service.9.vb) name them.
+// far as this project's generated report classes (002 Service.HabitacionesYOrden.vb) name them.
 using System;
 using CrystalDecisions.CrystalReports.Engine;
 
