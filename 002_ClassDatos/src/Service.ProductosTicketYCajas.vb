@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 
 Partial Public Class Service
 
-#Region "操作productosTicket"
+#Region "Gestion de productosTicket"
     ''' <summary>
     ''' Returns Nothing, not an empty DataSet, when indice is outside 1 to 30, so callers must check
     ''' the result before using it.
@@ -160,7 +160,7 @@ Partial Public Class Service
 #End Region
 
 
-#Region "操作cajas"
+#Region "Gestion de cajas"
     ''' <summary>
     ''' The third column is inserted as Nothing. The register is stored under its number and date.
     ''' </summary>
