@@ -43,9 +43,7 @@ Public Class FrmFacturas
             Me.Cursor = Cursors.WaitCursor
             ' Both "C" and "T" send the data set to the service.
             Select Case Me.Frel
-                Case "C"
-                    Ws.SaveAllFacturas(DsPre)
-                Case "T"
+                Case "C", "T"
                     ' Unlike ToolStripButton7, this leaves row states and Guardado alone, so
                     ' closing still asks about the same changes.
                     Ws.SaveAllFacturas(DsPre)
