@@ -613,7 +613,7 @@ Public Class FrmFacturasProv
                         If UltraGrid1.ActiveRow.Cells("FacSer").Value.ToString <> "" Then
                             Dim vista As DataRowView = TryCast(UltraGrid1.ActiveRow.ListObject, DataRowView)
                             If UltraGrid1.ActiveRow.Cells("FacDat").Value.ToString <> "" AndAlso _
-                               (vista Is Nothing OrElse vista.Row.RowState = DataRowState.Added OrElse vista.Row.RowState = DataRowState.Detached) Then
+                               (vista Is Nothing OrElse Not vista.Row.HasVersion(DataRowVersion.Original)) Then
 
                                 'Cambiar el año
                                 Fecha = UltraGrid1.ActiveRow.Cells("FacDat").Value
