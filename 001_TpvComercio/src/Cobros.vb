@@ -41,32 +41,36 @@ Public Class Cobros
     ''' ElseIf.
     ''' </summary>
     Private Sub Cobros_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.Control = True Then
+        Try
+            If e.Control = True Then
+                Select Case e.KeyCode
+                    Case Keys.NumPad1 : Cantidades(10.0)
+                    Case Keys.NumPad2 : Cantidades(20.0)
+                    Case Keys.NumPad5 : Cantidades(50.0)
+                    Case Keys.NumPad0 : Cantidades(5.0)
+                    Case Keys.C : Cantidades(100.0)
+                    Case Keys.D : Cantidades(200.0)
+                End Select
+            End If
+            If e.Alt = True Then
+                Select Case e.KeyCode
+                    Case Keys.F10 : Cantidades(0.05)
+                    Case Keys.F1 : Cantidades(1.0)
+                    Case Keys.F2 : Cantidades(2.0)
+                    Case Keys.V : Cantidades(0.2)
+                    Case Keys.Z : Cantidades(0.5)
+                    Case Keys.D : Cantidades(0.1)
+                End Select
+            End If
+            ' Enter accepts whatever modifiers are held and whichever control has focus, including
+            ' while typing in TxtEntrega.
             Select Case e.KeyCode
-                Case Keys.NumPad1 : Cantidades(10.0)
-                Case Keys.NumPad2 : Cantidades(20.0)
-                Case Keys.NumPad5 : Cantidades(50.0)
-                Case Keys.NumPad0 : Cantidades(5.0)
-                Case Keys.C : Cantidades(100.0)
-                Case Keys.D : Cantidades(200.0)
-            End Select
-        End If
-        If e.Alt = True Then
-            Select Case e.KeyCode
-                Case Keys.F10 : Cantidades(0.05)
-                Case Keys.F1 : Cantidades(1.0)
-                Case Keys.F2 : Cantidades(2.0)
-                Case Keys.V : Cantidades(0.2)
-                Case Keys.Z : Cantidades(0.5)
-                Case Keys.D : Cantidades(0.1)
-            End Select
-        End If
-        ' Enter accepts whatever modifiers are held and whichever control has focus, including
-        ' while typing in TxtEntrega.
-        Select Case e.KeyCode
-            Case Keys.Enter : ProcAceptar()
+                Case Keys.Enter : ProcAceptar()
 
-        End Select
+            End Select
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub Cobros_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

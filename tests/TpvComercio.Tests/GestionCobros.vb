@@ -93,6 +93,21 @@ Public Class GestionCobrosTests
         Assert.Equal(0, CInt(Sql("select TckFac from tickets where TckCaj = @p0 and TckNum = 1", Caja)))
     End Sub
 
+    ''' <summary>Intro con una entrega que no es un número avisa y deja el cobro abierto.</summary>
+    <Fact>
+    Public Sub IntroConEntregaMalTecleadaAvisaYNoCobra()
+        Using dlg As New Dialogos(Sub(m) m.DialogResult = DialogResult.OK)
+            Using f As New Cobros With {.TotalTicket = 10D, .Numcaja = Caja, .Numt = "1"}
+                f.Show()
+                f.TxtEntrega.Text = "abc"
+                Lanzar(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                Assert.True(dlg.Respondidas)
+                Assert.False(f.ret)
+                Assert.True(f.Visible)
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PonerCambioSumaLoEntregadoAlCambioActual()
         Using f As New Cambio With {.p_accion = "PONER", .CambioActual = 100}
