@@ -43,46 +43,50 @@ Public Class CobrosFac2
     ''' whatever modifier is held.
     ''' </summary>
     Private Sub Cobros_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.Control = True Then
+        Try
+            If e.Control = True Then
+                Select Case e.KeyCode
+                    Case Keys.NumPad1
+                        Cantidades(10)
+                    Case Keys.NumPad2
+                        Cantidades(20)
+                    Case Keys.NumPad5
+                        Cantidades(50)
+                    Case Keys.NumPad0
+                        Cantidades(5)
+                    Case Keys.C
+                        Cantidades(100)
+                    Case Keys.D
+                        Cantidades(200)
+
+                End Select
+            End If
+            If e.Alt = True Then
+                Select Case e.KeyCode
+                    Case Keys.F10
+                        Cantidades(0.05)
+                    Case Keys.F1
+                        Cantidades(1)
+                    Case Keys.F2
+                        Cantidades(2)
+                    Case Keys.V
+                        Cantidades(0.2)
+                    Case Keys.Z
+                        Cantidades(0.5)
+                    Case Keys.D
+                        Cantidades(0.1)
+                End Select
+            End If
+
+
             Select Case e.KeyCode
-                Case Keys.NumPad1
-                    Cantidades(10)
-                Case Keys.NumPad2
-                    Cantidades(20)
-                Case Keys.NumPad5
-                    Cantidades(50)
-                Case Keys.NumPad0
-                    Cantidades(5)
-                Case Keys.C
-                    Cantidades(100)
-                Case Keys.D
-                    Cantidades(200)
+                Case Keys.Enter
+                    ProcAceptar()
 
             End Select
-        End If
-        If e.Alt = True Then
-            Select Case e.KeyCode
-                Case Keys.F10
-                    Cantidades(0.05)
-                Case Keys.F1
-                    Cantidades(1)
-                Case Keys.F2
-                    Cantidades(2)
-                Case Keys.V
-                    Cantidades(0.2)
-                Case Keys.Z
-                    Cantidades(0.5)
-                Case Keys.D
-                    Cantidades(0.1)
-            End Select
-        End If
-
-
-        Select Case e.KeyCode
-            Case Keys.Enter
-                ProcAceptar()
-
-        End Select
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub Cobros_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Nser As String = "F"

@@ -108,6 +108,21 @@ Public Class GestionCobrosTests
         End Using
     End Sub
 
+    ''' <summary>Intro con un código de cliente que no es un número avisa y deja el cobro abierto.</summary>
+    <Fact>
+    Public Sub IntroConClienteMalTecleadoAvisaYNoCobra()
+        Using dlg As New Dialogos(Sub(m) m.DialogResult = DialogResult.OK)
+            Using f As New CobrosFac2 With {.TotalTicket = 363D, .NumTicket = 1, .Numt = "1", .NumCaja = Caja, .DtPt = LineasTicket()}
+                f.Show()
+                f.TxtNumCli.Text = "abc"
+                Lanzar(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                Assert.True(dlg.Respondidas)
+                Assert.False(f.ret)
+                Assert.True(f.Visible)
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PonerCambioSumaLoEntregadoAlCambioActual()
         Using f As New Cambio With {.p_accion = "PONER", .CambioActual = 100}
