@@ -451,13 +451,17 @@ Public Class CobrosFac2
             numcli = CInt(TxtNumCli.Text)
             ' The header row goes first, then one detail row per ticket line, then a single save
             ' of both tables, and only then the ticket update. The form closes only if all of
-            ' these succeed.
-            ConvertMaestroFactura(NumFac, numcli, Now.Date, 0, EstadoFac, ser)
-            ' DtPt is declared as DataTable but passed where a
-            ' DsProductosTicket.productosticketDataTable is expected. The implicit conversion
-            ' throws if the caller set a different table type.
-            ConvertDetalleFactura(NumFac, p_Numticket, DtPt, Now.Date, ser)
-            Listas.Ws.SaveAllFacturaslav(DsF)
+            ' these succeed. After a failed try the rows are built again from empty tables, unless
+            ' they were all saved and only the ticket update failed: then only the update runs again.
+            If DsF.Tables("facturaslav").Rows.Count = 0 OrElse DsF.HasChanges Then
+                DsF.Clear()
+                ConvertMaestroFactura(NumFac, numcli, Now.Date, 0, EstadoFac, ser)
+                ' DtPt is declared as DataTable but passed where a
+                ' DsProductosTicket.productosticketDataTable is expected. The implicit conversion
+                ' throws if the caller set a different table type.
+                ConvertDetalleFactura(NumFac, p_Numticket, DtPt, Now.Date, ser)
+                Listas.Ws.SaveAllFacturaslav(DsF)
+            End If
             ' Substring(2, 2) gives the same two-digit year as the Substring(2) used for FacAno
             ' and PFaAno.
             Listas.Ws.ActFormaFactura(p_Numticket, p_NumCaja, Now.Year.ToString.Substring(2, 2), NumFac, numcli, EstadoFac)
