@@ -27,39 +27,43 @@ Public Class Retirada
         Dim Atajo As Keys
         ' Only numeric-keypad digits match here; top-row digits do nothing. The Ctrl and Alt
         ' checks are separate, so Ctrl+Alt+D adds both 200 and 0.10.
-        If e.Control Then
-            Select Case e.KeyCode
-                Case Keys.NumPad1
-                    Cantidades(10.0)
-                Case Keys.NumPad2
-                    Cantidades(20.0)
-                Case Keys.NumPad5
-                    Cantidades(50.0)
-                Case Keys.NumPad0
-                    Cantidades(5.0)
-                Case Keys.C
-                    Cantidades(100.0)
-                Case Keys.D
-                    Cantidades(200.0)
-            End Select
-        End If
-        If e.Alt Then
-            Atajo = e.KeyCode
-            If Atajo = Keys.F10 Then
-                Cantidades(0.05)
-            ElseIf Atajo = Keys.F1 Then
-                Cantidades(1.0)
-            ElseIf Atajo = Keys.F2 Then
-                Cantidades(2.0)
-            ElseIf Atajo = Keys.V Then
-                Cantidades(0.2)
-            ElseIf Atajo = Keys.Z Then
-                Cantidades(0.5)
-            ElseIf Atajo = Keys.D Then
-                Cantidades(0.1)
-
+        Try
+            If e.Control Then
+                Select Case e.KeyCode
+                    Case Keys.NumPad1
+                        Cantidades(10.0)
+                    Case Keys.NumPad2
+                        Cantidades(20.0)
+                    Case Keys.NumPad5
+                        Cantidades(50.0)
+                    Case Keys.NumPad0
+                        Cantidades(5.0)
+                    Case Keys.C
+                        Cantidades(100.0)
+                    Case Keys.D
+                        Cantidades(200.0)
+                End Select
             End If
-        End If
+            If e.Alt Then
+                Atajo = e.KeyCode
+                If Atajo = Keys.F10 Then
+                    Cantidades(0.05)
+                ElseIf Atajo = Keys.F1 Then
+                    Cantidades(1.0)
+                ElseIf Atajo = Keys.F2 Then
+                    Cantidades(2.0)
+                ElseIf Atajo = Keys.V Then
+                    Cantidades(0.2)
+                ElseIf Atajo = Keys.Z Then
+                    Cantidades(0.5)
+                ElseIf Atajo = Keys.D Then
+                    Cantidades(0.1)
+
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         Atajo = e.KeyCode
         ' Enter accepts whatever modifiers are held.
         If Atajo = Keys.Enter Then

@@ -152,6 +152,20 @@ Public Class GestionCobrosTests
         End Using
     End Sub
 
+    ''' <summary>Un atajo de billete sobre una salida que no es un número avisa y deja la retirada abierta.</summary>
+    <Fact>
+    Public Sub AtajoConSalidaMalTecleadaAvisa()
+        Using dlg As New Dialogos(Sub(m) m.DialogResult = DialogResult.OK)
+            Using f As New Retirada With {.Acumulado = 30}
+                f.Show()
+                f.TxtSalida.Text = "abc"
+                Lanzar(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.C))
+                Assert.True(dlg.Respondidas)
+                Assert.True(f.Visible)
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Un número mal tecleado (dos comas) se rechaza y el siguiente empieza de cero.</summary>
     <Fact>
     Public Sub CambioMalTecleadoSePuedeTeclearDeNuevo()
