@@ -348,8 +348,8 @@ Partial Public Class Fprincipal7
                 Dim cfrm As New Frmcomensales
                 cfrm.ShowDialog()
                 UltraGrid1.ActiveRow.Cells("PtkCan").Value = cfrm.resultado
-                ' This path sets the amount as price × quantity only; PtkDto is not applied.
-                UltraGrid1.ActiveRow.Cells("Importe").Value = UltraGrid1.ActiveRow.Cells("PtkPre").Value * UltraGrid1.ActiveRow.Cells("PtkCan").Value
+                ' The line's discount PtkDto is taken off, as when the quantity is typed in the grid.
+                UltraGrid1.ActiveRow.Cells("Importe").Value = UltraGrid1.ActiveRow.Cells("PtkPre").Value * UltraGrid1.ActiveRow.Cells("PtkCan").Value * (1 - UltraGrid1.ActiveRow.Cells("PtkDto").Value / 100)
                 Me.CalculoTotalTicket()
             End If
             Me.btnActivateCellwithCode_Click()

@@ -95,4 +95,31 @@ Public Class SalonBarraTests
             Cerrar(mdi)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Table M1 holds ticket 50 with a line of 2,50 at 10 % off: TECLADO with 4 makes it 9,00.
+    ''' </summary>
+    <Fact>
+    Public Sub TecladoEnLineaConDescuentoDeLaMesa()
+        DatosVenta()
+        Dim v As Fprincipal7 = AbrirVentas(mdi)
+        Try
+            v.Button1.PerformClick()
+            Sql("INSERT INTO productosticket (PtkNum, PtkCaj, PtkPro, PtkCan, PtkPre, PtkDto, PtkDes, PtkIva) VALUES (50, @p0, '101', 1, 2.5, 10, 'PRODUCTO 1', 10)", v.NumCajaActual)
+            Sql("UPDATE salon SET TckMes = 50 WHERE CodMes = 'M1'")
+            v.btnfam1.PerformClick()
+            Assert.Equal("2,25", v.TxtTotal.Text)
+            v.UltraGrid1.ActiveRow = v.UltraGrid1.Rows(0)
+            AlAbrir(Of Frmcomensales)(Sub(f)
+                                          f.Num4.PerformClick()
+                                          f.BtnAceptar.PerformClick()
+                                      End Sub)
+            v.Button3.PerformClick()
+            Assert.Equal(4, CInt(v.UltraGrid1.Rows(0).Cells("PtkCan").Value))
+            Assert.Equal("9,00", v.TxtTotal.Text)
+            Assert.Empty(Mensajes)
+        Finally
+            Cerrar(mdi)
+        End Try
+    End Sub
 End Class
