@@ -370,14 +370,14 @@ Partial Public Class Fprincipal7
                 ' An empty code or "0" means no table, so no assignment is made.
                 If mesa = "" Or mesa = "0" Then
                 Else
-                    ' "MESA" writes the table to both the database and the web service; a bar seat
-                    ' ("BARRA", or "HAB/COM:" while the bar panel is open) gets the ticket in
-                    ' habitaciones. Any other text does nothing.
-                    Select Case LbMesas.Text
-                        Case "MESA"
+                    ' The code's first letter tells the location, whatever Elegir Mesa or Elegir
+                    ' Barra left in the heading: a table ("M") is written to both the database and
+                    ' the web service; a bar seat ("B") gets the ticket in habitaciones.
+                    Select Case mesa.Substring(0, 1)
+                        Case "M"
                             C_datos.AsignarTicketMesa(CInt(TxtNumTicket.Text), mesa) 'Actualizamos la BD 
                             Ws.ActNumcom(CInt(TxtNumTicket.Text), NumCajaActual, 0, mesa) 'Actualizamos el Webservice
-                        Case "BARRA", "HAB/COM:"
+                        Case "B"
                             Ws.AsignarTickethabitacion(CInt(TxtNumTicket.Text), mesa)
                     End Select
                 End If

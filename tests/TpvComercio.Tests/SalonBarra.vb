@@ -97,6 +97,34 @@ Public Class SalonBarraTests
     End Sub
 
     ''' <summary>
+    ''' Elegir Mesa or Elegir Barra pressed again after the table was chosen leaves the heading
+    ''' "MESA:" or "HAB/COM:": Suspender Venta still puts the ticket on its table.
+    ''' </summary>
+    <Fact>
+    Public Sub VentaSuspendidaConElPanelAbiertoOcupaSuMesa()
+        DatosVenta()
+        Dim v As Fprincipal7 = AbrirVentas(mdi)
+        Try
+            v.Button1.PerformClick()
+            v.btnfam3.PerformClick()
+            v.BtnProd1.PerformClick()
+            Dim ticket As Integer = CInt(v.TxtNumTicket.Text)
+            v.Button1.PerformClick()
+            v.Button18.PerformClick()
+            Assert.Equal(ticket, CInt(Sql("SELECT TckMes FROM salon WHERE CodMes = 'M3'")))
+            v.btnfam4.PerformClick()
+            v.BtnProd1.PerformClick()
+            ticket = CInt(v.TxtNumTicket.Text)
+            v.Button13.PerformClick()
+            v.Button18.PerformClick()
+            Assert.Equal(ticket, CInt(Sql("SELECT TckMes FROM salon WHERE CodMes = 'M4'")))
+            Assert.Empty(Mensajes)
+        Finally
+            Cerrar(mdi)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Table M1 holds ticket 50 with a line of 2,50 at 10 % off: TECLADO with 4 makes it 9,00.
     ''' </summary>
     <Fact>
