@@ -376,9 +376,9 @@ Public Class Frmhab
         Dim tot As Double
         Dim importe As Double
         For i As Integer = 0 To Dt.Rows.Count - 1
-            ' The line total is quantity times unit price. For example, 2 × 1.50 plus 1 × 3.00
-            ' gives 6.00. An empty table returns 0.
-            importe = Dt.Rows(i).Item("PtkCan") * Dt.Rows(i).Item("PtkPre")
+            ' The line total is quantity times unit price, less the line's discount. For example,
+            ' 2 × 1.50 plus 1 × 3.00 gives 6.00. An empty table returns 0.
+            importe = Dt.Rows(i).Item("PtkCan") * Dt.Rows(i).Item("PtkPre") * (1 - Dt.Rows(i).Item("PtkDto") / 100)
             tot += importe
         Next
         Return tot

@@ -388,15 +388,15 @@ Public Class Salon
     End Sub
 
     ''' <summary>
-    ''' Adds PtkCan times PtkPre for each line, with PtkDto and PtkIva left out. For example, 2 x
-    ''' 1.50 + 1 x 3.00 = 6.00. An empty table returns 0.
+    ''' Adds PtkCan times PtkPre for each line, less its discount PtkDto; PtkIva is left out. For
+    ''' example, 2 x 1.50 + 1 x 3.00 = 6.00. An empty table returns 0.
     ''' </summary>
     Private Function InmTicket(ByVal Dt As DataTable) As Double
         Dim dr As Integer
         Dim Precio As Double
         Dim pp As Double
         For dr = 0 To Dt.Rows.Count - 1
-            pp = Dt.Rows(dr).Item("PtkCan") * Dt.Rows(dr).Item("PtkPre")
+            pp = Dt.Rows(dr).Item("PtkCan") * Dt.Rows(dr).Item("PtkPre") * (1 - Dt.Rows(dr).Item("PtkDto") / 100)
             Precio = Precio + pp
         Next
         Return Precio

@@ -101,6 +101,33 @@ Public Class GestionSalonTests
         End Using
     End Sub
 
+    ''' <summary>La tostada con la mitad de descuento: salón y barra muestran y cobran 4,50, no 6,00.</summary>
+    <Fact>
+    Public Sub SalonYBarraCobranLaLineaConSuDescuento()
+        Sql("update productosticket set PtkDto = 50 where PtkCaj = @p0 and PtkPro = 'S2'", Caja)
+        Dim cobrado As New List(Of Decimal)
+        OcuparPrimera("salon", Function() New Ayuda.Datos().GetSalon())
+        OcuparPrimera("habitaciones", Function() New ClassDatos.Service().GetHabitacion().Tables(0))
+        Using dlg As New Dialogos(), s As New Salon With {.Numcaja = Caja}, h As New Frmhab With {.Numcaja = Caja}
+            s.Show()
+            h.Show()
+            Assert.Contains(Format(4.5, "##,##0.00"), s.Label1.Text)
+            Assert.Contains(Format(4.5, "##,##0.00"), h.Label1.Text)
+            dlg.Y(Of Cobros)(Sub(c)
+                                 cobrado.Add(c.TotalTicket)
+                                 c.Close()
+                             End Sub)
+            DobleClic(s.DataGridView1)
+            dlg.Y(Of Cobros)(Sub(c)
+                                 cobrado.Add(c.TotalTicket)
+                                 c.Close()
+                             End Sub)
+            DobleClic(h.DataGridView1)
+            Assert.Empty(dlg.Inesperadas)
+        End Using
+        Assert.Equal({4.5D, 4.5D}, cobrado)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Limpiar()
         For Each n As String In Nuevas
