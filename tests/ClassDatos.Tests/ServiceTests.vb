@@ -135,6 +135,17 @@ Public Class ServiceTests
     End Sub
 
     <Fact>
+    Public Sub ImportesPorCliente_SoloLasFacturasDelPeriodo()
+        Sql("INSERT INTO facturas (FacSer, FacAno, FacNum, FacCli, FacDat, FacIva, FacRet, FacEst) VALUES ('F', 'T6', 986001, 8601, '2019-03-10', 21, 0, 'PC'), ('F', 'T6', 986002, 8602, '2019-05-10', 21, 0, 'PC')")
+        Sql("INSERT INTO productosfactura (PFaSer, PFaAno, PFaNum, PFaCod, PFaUnd, PFaVen, PFaDto) VALUES ('F', 'T6', 986001, 'A1', 2, 100, 0), ('F', 'T6', 986002, 'A1', 2, 100, 0)")
+
+        Dim dt As DataTable = New ClassDatos.FacturasimporteTableAdapters.facturasTableAdapter().GetData(New Date(2019, 3, 1), New Date(2019, 3, 31))
+
+        Assert.Equal(242.0, CDbl(dt.Select("FacCli = 8601")(0)("EXPR2")), 6)
+        Assert.Empty(dt.Select("FacCli = 8602"))
+    End Sub
+
+    <Fact>
     Public Sub GetImpFacturaprov_DevuelveElPedidoConLineasProveedorYEmpresa()
         Dim prv As Integer = CInt(Sql("SELECT ifnull(max(ProNum), 0) + 1 FROM proveedores"))
         Dim num As Integer = Ws.GetNumMaxFacturaProv("F", "T2") + 1

@@ -405,16 +405,30 @@ Namespace FacturasimporteTableAdapters
                 "AS EXPR2, cliente.CliLoc, cliente.CliCpo" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM     facturas LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "               productosfactu"& _ 
                 "ra ON facturas.FacNum = productosfactura.PFaNum AND facturas.FacSer = productosf"& _ 
                 "actura.PFaSer AND facturas.FacAno = productosfactura.PFaAno LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "               cliente ON fact"& _ 
-                "uras.FacCli = cliente.CliNUm" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE  (facturas.FacDat >= "&"'1/1/2008') AND (facturas.FacDat <= '1/1/2010')" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY facturas.FacCli, cli"& _ 
+                "uras.FacCli = cliente.CliNUm" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE  (facturas.FacDat >= :fi) AND (facturas.FacDat <= :ff)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY facturas.FacCli, cli"& _ 
                 "ente.CliLoc, cliente.CliCpo" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "HAVING  (expr2 >= 100)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "ORDER BY facturas.FacCli"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Dim param As Global.CoreLab.MySql.MySqlParameter = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "fi"
+            param.DbType = Global.System.Data.DbType.[Date]
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Date
+            param.SourceColumn = "FacDat"
+            Me._commandCollection(0).Parameters.Add(param)
+            param = New Global.CoreLab.MySql.MySqlParameter()
+            param.ParameterName = "ff"
+            param.DbType = Global.System.Data.DbType.[Date]
+            param.MySqlType = Global.CoreLab.MySql.MySqlType.Date
+            param.SourceColumn = "FacDat"
+            Me._commandCollection(0).Parameters.Add(param)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As Facturasimporte.facturasDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Facturasimporte.facturasDataTable, ByVal fi As Date, ByVal ff As Date) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            CType(Me.Adapter.SelectCommand.Parameters(0),Global.CoreLab.Common.DbParameterBase).Value = CType(fi,Date)
+            CType(Me.Adapter.SelectCommand.Parameters(1),Global.CoreLab.Common.DbParameterBase).Value = CType(ff,Date)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
@@ -425,8 +439,10 @@ Namespace FacturasimporteTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As Facturasimporte.facturasDataTable
+        Public Overloads Overridable Function GetData(ByVal fi As Date, ByVal ff As Date) As Facturasimporte.facturasDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            CType(Me.Adapter.SelectCommand.Parameters(0),Global.CoreLab.Common.DbParameterBase).Value = CType(fi,Date)
+            CType(Me.Adapter.SelectCommand.Parameters(1),Global.CoreLab.Common.DbParameterBase).Value = CType(ff,Date)
             Dim dataTable As Facturasimporte.facturasDataTable = New Facturasimporte.facturasDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
