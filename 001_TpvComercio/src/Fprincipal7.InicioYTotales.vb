@@ -565,8 +565,7 @@ Partial Public Class Fprincipal7
 
     End Sub
     ''' <summary>
-    ''' Only rows with a product code count. If no row qualifies, TxtTotal is never written and
-    ''' keeps its previous total.
+    ''' Only rows with a product code count. If no row qualifies, TxtTotal shows 0.00.
     ''' </summary>
     Private Sub CalculoTotalTicket()
         Dim totalprods As Decimal
@@ -576,10 +575,10 @@ Partial Public Class Fprincipal7
 
                     totalprods = Decimal.Add(totalprods, Me.UltraGrid1.Rows(i).Cells("Importe").Value)
 
-                    TxtTotal.Text = Format(totalprods, "###0.00")
                 End If
             End If
         Next
+        TxtTotal.Text = Format(totalprods, "###0.00")
     End Sub
     ''' <summary>
     ''' Same total as CalculoTotalTicket, but summed from dt3's Importe column instead of the grid
@@ -592,9 +591,9 @@ Partial Public Class Fprincipal7
             If dt3.Rows(i).Item("PtkPro") <> "" Then
 
                 totalprods = Decimal.Add(totalprods, dt3.Rows(i).Item("Importe"))
-                TxtTotal.Text = Format(totalprods, "###0.00")
             End If
         Next
+        TxtTotal.Text = Format(totalprods, "###0.00")
     End Sub
     ''' <summary>
     ''' Resets slots 0 to 9. Slot 10 is left as it was.

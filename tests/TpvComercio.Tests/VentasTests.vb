@@ -143,6 +143,21 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub BorrarLaUnicaLineaDejaElTotalACero()
+        Abrir()
+        Try
+            v.BtnProd1.PerformClick()
+            v.UltraGrid1.ActiveRow = v.UltraGrid1.Rows(0)
+            v.Button11.PerformClick()
+            Assert.Equal("", Codigos())
+            Assert.Equal("0,00", v.TxtTotal.Text)
+            Assert.Empty(Mensajes)
+        Finally
+            Cerrar(mdi)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BorrarVentaVaciaElTicket()
         Abrir()
         Try
