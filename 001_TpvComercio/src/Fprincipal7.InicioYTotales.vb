@@ -135,19 +135,19 @@ Partial Public Class Fprincipal7
         Me.ResumeLayout()
     End Sub
     ''' <summary>
-    ''' The code is one type letter followed by the number, e.g. "M12" gives MESA 12 and "B3" gives
-    ''' BARRA 3. Only codes of length 2 or 3 yield a number.
+    ''' The code is one type letter followed by the number, e.g. "M12" gives MESA 12, "M100" gives
+    ''' MESA 100 and "B3" gives BARRA 3. A lone letter gives number 0.
     ''' </summary>
     Private Sub ValorEtMesas(ByVal p_valor As String)
 
-        Dim noMesa As String = ""
+        Dim noMesa As String = "0"
         Dim UbiTipo As String = ""
         If p_valor <> "" Then
             If p_valor.Length = 2 Then
                 noMesa = p_valor.Substring(1, 1)
-            ElseIf p_valor.Length = 3 Then
+            ElseIf p_valor.Length >= 3 Then
 
-                noMesa = p_valor.Substring(1, 2)
+                noMesa = p_valor.Substring(1)
             End If
             UbiTipo = p_valor.Substring(0, 1)
             Select Case UbiTipo
