@@ -431,15 +431,14 @@ Public Class Frmhab
 
         Dim Sillas As String
 
-        ' Sillas keeps the characters after the first one: a two-character result gives one
-        ' character and a three-character result gives two. Any other length leaves Sillas as
-        ' Nothing when it reaches the printer.
+        ' Sillas keeps the characters after the first one, e.g. "B100" gives "100". A result of
+        ' one character or none leaves Sillas as Nothing when it reaches the printer.
         If t.Length = 2 Then
             Sillas = t.Substring(1, 1)
         End If
 
-        If t.Length = 3 Then
-            Sillas = t.Substring(1, 2)
+        If t.Length >= 3 Then
+            Sillas = t.Substring(1)
         End If
 
 

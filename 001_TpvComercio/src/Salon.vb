@@ -434,14 +434,13 @@ Public Class Salon
         Frm.DtPt = datos.Tables(0)
         Frm.Numt = ValTck(i)
         mesa = ws.GetMesaTicket(CInt(Frm.Numt))
-        ' A two-character table code keeps its second character and a three-character code keeps
-        ' its last two. Any other length leaves nummesa as Nothing when it reaches the printer
-        ' call.
+        ' A table code keeps all but its first character, e.g. "M100" gives "100". A code of one
+        ' character or none leaves nummesa as Nothing when it reaches the printer call.
         If mesa.Length = 2 Then
             nummesa = mesa.Substring(1, 1)
         End If
-        If mesa.Length = 3 Then
-            nummesa = mesa.Substring(1, 2)
+        If mesa.Length >= 3 Then
+            nummesa = mesa.Substring(1)
         End If
         Frm.ShowDialog()
         ' If the payment dialog returns without ret set, nothing is saved and the table keeps its
