@@ -403,6 +403,38 @@ Public Class VentasTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A table numbered 100 is chosen like any other: the sale suspended stays on it, and charged
+    ''' from Ver Salón its ticket prints the table's number.
+    ''' </summary>
+    <Fact>
+    Public Sub MesaDeTresCifras()
+        Abrir()
+        Sql("UPDATE salon SET CodMes = 'M100', DesMes = 'Mesa 100' WHERE CodMes = 'M2'")
+        Try
+            v.Button1.PerformClick()
+            v.btnfam2.PerformClick()
+            Assert.Equal("MESA", v.LbMesas.Text)
+            Assert.Equal("100", v.TxtNumMesa.Text)
+            v.BtnProd1.PerformClick()
+            Dim ticket As Integer = CInt(v.TxtNumTicket.Text)
+            v.Button18.PerformClick()
+            Assert.Equal(ticket, CInt(Sql("SELECT TckMes FROM salon WHERE CodMes = 'M100'")))
+            Dim antes As Integer = Impresos()
+            AlAbrir(Of Salon)(Sub(f)
+                                  Using New Dialogos().Y(Of Cobros)(Sub(c) c.BtnAceptar.PerformClick())
+                                      DobleClic(f.DataGridView2)
+                                  End Using
+                                  f.Close()
+                              End Sub)
+            v.Button6.PerformClick()
+            Assert.Contains("MESA Nº: 100", TextoImpreso(antes))
+            Assert.Empty(Mensajes)
+        Finally
+            Cerrar(mdi)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub BarraComoSalon()
         Abrir()
