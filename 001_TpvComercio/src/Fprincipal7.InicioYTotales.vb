@@ -288,8 +288,8 @@ Partial Public Class Fprincipal7
 
 
     ''' <summary>
-    ''' On failure the error is shown and the function returns Nothing. The same holds for the other
-    ''' loaders below.
+    ''' On failure the error is shown and the function returns a DataSet with one empty table, so
+    ''' the panel shows no buttons. The same holds for the other loaders below.
     ''' </summary>
     Private Function Familias(ByVal hoja As String, ByVal orden As Integer, ByVal direccion As Integer) As DataSet
         Dim infoProds As New DataSet
@@ -300,6 +300,8 @@ Partial Public Class Fprincipal7
             Return infoProds
         Catch ex As Exception
             MsgBox(ex.Message)
+            infoProds.Tables.Add()
+            Return infoProds
         End Try
     End Function
     Private Function FamiliasOrden(ByVal hoja As Integer) As DataSet
@@ -309,6 +311,8 @@ Partial Public Class Fprincipal7
             Return infoProds
         Catch ex As Exception
             MsgBox(ex.Message)
+            infoProds.Tables.Add()
+            Return infoProds
         End Try
     End Function
     Private Function FamiliasPlato(ByVal valor As String, ByVal orden As Integer) As DataSet
@@ -318,6 +322,8 @@ Partial Public Class Fprincipal7
             Return infoProds
         Catch ex As Exception
             MsgBox(ex.Message)
+            infoProds.Tables.Add()
+            Return infoProds
         End Try
     End Function
     Private Function FamiliasMR(ByVal valor As Integer) As DataSet
@@ -327,6 +333,8 @@ Partial Public Class Fprincipal7
             Return infoProds
         Catch ex As Exception
             MsgBox(ex.Message)
+            infoProds.Tables.Add()
+            Return infoProds
         End Try
     End Function
 
@@ -337,6 +345,8 @@ Partial Public Class Fprincipal7
             Return infoProds
         Catch ex As Exception
             MsgBox(ex.Message)
+            infoProds.Tables.Add()
+            Return infoProds
         End Try
     End Function
     Private Function habitaciones(ByVal hoja As Integer) As DataSet
@@ -346,6 +356,8 @@ Partial Public Class Fprincipal7
             Return infoProds
         Catch ex As Exception
             MsgBox(ex.Message)
+            infoProds.Tables.Add()
+            Return infoProds
         End Try
     End Function
 

@@ -462,6 +462,24 @@ Public Class VentasTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' When the families cannot be read (here their table is gone for a moment), Cerrar Salón
+    ''' shows why once and leaves the family panel empty.
+    ''' </summary>
+    <Fact>
+    Public Sub CerrarSalonSinFamiliasQueLeer()
+        Abrir()
+        Sql("RENAME TABLE familias TO familias_fuera")
+        Try
+            v.Button7.PerformClick()
+            Assert.Single(Mensajes)
+            Assert.Equal("", v.btnfam1.Tag)
+        Finally
+            Sql("RENAME TABLE familias_fuera TO familias")
+            Cerrar(mdi)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PonerYRetirarCambio()
         Abrir()
