@@ -530,9 +530,10 @@ Partial Public Class Fprincipal7
     ''' <summary>
     ''' The new price replaces the old one, while the description grows by "-Desc" on every call,
     ''' e.g. "CAFE" becomes "CAFE-DOBLE". The dt3 row is found by the grid's active row index.
+    ''' Without an active row nothing happens.
     ''' </summary>
     Private Sub TipoPro(ByVal Precio As Double, ByVal Desc As String)
-        If Me.UltraGrid1.Rows(0).Cells("PtkPro").Value IsNot Nothing Then
+        If Me.UltraGrid1.ActiveRow IsNot Nothing AndAlso Me.UltraGrid1.Rows(0).Cells("PtkPro").Value IsNot Nothing Then
             Dim pos As Integer = Me.UltraGrid1.ActiveRow.Index
             dt3.Rows(pos).Item("PtkPre") = Format(Precio, cadnum)
             dt3.Rows(pos).Item("PtkDes") = dt3.Rows(pos).Item("PtkDes") & "-" & Desc
