@@ -1,5 +1,6 @@
 using System;
 using System.IO;
+using System.Linq;
 using System.Drawing;
 using System.Drawing.Imaging;
 using System.Runtime.CompilerServices;
@@ -208,7 +209,7 @@ namespace Empresa
             // 
             // txtdireccion
             // 
-            txtdireccion.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Direccion", true));
+            txtdireccion.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Direccion", true, DataSourceUpdateMode.OnPropertyChanged));
             txtdireccion.Dock = DockStyle.Fill;
             txtdireccion.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txtdireccion.Location = new Point(124, 47);
@@ -229,7 +230,7 @@ namespace Empresa
             // 
             // txtlocalidad
             // 
-            txtlocalidad.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Localidad", true));
+            txtlocalidad.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Localidad", true, DataSourceUpdateMode.OnPropertyChanged));
             txtlocalidad.Dock = DockStyle.Fill;
             txtlocalidad.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txtlocalidad.Location = new Point(124, 87);
@@ -240,7 +241,7 @@ namespace Empresa
             // 
             // txtpostal
             // 
-            txtpostal.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Cod Postal", true));
+            txtpostal.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Cod Postal", true, DataSourceUpdateMode.OnPropertyChanged));
             txtpostal.Dock = DockStyle.Fill;
             txtpostal.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txtpostal.Location = new Point(124, 127);
@@ -251,7 +252,7 @@ namespace Empresa
             // 
             // txtprovincia
             // 
-            txtprovincia.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Provincia", true));
+            txtprovincia.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Provincia", true, DataSourceUpdateMode.OnPropertyChanged));
             txtprovincia.Dock = DockStyle.Fill;
             txtprovincia.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txtprovincia.Location = new Point(124, 167);
@@ -262,7 +263,7 @@ namespace Empresa
             // 
             // txtcif
             // 
-            txtcif.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "CIF", true));
+            txtcif.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "CIF", true, DataSourceUpdateMode.OnPropertyChanged));
             txtcif.Dock = DockStyle.Fill;
             txtcif.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txtcif.Location = new Point(124, 207);
@@ -273,7 +274,7 @@ namespace Empresa
             // 
             // txttelefono
             // 
-            txttelefono.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Telefono", true));
+            txttelefono.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Telefono", true, DataSourceUpdateMode.OnPropertyChanged));
             txttelefono.Dock = DockStyle.Fill;
             txttelefono.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txttelefono.Location = new Point(124, 247);
@@ -284,7 +285,7 @@ namespace Empresa
             // 
             // txtfax
             // 
-            txtfax.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Fax", true));
+            txtfax.DataBindings.Add(new Binding("Text", EmpresaBindingSource, "Fax", true, DataSourceUpdateMode.OnPropertyChanged));
             txtfax.Dock = DockStyle.Fill;
             txtfax.Font = new Font("Microsoft Sans Serif", 12f, FontStyle.Regular, GraphicsUnit.Point, Conversions.ToByte("0"));
             txtfax.Location = new Point(124, 287);
@@ -634,7 +635,10 @@ namespace Empresa
         {
             try
             {
-                if (DsE.HasChanges())
+                // Ending the edit marks the row changed even where it keeps the values it had,
+                // so only values that differ from those loaded count.
+                EmpresaBindingSource.EndEdit();
+                if (DsE.HasChanges() && DsE.Tables[0].Rows[0].ItemArray.Where((valor, i) => !Equals(valor, DsE.Tables[0].Rows[0][i, System.Data.DataRowVersion.Original])).Any())
                 {
                     var respuesta = Microsoft.VisualBasic.Interaction.MsgBox("Hay modificaciones pendientes. ¿ Desea guardar los cambios ?", Microsoft.VisualBasic.MsgBoxStyle.YesNo);
                     if (respuesta == Microsoft.VisualBasic.MsgBoxResult.Yes)
@@ -717,6 +721,7 @@ namespace Empresa
         {
             WindowState = System.Windows.Forms.FormWindowState.Maximized;
             DsE = Ws.GetEmpresa();
+            EmpresaBindingSource.DataSource = DsE;
             var datos = DsE;
             DatosACliente(ref datos);
             DsE = datos;
@@ -743,6 +748,7 @@ namespace Empresa
             try
             {
                 Cursor = Cursors.WaitCursor;
+                EmpresaBindingSource.EndEdit();
                 var datos = DsE;
                 ClienteADatos(ref datos);
                 DsE = datos;
@@ -763,6 +769,7 @@ namespace Empresa
             try
             {
                 DsE = Ws.GetEmpresa();
+                EmpresaBindingSource.DataSource = DsE;
                 var datos = DsE;
                 DatosACliente(ref datos);
                 DsE = datos;

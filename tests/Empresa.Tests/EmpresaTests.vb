@@ -35,4 +35,18 @@ Public Class EmpresaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AlCerrarSinGuardarPreguntaYGuardaLoEditado()
+        Sql("delete from empresa")
+        Sql("insert into empresa (Id, Nombre, Localidad) values (1, 'EMPRESA PRUEBA', 'SORIA')")
+
+        Dim f As New Global.Empresa.Empresa
+        f.Show()
+        f.txtlocalidad.Text = "ALMAZÁN"
+        Dim dialogos = ConDialogos(AddressOf f.Close)
+
+        Assert.Single(dialogos)
+        Assert.Equal("ALMAZÁN", Sql("select Localidad from empresa where Id = 1"))
+    End Sub
+
 End Class
