@@ -15,7 +15,7 @@ Public Class ficheros
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetText(ListBox1.Items.ToString)
+        If ListBox1.Items.Count > 0 Then My.Computer.Clipboard.SetText(String.Join(vbCrLf, ListBox1.Items.Cast(Of String)))
 
     End Sub
 

@@ -36,6 +36,26 @@ Public Class FicherosPruebas
         Assert.IsType(Of DBNull)(Sql("SELECT ImgPro FROM productos WHERE CodPro = '99802'"))
     End Sub
 
+    <Fact>
+    Public Sub Button2CopiaLasRutasListadas()
+        Dim actual As String = Environment.CurrentDirectory
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "ayuda-ficheros-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        Try
+            Shell_("mkdir -p 'c:/Saved Pictures' && ln -s 'c:/Saved Pictures' 'c:\Saved Pictures' && touch 'c:/Saved Pictures/A.jpg' 'c:/Saved Pictures/B.jpg'", carpeta)
+            Environment.CurrentDirectory = carpeta
+            Using f As New Ayuda.ficheros
+                f.Show()
+                f.Button1.PerformClick()
+                f.Button2.PerformClick()
+                Assert.Equal(String.Join(vbCrLf, f.ListBox1.Items.Cast(Of String)), Clipboard.GetText())
+            End Using
+        Finally
+            Environment.CurrentDirectory = actual
+            Shell_("rm -rf '" & carpeta & "'", actual)
+        End Try
+    End Sub
+
     Private Sub Shell_(ByVal orden As String, ByVal carpeta As String)
         Dim p As New ProcessStartInfo("/bin/sh", "-c """ & orden & """")
         p.UseShellExecute = False
