@@ -27,7 +27,7 @@ Public Class ficheros
         Next
 
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetText(foundFile)
+        If foundFile <> "" Then My.Computer.Clipboard.SetText(foundFile)
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click

@@ -56,6 +56,18 @@ Public Class FicherosPruebas
         End Try
     End Sub
 
+    ''' <summary>Before the folder is listed: each copy button empties the clipboard and the screen stays.</summary>
+    <Fact>
+    Public Sub SinListarLosBotonesDeCopiaVacianElPortapapeles()
+        Clipboard.SetText("ANTERIOR")
+        Using f As New Ayuda.ficheros
+            f.Show()
+            f.Button2.PerformClick()
+            f.Button3.PerformClick()
+        End Using
+        Assert.False(Clipboard.ContainsText())
+    End Sub
+
     Private Sub Shell_(ByVal orden As String, ByVal carpeta As String)
         Dim p As New ProcessStartInfo("/bin/sh", "-c """ & orden & """")
         p.UseShellExecute = False
