@@ -1180,7 +1180,10 @@ Public Class Imprimir
                 uds = formatocad(uds, separadorUDS, "I", " ")
 
 
-                ' Lines with an empty quantity or price are left out of the totals.
+                ' Lines with an empty quantity or price are left out of the totals and print no
+                ' price or amount.
+                precio = ""
+                imps = ""
                 If dtpt.Rows(j).Item("PtkCan").ToString <> "" And dtpt.Rows(j).Item("PtkPre").ToString <> "" Then
                     precio = Format(CDec(dtpt.Rows(j).Item("PtkPre")), codp)
                     precio = formatocad(precio, separadorPrecio, "I", " ")

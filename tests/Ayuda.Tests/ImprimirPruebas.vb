@@ -84,6 +84,20 @@ Public Class ImprimirPruebas
     End Sub
 
     <Fact>
+    Public Sub UnaLineaSinPrecioNoRepiteElDeLaAnterior()
+        Bd.Ticket(9201, 7, {"99821", "CAFE IMPRESO", 2, 1.5D, 10}, {"99823", "ZUMO IMPRESO", 1, DBNull.Value, 10})
+        Dim desde As Date = Now
+
+        Dim imp As New Ayuda.Imprimir
+        imp.ImprimirTicketTinUSB(21, 7, Now, 9201, 0, 1, 0, 0, "S", "")
+
+        Dim t As String = Bd.Pdf(desde, "CAJA Nº: 9201 TICKET Nº: 7")
+        Assert.Contains("CAFE IMPRESO 2 1,50 3,00", t)
+        Assert.Matches("ZUMO IMPRESO 1 ?\r?\n", t)
+        Assert.Contains("TOTAL TICKET..: 3,00", t)
+    End Sub
+
+    <Fact>
     Public Sub ElCierreDeCajaSaleConSusImportes()
         Dim desde As Date = Now
 
