@@ -49,4 +49,21 @@ Public Class EmpresaTests
         Assert.Equal("ALMAZÁN", Sql("select Localidad from empresa where Id = 1"))
     End Sub
 
+    <Fact>
+    Public Sub TrasConsultarTambienPreguntaYGuardaLoEditado()
+        Sql("delete from empresa")
+        Sql("insert into empresa (Id, Nombre, Localidad, Provincia) values (1, 'EMPRESA PRUEBA', 'SORIA', 'SORIA')")
+
+        Dim f As New Global.Empresa.Empresa
+        f.Show()
+        f.AbrirToolStripButton.PerformClick()
+        f.txtlocalidad.Text = "TARANCÓN"
+        f.txtprovincia.Text = "CUENCA"
+        Dim dialogos = ConDialogos(AddressOf f.Close)
+
+        Assert.Single(dialogos)
+        Assert.Equal("TARANCÓN", Sql("select Localidad from empresa where Id = 1"))
+        Assert.Equal("CUENCA", Sql("select Provincia from empresa where Id = 1"))
+    End Sub
+
 End Class
