@@ -558,8 +558,8 @@ Partial Public Class Fprincipal7
         End If
     End Sub
     ''' <summary>
-    ''' The quantity replaces the old one; it is not added to it. Without an active row nothing
-    ''' happens.
+    ''' The quantity replaces the old one; it is not added to it, and the line's discount PtkDto
+    ''' is taken off the amount. Without an active row nothing happens.
     ''' </summary>
     Private Sub Cantidad(ByVal cant As Integer)
         If Me.UltraGrid1.ActiveRow IsNot Nothing Then
@@ -567,7 +567,7 @@ Partial Public Class Fprincipal7
                 Dim cantActive As Integer = cant
                 Me.UltraGrid1.ActiveRow.Cells("PtkCan").Value = cantActive
                 Me.UltraGrid1.Refresh()
-                Me.UltraGrid1.ActiveRow.Cells("Importe").Value = Me.UltraGrid1.ActiveRow.Cells("PtkPre").Value * cantActive
+                Me.UltraGrid1.ActiveRow.Cells("Importe").Value = Me.UltraGrid1.ActiveRow.Cells("PtkPre").Value * cantActive * (1 - Me.UltraGrid1.ActiveRow.Cells("PtkDto").Value / 100)
                 ' Commits the grid edits to the data source before the total is recalculated.
                 Me.UltraGrid1.UpdateData()
                 CalculoTotalTicket()

@@ -125,7 +125,8 @@ Public Class SalonBarraTests
     End Sub
 
     ''' <summary>
-    ''' Table M1 holds ticket 50 with a line of 2,50 at 10 % off: TECLADO with 4 makes it 9,00.
+    ''' Table M1 holds ticket 50 with a line of 2,50 at 10 % off: TECLADO with 4 makes it 9,00, and
+    ''' the keypad's 2 then 4,50.
     ''' </summary>
     <Fact>
     Public Sub TecladoEnLineaConDescuentoDeLaMesa()
@@ -145,6 +146,9 @@ Public Class SalonBarraTests
             v.Button3.PerformClick()
             Assert.Equal(4, CInt(v.UltraGrid1.Rows(0).Cells("PtkCan").Value))
             Assert.Equal("9,00", v.TxtTotal.Text)
+            v.UltraGrid1.ActiveRow = v.UltraGrid1.Rows(0)
+            v.Num2.PerformClick()
+            Assert.Equal("4,50", v.TxtTotal.Text)
             Assert.Empty(Mensajes)
         Finally
             Cerrar(mdi)
