@@ -1188,7 +1188,7 @@ Public Class Imprimir
                     precio = Format(CDec(dtpt.Rows(j).Item("PtkPre")), codp)
                     precio = formatocad(precio, separadorPrecio, "I", " ")
 
-                    importe15 = dtpt.Rows(j).Item("PtkCan") * dtpt.Rows(j).Item("PtkPre")
+                    importe15 = dtpt.Rows(j).Item("PtkCan") * dtpt.Rows(j).Item("PtkPre") * (1 - dtpt.Rows(j).Item("PtkDto") / 100)
                     imps = Format(importe15, codp)
                     imps = formatocad(imps, separadorIM, "I", " ")
 

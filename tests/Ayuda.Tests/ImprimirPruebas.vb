@@ -98,6 +98,20 @@ Public Class ImprimirPruebas
     End Sub
 
     <Fact>
+    Public Sub UnaLineaConDescuentoSaleConSuImporteRebajado()
+        Bd.Ticket(9201, 8, {"99821", "CAFE IMPRESO", 4, 2.5D, 10})
+        Sql("UPDATE productosticket SET PtkDto = 10 WHERE PtkCaj = 9201 AND PtkNum = 8")
+        Dim desde As Date = Now
+
+        Dim imp As New Ayuda.Imprimir
+        imp.ImprimirTicketTinUSB(21, 8, Now, 9201, 0, 1, 0, 0, "S", "")
+
+        Dim t As String = Bd.Pdf(desde, "CAJA Nº: 9201 TICKET Nº: 8")
+        Assert.Contains("CAFE IMPRESO 4 2,50 9,00", t)
+        Assert.Contains("TOTAL TICKET..: 9,00", t)
+    End Sub
+
+    <Fact>
     Public Sub ElCierreDeCajaSaleConSusImportes()
         Dim desde As Date = Now
 
