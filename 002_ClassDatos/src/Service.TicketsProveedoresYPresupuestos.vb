@@ -304,7 +304,7 @@ Partial Public Class Service
         Try
             Try
                 sqlStr = "select  productosticket.PtkIva, " &
-                " sum(productosticket.PtkCan * productosticket.PtkPre) AS Importe " &
+                " sum(productosticket.PtkCan * productosticket.PtkPre - productosticket.PtkCan * productosticket.PtkPre * productosticket.PtkDto / 100) AS Importe " &
             " from tickets,productosticket, productos" &
             " where PtkPro=CodPro and PtkNum=TckNum and PtkCaj=TckCaj and TcKNUm = " & ticket & " and TcKCaj = " & cadcaj & " group by ptkiva"
                 Cmd.CommandText = sqlStr

@@ -1226,8 +1226,8 @@ Public Class Imprimir
             'Desglose IVA
             c2 = 0
             c3 = 8
-            ' Each DsIva row holds one VAT rate and its gross amount. The tax is worked out as per
-            ' line, so a rate of 10 on 22.00 gives 2.00.
+            ' Each DsIva row holds one VAT rate and its amount, VAT in and discounts off. The tax
+            ' is worked out as per line, so a rate of 10 on 22.00 gives 2.00.
             If DsIva.Tables.Count > 0 Then
                 addcadena(" ", c1, "Lucida Console", c3, c2)
                 addcadena(" ", c1, "Lucida Console", c3, c2)

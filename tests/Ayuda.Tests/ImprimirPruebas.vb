@@ -109,6 +109,7 @@ Public Class ImprimirPruebas
         Dim t As String = Bd.Pdf(desde, "CAJA Nº: 9201 TICKET Nº: 8")
         Assert.Contains("CAFE IMPRESO 4 2,50 9,00", t)
         Assert.Contains("TOTAL TICKET..: 9,00", t)
+        Assert.Contains("10%: 0,82", t)
     End Sub
 
     <Fact>
