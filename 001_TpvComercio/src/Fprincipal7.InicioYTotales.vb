@@ -143,10 +143,7 @@ Partial Public Class Fprincipal7
         Dim noMesa As String = "0"
         Dim UbiTipo As String = ""
         If p_valor <> "" Then
-            If p_valor.Length = 2 Then
-                noMesa = p_valor.Substring(1, 1)
-            ElseIf p_valor.Length >= 3 Then
-
+            If p_valor.Length >= 2 Then
                 noMesa = p_valor.Substring(1)
             End If
             UbiTipo = p_valor.Substring(0, 1)

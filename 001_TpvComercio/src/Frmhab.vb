@@ -433,11 +433,7 @@ Public Class Frmhab
 
         ' Sillas keeps the characters after the first one, e.g. "B100" gives "100". A result of
         ' one character or none leaves Sillas as Nothing when it reaches the printer.
-        If t.Length = 2 Then
-            Sillas = t.Substring(1, 1)
-        End If
-
-        If t.Length >= 3 Then
+        If t.Length >= 2 Then
             Sillas = t.Substring(1)
         End If
 

@@ -436,10 +436,7 @@ Public Class Salon
         mesa = ws.GetMesaTicket(CInt(Frm.Numt))
         ' A table code keeps all but its first character, e.g. "M100" gives "100". A code of one
         ' character or none leaves nummesa as Nothing when it reaches the printer call.
-        If mesa.Length = 2 Then
-            nummesa = mesa.Substring(1, 1)
-        End If
-        If mesa.Length >= 3 Then
+        If mesa.Length >= 2 Then
             nummesa = mesa.Substring(1)
         End If
         Frm.ShowDialog()
